@@ -1,0 +1,297 @@
+Namespace PELTALINTableAdapters
+    
+    <System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.ComponentModel.DataObjectAttribute(true)>  _
+    Public Class LU_MacroPlot_TypeTableAdapter
+        Inherits System.ComponentModel.Component
+        
+        Private WithEvents _adapter As System.Data.SqlServerCe.SqlCeDataAdapter
+        
+        Private _connection As System.Data.SqlServerCe.SqlCeConnection
+        
+        Private _commandCollection() As System.Data.SqlServerCe.SqlCeCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As System.Data.SqlServerCe.SqlCeDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Property Connection() As System.Data.SqlServerCe.SqlCeConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),System.Data.SqlServerCe.SqlCeCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected ReadOnly Property CommandCollection() As System.Data.SqlServerCe.SqlCeCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New System.Data.SqlServerCe.SqlCeDataAdapter()
+            Dim tableMapping As System.Data.Common.DataTableMapping = New System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "LU_MacroPlot_Type"
+            tableMapping.ColumnMappings.Add("LU_MacroPlotType_GUID", "LU_MacroPlotType_GUID")
+            tableMapping.ColumnMappings.Add("LU_MacroPlotType_Name", "LU_MacroPlotType_Name")
+            tableMapping.ColumnMappings.Add("LU_MacroPlotType_Description", "LU_MacroPlotType_Description")
+            Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.DeleteCommand = New System.Data.SqlServerCe.SqlCeCommand()
+            Me._adapter.DeleteCommand.Connection = Me.Connection
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[LU_MacroPlot_Type] WHERE (([LU_MacroPlotType_GUID] = @Origina"& _ 
+                "l_LU_MacroPlotType_GUID))"
+            Me._adapter.DeleteCommand.CommandType = System.Data.CommandType.Text
+            Dim param As System.Data.SqlServerCe.SqlCeParameter = New System.Data.SqlServerCe.SqlCeParameter()
+            param.ParameterName = "@Original_LU_MacroPlotType_GUID"
+            param.DbType = System.Data.DbType.Guid
+            param.IsNullable = true
+            param.SourceColumn = "LU_MacroPlotType_GUID"
+            param.SourceVersion = System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            Me._adapter.InsertCommand = New System.Data.SqlServerCe.SqlCeCommand()
+            Me._adapter.InsertCommand.Connection = Me.Connection
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[LU_MacroPlot_Type] ([LU_MacroPlotType_GUID], [LU_MacroPlotTyp"& _ 
+                "e_Name], [LU_MacroPlotType_Description]) VALUES (@LU_MacroPlotType_GUID, @LU_Ma"& _ 
+                "croPlotType_Name, @LU_MacroPlotType_Description);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT LU_MacroPlotType_GU"& _ 
+                "ID, LU_MacroPlotType_Name, LU_MacroPlotType_Description FROM LU_MacroPlot_Type "& _ 
+                "WHERE (LU_MacroPlotType_GUID = @LU_MacroPlotType_GUID)"
+            Me._adapter.InsertCommand.CommandType = System.Data.CommandType.Text
+            param = New System.Data.SqlServerCe.SqlCeParameter()
+            param.ParameterName = "@LU_MacroPlotType_GUID"
+            param.DbType = System.Data.DbType.Guid
+            param.IsNullable = true
+            param.SourceColumn = "LU_MacroPlotType_GUID"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New System.Data.SqlServerCe.SqlCeParameter()
+            param.ParameterName = "@LU_MacroPlotType_Name"
+            param.IsNullable = true
+            param.SourceColumn = "LU_MacroPlotType_Name"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New System.Data.SqlServerCe.SqlCeParameter()
+            param.ParameterName = "@LU_MacroPlotType_Description"
+            param.IsNullable = true
+            param.SourceColumn = "LU_MacroPlotType_Description"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            Me._adapter.UpdateCommand = New System.Data.SqlServerCe.SqlCeCommand()
+            Me._adapter.UpdateCommand.Connection = Me.Connection
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[LU_MacroPlot_Type] SET [LU_MacroPlotType_GUID] = @LU_MacroPlotType"& _ 
+                "_GUID, [LU_MacroPlotType_Name] = @LU_MacroPlotType_Name, [LU_MacroPlotType_Descr"& _ 
+                "iption] = @LU_MacroPlotType_Description WHERE (([LU_MacroPlotType_GUID] = @Origi"& _ 
+                "nal_LU_MacroPlotType_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT LU_MacroPlotType_GUID, LU_MacroPlotTy"& _ 
+                "pe_Name, LU_MacroPlotType_Description FROM LU_MacroPlot_Type WHERE (LU_MacroPlot"& _ 
+                "Type_GUID = @LU_MacroPlotType_GUID)"
+            Me._adapter.UpdateCommand.CommandType = System.Data.CommandType.Text
+            param = New System.Data.SqlServerCe.SqlCeParameter()
+            param.ParameterName = "@LU_MacroPlotType_GUID"
+            param.DbType = System.Data.DbType.Guid
+            param.IsNullable = true
+            param.SourceColumn = "LU_MacroPlotType_GUID"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New System.Data.SqlServerCe.SqlCeParameter()
+            param.ParameterName = "@LU_MacroPlotType_Name"
+            param.IsNullable = true
+            param.SourceColumn = "LU_MacroPlotType_Name"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New System.Data.SqlServerCe.SqlCeParameter()
+            param.ParameterName = "@LU_MacroPlotType_Description"
+            param.IsNullable = true
+            param.SourceColumn = "LU_MacroPlotType_Description"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New System.Data.SqlServerCe.SqlCeParameter()
+            param.ParameterName = "@Original_LU_MacroPlotType_GUID"
+            param.DbType = System.Data.DbType.Guid
+            param.IsNullable = true
+            param.SourceColumn = "LU_MacroPlotType_GUID"
+            param.SourceVersion = System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitConnection()
+            Me._connection = New System.Data.SqlServerCe.SqlCeConnection()
+            Me._connection.ConnectionString = "Data Source=dbhost.example\sqlexpress;Initial Catalog=PELTALIN_Empty;Integrated Security=Tru"& _ 
+                "e;"
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New System.Data.SqlServerCe.SqlCeCommand(0) {}
+            Me._commandCollection(0) = New System.Data.SqlServerCe.SqlCeCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT LU_MacroPlotType_GUID, LU_MacroPlotType_Name, LU_MacroPlotType_Descriptio"& _ 
+                "n FROM LU_MacroPlot_Type"
+            Me._commandCollection(0).CommandType = System.Data.CommandType.Text
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As PELTALINDataSet.LU_MacroPlot_TypeDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overloads Overridable Function GetData() As PELTALINDataSet.LU_MacroPlot_TypeDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Dim dataTable As PELTALINDataSet.LU_MacroPlot_TypeDataTable = New PELTALINDataSet.LU_MacroPlot_TypeDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Update(ByVal dataTable As PELTALINDataSet.LU_MacroPlot_TypeDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Update(ByVal dataSet As PELTALINDataSet) As Integer
+            Return Me.Adapter.Update(dataSet, "LU_MacroPlot_Type")
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Update(ByVal dataRow As System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(New System.Data.DataRow() {dataRow})
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Update(ByVal dataRows() As System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Delete, true)>  _
+        Public Overloads Overridable Function Delete(ByVal Original_LU_MacroPlotType_GUID As System.Guid) As Integer
+            Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_LU_MacroPlotType_GUID,System.Guid)
+            Dim previousConnectionState As System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
+            If ((Me.Adapter.DeleteCommand.Connection.State And System.Data.ConnectionState.Open)  _
+                        <> System.Data.ConnectionState.Open) Then
+                Me.Adapter.DeleteCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.DeleteCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.DeleteCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Insert, true)>  _
+        Public Overloads Overridable Function Insert(ByVal LU_MacroPlotType_GUID As System.Guid, ByVal LU_MacroPlotType_Name As String, ByVal LU_MacroPlotType_Description As String) As Integer
+            Me.Adapter.InsertCommand.Parameters(0).Value = CType(LU_MacroPlotType_GUID,System.Guid)
+            If (LU_MacroPlotType_Name Is Nothing) Then
+                Throw New System.ArgumentNullException("LU_MacroPlotType_Name")
+            Else
+                Me.Adapter.InsertCommand.Parameters(1).Value = CType(LU_MacroPlotType_Name,String)
+            End If
+            If (LU_MacroPlotType_Description Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(2).Value = System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(2).Value = CType(LU_MacroPlotType_Description,String)
+            End If
+            Dim previousConnectionState As System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
+            If ((Me.Adapter.InsertCommand.Connection.State And System.Data.ConnectionState.Open)  _
+                        <> System.Data.ConnectionState.Open) Then
+                Me.Adapter.InsertCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.InsertCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Update, true)>  _
+        Public Overloads Overridable Function Update(ByVal LU_MacroPlotType_GUID As System.Guid, ByVal LU_MacroPlotType_Name As String, ByVal LU_MacroPlotType_Description As String, ByVal Original_LU_MacroPlotType_GUID As System.Guid) As Integer
+            Me.Adapter.UpdateCommand.Parameters(0).Value = CType(LU_MacroPlotType_GUID,System.Guid)
+            If (LU_MacroPlotType_Name Is Nothing) Then
+                Throw New System.ArgumentNullException("LU_MacroPlotType_Name")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(1).Value = CType(LU_MacroPlotType_Name,String)
+            End If
+            If (LU_MacroPlotType_Description Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(2).Value = System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(2).Value = CType(LU_MacroPlotType_Description,String)
+            End If
+            Me.Adapter.UpdateCommand.Parameters(3).Value = CType(Original_LU_MacroPlotType_GUID,System.Guid)
+            Dim previousConnectionState As System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
+            If ((Me.Adapter.UpdateCommand.Connection.State And System.Data.ConnectionState.Open)  _
+                        <> System.Data.ConnectionState.Open) Then
+                Me.Adapter.UpdateCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.UpdateCommand.Connection.Close
+                End If
+            End Try
+        End Function
+    End Class
+    
+End Namespace

@@ -1,0 +1,364 @@
+Namespace PELTALINTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.DataObjectAttribute(true)>  _
+    Public Class ProtocolTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.System.Data.SqlServerCe.SqlCeDataAdapter
+        
+        Private _connection As Global.System.Data.SqlServerCe.SqlCeConnection
+        
+        Private _commandCollection() As Global.System.Data.SqlServerCe.SqlCeCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.System.Data.SqlServerCe.SqlCeDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Property Connection() As Global.System.Data.SqlServerCe.SqlCeConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.SqlServerCe.SqlCeCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlServerCe.SqlCeCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.SqlServerCe.SqlCeDataAdapter
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "Protocol"
+            tableMapping.ColumnMappings.Add("Protocol_GUID", "Protocol_GUID")
+            tableMapping.ColumnMappings.Add("Protocol_Name", "Protocol_Name")
+            tableMapping.ColumnMappings.Add("Protocol_Description", "Protocol_Description")
+            tableMapping.ColumnMappings.Add("Protocol_Production", "Protocol_Production")
+            tableMapping.ColumnMappings.Add("Protocol_Contact_GUID", "Protocol_Contact_GUID")
+            tableMapping.ColumnMappings.Add("Protocol_Retired", "Protocol_Retired")
+            Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
+            Me._adapter.DeleteCommand.Connection = Me.Connection
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[Protocol] WHERE (([Protocol_GUID] = @Original_Protocol_GUID))"& _ 
+                ""
+            Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
+            Dim param As Global.System.Data.SqlServerCe.SqlCeParameter
+            param = New Global.System.Data.SqlServerCe.SqlCeParameter
+            param.ParameterName = "@Original_Protocol_GUID"
+            param.DbType = Global.System.Data.DbType.Guid
+            param.IsNullable = true
+            param.SourceColumn = "Protocol_GUID"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
+            Me._adapter.InsertCommand.Connection = Me.Connection
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[Protocol] ([Protocol_GUID], [Protocol_Name], [Protocol_Descrip"& _ 
+                "tion], [Protocol_Production], [Protocol_Contact_GUID], [Protocol_Retired]) VALU"& _ 
+                "ES (@Protocol_GUID, @Protocol_Name, @Protocol_Description, @Protocol_Production,"& _ 
+                " @Protocol_Contact_GUID, @Protocol_Retired);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Protocol"& _ 
+                "_GUID, Protocol_Name, Protocol_Description, Protocol_Production, Protocol_Contac"& _ 
+                "t_GUID, Protocol_Retired FROM Protocol WHERE (Protocol_GUID = @Protocol_GUID)"
+            Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+            param = New Global.System.Data.SqlServerCe.SqlCeParameter
+            param.ParameterName = "@Protocol_GUID"
+            param.DbType = Global.System.Data.DbType.Guid
+            param.IsNullable = true
+            param.SourceColumn = "Protocol_GUID"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.System.Data.SqlServerCe.SqlCeParameter
+            param.ParameterName = "@Protocol_Name"
+            param.IsNullable = true
+            param.SourceColumn = "Protocol_Name"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.System.Data.SqlServerCe.SqlCeParameter
+            param.ParameterName = "@Protocol_Description"
+            param.IsNullable = true
+            param.SourceColumn = "Protocol_Description"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.System.Data.SqlServerCe.SqlCeParameter
+            param.ParameterName = "@Protocol_Production"
+            param.DbType = Global.System.Data.DbType.Boolean
+            param.IsNullable = true
+            param.SourceColumn = "Protocol_Production"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.System.Data.SqlServerCe.SqlCeParameter
+            param.ParameterName = "@Protocol_Contact_GUID"
+            param.DbType = Global.System.Data.DbType.Guid
+            param.IsNullable = true
+            param.SourceColumn = "Protocol_Contact_GUID"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.System.Data.SqlServerCe.SqlCeParameter
+            param.ParameterName = "@Protocol_Retired"
+            param.DbType = Global.System.Data.DbType.Boolean
+            param.IsNullable = true
+            param.SourceColumn = "Protocol_Retired"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
+            Me._adapter.UpdateCommand.Connection = Me.Connection
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[Protocol] SET [Protocol_GUID] = @Protocol_GUID, [Protocol_Name] = @"& _ 
+                "Protocol_Name, [Protocol_Description] = @Protocol_Description, [Protocol_Product"& _ 
+                "ion] = @Protocol_Production, [Protocol_Contact_GUID] = @Protocol_Contact_GUID, ["& _ 
+                "Protocol_Retired] = @Protocol_Retired WHERE (([Protocol_GUID] = @Original_Protoc"& _ 
+                "ol_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Protocol_GUID, Protocol_Name, Protocol_Descriptio"& _ 
+                "n, Protocol_Production, Protocol_Contact_GUID, Protocol_Retired FROM Protocol WH"& _ 
+                "ERE (Protocol_GUID = @Protocol_GUID)"
+            Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
+            param = New Global.System.Data.SqlServerCe.SqlCeParameter
+            param.ParameterName = "@Protocol_GUID"
+            param.DbType = Global.System.Data.DbType.Guid
+            param.IsNullable = true
+            param.SourceColumn = "Protocol_GUID"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.System.Data.SqlServerCe.SqlCeParameter
+            param.ParameterName = "@Protocol_Name"
+            param.IsNullable = true
+            param.SourceColumn = "Protocol_Name"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.System.Data.SqlServerCe.SqlCeParameter
+            param.ParameterName = "@Protocol_Description"
+            param.IsNullable = true
+            param.SourceColumn = "Protocol_Description"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.System.Data.SqlServerCe.SqlCeParameter
+            param.ParameterName = "@Protocol_Production"
+            param.DbType = Global.System.Data.DbType.Boolean
+            param.IsNullable = true
+            param.SourceColumn = "Protocol_Production"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.System.Data.SqlServerCe.SqlCeParameter
+            param.ParameterName = "@Protocol_Contact_GUID"
+            param.DbType = Global.System.Data.DbType.Guid
+            param.IsNullable = true
+            param.SourceColumn = "Protocol_Contact_GUID"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.System.Data.SqlServerCe.SqlCeParameter
+            param.ParameterName = "@Protocol_Retired"
+            param.DbType = Global.System.Data.DbType.Boolean
+            param.IsNullable = true
+            param.SourceColumn = "Protocol_Retired"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.System.Data.SqlServerCe.SqlCeParameter
+            param.ParameterName = "@Original_Protocol_GUID"
+            param.DbType = Global.System.Data.DbType.Guid
+            param.IsNullable = true
+            param.SourceColumn = "Protocol_GUID"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlServerCe.SqlCeConnection
+            Me._connection.ConnectionString = "Data Source=dbserver.example\sqlexpress;Initial Catalog=PELTALIN_Empty;Integrated Security=True"& _ 
+                ";"
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(0) {}
+            Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT Protocol_GUID, Protocol_Name, Protocol_Description, Protocol_Production, Pr"& _ 
+                "otocol_Contact_GUID, Protocol_Retired FROM Protocol"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As PELTALINDataSet.ProtocolDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overloads Overridable Function GetData() As PELTALINDataSet.ProtocolDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Dim dataTable As PELTALINDataSet.ProtocolDataTable = New PELTALINDataSet.ProtocolDataTable
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Update(ByVal dataTable As PELTALINDataSet.ProtocolDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Update(ByVal dataSet As PELTALINDataSet) As Integer
+            Return Me.Adapter.Update(dataSet, "Protocol")
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Delete, true)>  _
+        Public Overloads Overridable Function Delete(ByVal Original_Protocol_GUID As System.Guid) As Integer
+            Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_Protocol_GUID,System.Guid)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
+            If ((Me.Adapter.DeleteCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.DeleteCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.DeleteCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.DeleteCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
+        Public Overloads Overridable Function Insert(ByVal Protocol_GUID As System.Guid, ByVal Protocol_Name As String, ByVal Protocol_Description As String, ByVal Protocol_Production As Global.System.Nullable(Of Boolean), ByVal Protocol_Contact_GUID As Global.System.Nullable(Of Global.System.Guid), ByVal Protocol_Retired As Boolean) As Integer
+            Me.Adapter.InsertCommand.Parameters(0).Value = CType(Protocol_GUID,System.Guid)
+            If (Protocol_Name Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Protocol_Name")
+            Else
+                Me.Adapter.InsertCommand.Parameters(1).Value = CType(Protocol_Name,String)
+            End If
+            If (Protocol_Description Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(2).Value = CType(Protocol_Description,String)
+            End If
+            If (Protocol_Production.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(3).Value = CType(Protocol_Production.Value,Boolean)
+            Else
+                Me.Adapter.InsertCommand.Parameters(3).Value = Global.System.DBNull.Value
+            End If
+            If (Protocol_Contact_GUID.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(4).Value = CType(Protocol_Contact_GUID.Value,System.Guid)
+            Else
+                Me.Adapter.InsertCommand.Parameters(4).Value = Global.System.DBNull.Value
+            End If
+            Me.Adapter.InsertCommand.Parameters(5).Value = CType(Protocol_Retired,Boolean)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
+            If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.InsertCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.InsertCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
+        Public Overloads Overridable Function Update(ByVal Protocol_GUID As System.Guid, ByVal Protocol_Name As String, ByVal Protocol_Description As String, ByVal Protocol_Production As Global.System.Nullable(Of Boolean), ByVal Protocol_Contact_GUID As Global.System.Nullable(Of Global.System.Guid), ByVal Protocol_Retired As Boolean, ByVal Original_Protocol_GUID As System.Guid) As Integer
+            Me.Adapter.UpdateCommand.Parameters(0).Value = CType(Protocol_GUID,System.Guid)
+            If (Protocol_Name Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Protocol_Name")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(1).Value = CType(Protocol_Name,String)
+            End If
+            If (Protocol_Description Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(2).Value = CType(Protocol_Description,String)
+            End If
+            If (Protocol_Production.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(3).Value = CType(Protocol_Production.Value,Boolean)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(3).Value = Global.System.DBNull.Value
+            End If
+            If (Protocol_Contact_GUID.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(4).Value = CType(Protocol_Contact_GUID.Value,System.Guid)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(4).Value = Global.System.DBNull.Value
+            End If
+            Me.Adapter.UpdateCommand.Parameters(5).Value = CType(Protocol_Retired,Boolean)
+            Me.Adapter.UpdateCommand.Parameters(6).Value = CType(Original_Protocol_GUID,System.Guid)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
+            If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.UpdateCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.UpdateCommand.Connection.Close
+                End If
+            End Try
+        End Function
+    End Class
+    
+End Namespace
