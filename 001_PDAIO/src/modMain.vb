@@ -142,13 +142,13 @@ Module modMain
             ' database file.
             Parse_File_Name(CmdArgs(0))
 
+            ' Create the error log for this sync
+            LogWriter.CreateFile()
+
             ' create the data connection for reuse
             LogWriter.WriteToLogFile("Data Source=\My Documents\PELTALIN\" & LandUnit_Symbol & ".sdf")
             dbConn = New SqlCeConnection("Data Source=\My Documents\PELTALIN\" & LandUnit_Symbol & ".sdf")
             LogWriter.WriteToLogFile("Created Connection")
-
-            ' Create the error log for this sync
-            LogWriter.CreateFile()
 
             ' The import order is required. The database is recreated first, the dataset must
             ' be loaded before Create_SQL reads Schema_Def from it, and the commands are built
@@ -666,7 +666,7 @@ Module modMain
 
             DataSet_Out = New DataSet()
             For Each currTable As TableItem In TableItems
-                Dim tableFile As New FileInfo("My Documents\PELTALIN\" & RegistrationUnitGuid.ToString() & "\" & currTable.TableName)
+                Dim tableFile As New FileInfo("\My Documents\PELTALIN\" & RegistrationUnitGuid.ToString() & "\" & currTable.TableName)
                 If tableFile.Exists = True Then
                     ' A file that fails to parse is logged as not present, and the export goes
                     ' on with the other tables.
