@@ -328,7 +328,7 @@ Public Class CBIDattaEntry
                             item.Add(New ComboItem(False, "No"))
                             ' The extra "Null" choice appears only for attributes that allow null.
                             If SampleAttributeRow.SampleAtt_AllowNull Then
-                                item.Add(New ComboItem(False, "Null"))
+                                item.Add(New ComboItem(DBNull.Value, "Null"))
                             End If
                             '-- Disable the data-entry field if this attribute data is calculated --
                             If Not SampleAttributeRow.IsSampleAtt_CalculationNull Then
@@ -493,7 +493,7 @@ Public Class CBIDattaEntry
                             item.Add(New ComboItem(True, "Yes"))
                             item.Add(New ComboItem(False, "No"))
                             If SampleAttributeRow.MethodAtt_AllowNull Then
-                                item.Add(New ComboItem(False, "Null"))
+                                item.Add(New ComboItem(DBNull.Value, "Null"))
                             End If
                             '-- Disable the data-entry field if this attribute data is calculated --
                             If Not SampleAttributeRow.IsMethodAtt_CalculationNull Then

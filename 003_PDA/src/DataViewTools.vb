@@ -10,7 +10,7 @@ Public Module DataViewTools
             GuidToFilterByList.Add(GuidToFilterBy)
             Return GetFilterStringByGUIDs(FilterOnFieldName, GuidToFilterByList)
         Catch Exc As Exception
-            MsgBox(Exc)
+            MsgBox(Exc.Message)
         End Try
     End Function
 
@@ -38,7 +38,7 @@ Public Module DataViewTools
             Return FilterString.ToString()
 
         Catch Exc As Exception
-            MsgBox(Exc)
+            MsgBox(Exc.Message)
         End Try
     End Function
 
@@ -48,7 +48,7 @@ Public Module DataViewTools
             Return "Convert('" + GUIDtoConvert.ToString() + "', 'System.Guid')"
 
         Catch Exc As Exception
-            MsgBox(Exc)
+            MsgBox(Exc.Message)
         End Try
     End Function
 

@@ -152,7 +152,7 @@ Public Class Form1
         Try
             txtPDAVersion.Text = gbl_Version
             ' If the folder is missing, GetFiles throws and listDatabases shows the error.
-            listDatabases("My Documents\PELTALIN")
+            listDatabases("\My Documents\PELTALIN")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -145,7 +145,7 @@ Public Class MethodEntryDetails
                 End If
             Next
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Function MethodRow() As PELTALINDataSet.MethodRow
@@ -494,7 +494,7 @@ Public Class MethodEntryDetails
                     colWork = New AttributeDataColumn("", typWork, dtWork)
                 End If
                 With colWork
-                    If Not IsDBNull(RowWork.SampleAtt_Caption) Then
+                    If Not RowWork.IsSampleAtt_CaptionNull Then
                         .Caption = RowWork.SampleAtt_Caption.ToString()
                     Else
                         .Caption = ""
@@ -534,7 +534,7 @@ Public Class MethodEntryDetails
                 _RelatedTableAdapters.Add(MethodGUID, TableAdapter)
             End If
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>

@@ -81,17 +81,17 @@ Public Module MethodEntryHelpers
     ''' </summary>
     Public Class ComboItem
 
-        Public Sub New(ByVal Value As Boolean, ByVal Text As String)
+        Public Sub New(ByVal Value As Object, ByVal Text As String)
             myValue = Value
             myText = Text
         End Sub
-        Private myValue As Boolean
+        Private myValue As Object
         Private myText As String
-        Public Property Value() As Boolean
+        Public Property Value() As Object
             Get
                 Return myValue
             End Get
-            Set(ByVal value As Boolean)
+            Set(ByVal value As Object)
                 myValue = value
             End Set
         End Property

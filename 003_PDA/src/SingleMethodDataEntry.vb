@@ -765,7 +765,7 @@ Public Class SingleMethodDataEntry
                                 itembool.Add(New MethodEntryHelpers.ComboItem(True, "Yes"))
                                 itembool.Add(New MethodEntryHelpers.ComboItem(False, "No"))
                                 If attributerow.SampleAtt_AllowNull = True Then
-                                    itembool.Add(New MethodEntryHelpers.ComboItem(False, "Null"))
+                                    itembool.Add(New MethodEntryHelpers.ComboItem(DBNull.Value, "Null"))
                                 End If
                                 If Not attributerow.IsSampleAtt_CalculationNull Then
                                     itembool.Enabled = False
@@ -998,7 +998,7 @@ Public Class SingleMethodDataEntry
                                 itembool.Add(New MethodEntryHelpers.ComboItem(True, "Yes"))
                                 itembool.Add(New MethodEntryHelpers.ComboItem(False, "No"))
                                 If attributerow.MethodAtt_AllowNull = True Then
-                                    itembool.Add(New MethodEntryHelpers.ComboItem(False, "Null"))
+                                    itembool.Add(New MethodEntryHelpers.ComboItem(DBNull.Value, "Null"))
                                 End If
                                 If Not attributerow.IsMethodAtt_CalculationNull Then
                                     itembool.Enabled = False
