@@ -436,7 +436,7 @@ Partial Public Class DatabaseManager
         Try
             If TypeOf trvServerExplorer.SelectedNode Is DatabaseTreeNode Then
                 If DataAccessModule.DatabaseTools.DeleteDatabase(DirectCast(trvServerExplorer.SelectedNode.Parent.Parent, ServerTreeNode).SqlServerInformation, DirectCast(trvServerExplorer.SelectedNode, DatabaseTreeNode).DatabaseInfoObject) Then
-                    trvServerExplorer.Nodes.Remove(trvServerExplorer.SelectedNode)
+                    trvServerExplorer.SelectedNode.Remove()
                 End If
             Else
                 System.Windows.Forms.MessageBox.Show("There is no database selected to delete." & System.Environment.NewLine & "Please select a database in the tree view and try again.", "No Database Selected", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information)
