@@ -47,7 +47,6 @@ Namespace DataAccessModule.WinForms
         ''' Logs in and lists the matching databases. False (after a message) when the server refuses.
         ''' </summary>
         Private Function Connect() As Boolean
-            _ServerInformation = Nothing
             _Databases.Clear()
             lstDatabases.Items.Clear()
             Try
