@@ -24,7 +24,9 @@ mkdir -p test-results
 passed=0; failed=0; rc=0
 for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
   name=$(basename "$dll" .dll)
-  xvfb-run -a mono "$runner" "$dll" -noshadow -xml "test-results/$name.xml" || rc=1
+  rm -f "test-results/$name.xml"
+  timeout 1800 xvfb-run -a mono "$runner" "$dll" -noshadow -xml "test-results/$name.xml" || rc=1
+  [ -f "test-results/$name.xml" ] || { echo "$name: no results (crashed or timed out)"; failed=$((failed + 1)); continue; }
   t=$(grep -o 'total="[0-9]*"' "test-results/$name.xml" | head -1 | grep -o '[0-9]*')
   f=$(grep -o 'failed="[0-9]*"' "test-results/$name.xml" | head -1 | grep -o '[0-9]*')
   e=$(grep -o 'errors="[0-9]*"' "test-results/$name.xml" | head -1 | grep -o '[0-9]*')
