@@ -134,7 +134,7 @@ Public Class ContactControl
         Try
             ' AddNew raises AddingNew, which creates and sets _LU_ContactRow; SetBindingSources
             ' needs that row to build its filter, so this order must hold.
-            LU_ContactBindingSource.AddNew()
+            LU_ContactBindingSource_AddingNew(LU_ContactBindingSource, New System.ComponentModel.AddingNewEventArgs)
             SetBindingSources()
 
             Return _LU_ContactRow.LU_Contact_GUID

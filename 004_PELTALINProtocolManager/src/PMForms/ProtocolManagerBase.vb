@@ -289,6 +289,7 @@ Partial Public Class ProtocolManagerBase
             Select Case frmSelectDatabase.ShowDialog
                 Case DialogResult.OK
                     My.Application.CurrentProtocolManagerDataInstance = New PMDataInstance(frmSelectDatabase.SelectedDatabaseInformation)
+                    My.Application.gbl_SQLDatabaseInfoObject = frmSelectDatabase.SelectedDatabaseInformation
                     pmcProgramProjectManager1.FillProgramProjectManager()
                     pmcProtocolManager1.FillProtocolManager()
                     pmcMethodManager1.FillMethodManager()
@@ -354,7 +355,8 @@ Partial Public Class ProtocolManagerBase
 
         Try
             If MyProject.ShowDialog = DialogResult.OK Then
-                If (ExportDatasetToFile(export_project(MyProject.SelectedProject))) Then
+                Dim ProjectDataSet As PMDataSet = export_project(MyProject.SelectedProject)
+                If ProjectDataSet IsNot Nothing AndAlso ExportDatasetToFile(ProjectDataSet) Then
                     MsgBox("Project successfully exported.", , "Export Project")
                 End If
             End If
@@ -464,7 +466,7 @@ Partial Public Class ProtocolManagerBase
         Dim ProtocolVersionRow As PMDataSet.ProtocolVersionRow
         Try
             For Each ProtocolVersionRow In f_ProtocolRow.GetProtocolVersionRows()
-                ProtocolVersionRow = My.Application.CurrentProtocolManagerDataInstance.DataSet.ProtocolVersion.FindByProtocolVersion_GUID(ProtocolVersionRow.ProtocolVersion_Protocol_GUID)
+                ProtocolVersionRow = My.Application.CurrentProtocolManagerDataInstance.DataSet.ProtocolVersion.FindByProtocolVersion_GUID(ProtocolVersionRow.ProtocolVersion_GUID)
                 If ProtocolVersionRow Is Nothing = False Then
                     f_PartialDataset.ProtocolVersion.Rows.Add(copyrow(ProtocolVersionRow, f_PartialDataset.ProtocolVersion))
                 End If
@@ -500,6 +502,8 @@ Partial Public Class ProtocolManagerBase
                         'HandleMM_Method_Reference
                         MM_Method_Reference(MethodRow, f_PartialDataset)
                     End If
+                Else
+                    f_PartialDataset.MM_Protocol_Method.Rows.Add(copyrow(MM_Protocol_Method_Row, f_PartialDataset.MM_Protocol_Method))
                 End If
             Next
         Catch ex As Exception

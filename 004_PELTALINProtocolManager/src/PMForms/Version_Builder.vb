@@ -78,7 +78,7 @@ Public Class Version_Builder
 
                 If _DataRow Is Nothing Then
                     '     Attempt to find the 'most recent version of the element with the current family guid.
-                    Me.VersionBindingSource.AddNew()
+                    Me.VersionBindingSource_AddingNew(Me.VersionBindingSource, New System.ComponentModel.AddingNewEventArgs)
                 Else
                     _GUID = PMUtils.Version_Helpers.GetVersionGUIDGivenMethodGUID(CurrentGuid)
                 End If
@@ -100,7 +100,7 @@ Public Class Version_Builder
 
                 If _DataRow Is Nothing Then
                     '     Attempt to find the 'most recent version of the element with the current family guid.
-                    Me.VersionBindingSource.AddNew()
+                    Me.VersionBindingSource_AddingNew(Me.VersionBindingSource, New System.ComponentModel.AddingNewEventArgs)
                 Else
                     _GUID = PMUtils.Version_Helpers.GetVersionGUIDGivenProtocolGUID(CurrentGuid)
                 End If
@@ -208,6 +208,7 @@ Public Class Version_Builder
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
 
         Try
+            VersionBindingSource.EndEdit()
 
             If _VersionType = VersionTypeEnum.Method Then
                 ' Close is reached only if the update does not throw. On failure the error is

@@ -10,6 +10,9 @@ Imports PELTALIN.ProtocolManager.PMUtils.DataGridView_Helpers
 Imports System.ComponentModel
 Imports PELTALIN.Utilities
 Imports PELTALIN.ProtocolManager.PMUtils.TreeView
+Imports PELTALIN.ProtocolManager.PMElements.Method
+Imports PELTALIN.ProtocolManager.PMElements.MethodAttribute
+Imports PELTALIN.ProtocolManager.PMUtils.TreeView.TreeViewNode_Helpers
 Imports PELTALIN.Utilities.ExtendedTreeNodes
 Imports PELTALIN.ProtocolManager.PMElements
 Imports PELTALIN.ProtocolManager.PMUtils.ManagerControls

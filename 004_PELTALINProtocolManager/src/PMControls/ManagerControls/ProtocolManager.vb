@@ -496,7 +496,7 @@ Public Class ProtocolManager
     Private Sub mnbProtocol_New_Activate(ByVal sender As Object, ByVal e As EventArgs) Handles mnbProtocol_New.Activate
         Try
             ' A non-empty GUID means a protocol was created, and Guid.Empty skips the refresh.
-            If Not Protocol.NewProtocol().Equals(Guid.Empty) Then
+            If Not PMElements.Protocol.NewProtocol().Equals(Guid.Empty) Then
                 RefreshControl()
             End If
         Catch ex As Exception
@@ -509,7 +509,7 @@ Public Class ProtocolManager
             ' The key check keeps the dictionary lookup from throwing when no protocol is
             ' selected.
             If _SelectedElements.ContainsKey("Protocol") Then
-                If Protocol.EditProtocol(_SelectedElements("Protocol")) Then
+                If PMElements.Protocol.EditProtocol(_SelectedElements("Protocol")) Then
                     RefreshControl()
                 End If
             End If
@@ -522,7 +522,7 @@ Public Class ProtocolManager
     Private Sub mnbProtocol_Methods_Activate(ByVal sender As Object, ByVal e As EventArgs) Handles mnbProtocol_Methods.Activate
         Try
             If _SelectedElements.ContainsKey("Protocol") Then
-                If Protocol.EditMethodsInProtocol(_SelectedElements("Protocol")) Then
+                If PMElements.Protocol.EditMethodsInProtocol(_SelectedElements("Protocol")) Then
                     RefreshControl()
                 End If
             End If
@@ -537,7 +537,7 @@ Public Class ProtocolManager
             If _SelectedElements.ContainsKey("Protocol") Then
                 ' Only a True result triggers RefreshControl, which rebuilds the tree and grid
                 ' from the dataset.
-                If Protocol.DeleteProtocol(_SelectedElements("Protocol")) Then
+                If PMElements.Protocol.DeleteProtocol(_SelectedElements("Protocol")) Then
                     RefreshControl()
                 End If
             End If
@@ -551,7 +551,7 @@ Public Class ProtocolManager
         Try
             If _SelectedElements.ContainsKey("Protocol") Then
                 'Duplicate the protocol
-                If Not Protocol.DuplicateProtocol(_SelectedElements("Protocol")).Equals(Guid.Empty) Then
+                If Not PMElements.Protocol.DuplicateProtocol(_SelectedElements("Protocol")).Equals(Guid.Empty) Then
                     RefreshControl()
                 End If
             End If
@@ -565,7 +565,7 @@ Public Class ProtocolManager
         Try
             If _SelectedElements.ContainsKey("Protocol") Then
                 'Promote the protocol
-                If Protocol.PromoteProtocol(_SelectedElements("Protocol")) Then
+                If PMElements.Protocol.PromoteProtocol(_SelectedElements("Protocol")) Then
                     RefreshControl()
                 End If
             End If
@@ -578,7 +578,7 @@ Public Class ProtocolManager
     Private Sub mnbProtocol_Properties_Activate(ByVal sender As Object, ByVal e As EventArgs) Handles mnbProtocol_Properties.Activate
         Try
             If _SelectedElements.ContainsKey("Protocol") Then
-                Protocol.ShowProtocolProperties(_SelectedElements("Protocol"))
+                PMElements.Protocol.ShowProtocolProperties(_SelectedElements("Protocol"))
             End If
         Catch ex As Exception
             'An error occurred
@@ -652,7 +652,7 @@ Public Class ProtocolManager
     Private Sub mnbMethod_Properties_Activate(ByVal sender As Object, ByVal e As EventArgs) Handles mnbMethod_Properties.Activate
         Try
             If _SelectedElements.ContainsKey("Method") Then
-                Method.ShowMethodProperties(_SelectedElements("Method"))
+                PMElements.Method.ShowMethodProperties(_SelectedElements("Method"))
             End If
         Catch ex As Exception
             'An error occurred
@@ -672,7 +672,7 @@ Public Class ProtocolManager
     Private Sub mnbMethodAttribute_Properties_Activate(ByVal sender As Object, ByVal e As EventArgs) Handles mnbMethodAttribute_Properties.Activate
         Try
             If _SelectedElements.ContainsKey("MethodAttribute") Then
-                MethodAttribute.ShowMethodAttributeProperties(_SelectedElements("MethodAttribute"))
+                PMElements.MethodAttribute.ShowMethodAttributeProperties(_SelectedElements("MethodAttribute"))
             End If
         Catch ex As Exception
             'An error occurred

@@ -48,7 +48,7 @@ Namespace PMForms.MethodAttribute
                 ' AddNew raises AddingNew, which creates the row and assigns
                 ' _MethodAttributeDataRow. The filter on the next line reads that field, so this
                 ' call must come first.
-                Me.MethodAttributeBindingSource.AddNew()
+                Me.MethodAttributeBindingSource_AddingNew(Me.MethodAttributeBindingSource, New System.ComponentModel.AddingNewEventArgs)
                 ' The filter narrows the binding source to this single row, so every bound control
                 ' edits only the attribute in this dialog and not other rows of the shared table.
                 MethodAttributeBindingSource.Filter = DataViewTools.GetFilterStringByGuid("MethodAtt_GUID", _MethodAttributeDataRow.MethodAtt_GUID)

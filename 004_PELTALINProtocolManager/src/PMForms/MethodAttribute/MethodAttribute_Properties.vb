@@ -46,12 +46,13 @@ Namespace PMForms.MethodAttribute
                 ' text boxes show this attribute's values and not those of whatever row comes
                 ' first.
                 MethodAttributeBindingSource.Filter = DataViewTools.GetFilterStringByGuid(My.Application.CurrentProtocolManagerDataInstance.DataSet.MethodAttribute.MethodAtt_GUIDColumn.ColumnName, _MethodAttributeDataRow.MethodAtt_GUID)
-                MethodAttributeCodeBindingSource.Filter = DataViewTools.GetFilterStringByGuid(My.Application.CurrentProtocolManagerDataInstance.DataSet.MethodAttributeCode.MethodAttributeCode_CodeColumn.ColumnName, _MethodAttributeDataRow.MethodAtt_GUID)
+                MethodAttributeCodeBindingSource.Filter = DataViewTools.GetFilterStringByGuid(My.Application.CurrentProtocolManagerDataInstance.DataSet.MethodAttributeCode.MethodAttributeCode_MethodAttribute_GUIDColumn.ColumnName, _MethodAttributeDataRow.MethodAtt_GUID)
 
                 ' The unit and data level text boxes show the lookup row's name, not the stored
                 ' GUID. So each lookup table is filtered to the GUID held on the attribute row.
                 LU_UnitBindingSource.Filter = DataViewTools.GetFilterStringByGuid(My.Application.CurrentProtocolManagerDataInstance.DataSet.LU_Unit.LU_Unit_GUIDColumn.ColumnName, _MethodAttributeDataRow.MethodAtt_Unit_GUID)
                 LU_DataLevelBindingSource.Filter = DataViewTools.GetFilterStringByGuid(My.Application.CurrentProtocolManagerDataInstance.DataSet.LU_DataLevel.LU_DataLevel_GUIDColumn.ColumnName, _MethodAttributeDataRow.MethodAtt_DataLevel_GUID)
+                LU_DataTypeBindingSource.Filter = DataViewTools.GetFilterStringByGuid(My.Application.CurrentProtocolManagerDataInstance.DataSet.LU_DataType.LU_DataType_GUIDColumn.ColumnName, _MethodAttributeDataRow.MethodAtt_DataType_GUID)
 
             Catch ex As Exception
                 ExceptionHandling.LogExceptionInFormNew(ex, False)

@@ -31,7 +31,7 @@ Public Class OrganizationGroup_Builder
 
         Try
             ' Because this is being called by me, I need to also add a OrganizationGroup in order for me to have a record to edit.
-            OrganizationGroupBindingSource.AddNew()
+            OrganizationGroupBindingSource_AddingNew(OrganizationGroupBindingSource, New System.ComponentModel.AddingNewEventArgs)
 
             ' The AddNew call above raised AddingNew, which set _OrganizationGroupRow. If that
             ' handler failed, the field is Nothing and the Filter line below throws, which is

@@ -23,7 +23,7 @@ Public Class Organization_Builder
             ' AddNew raises AddingNew, which creates the row and sets _OrganizationRow. It has to
             ' run before SetOrganizationBindingSources, because that method filters on the row's
             ' GUID.
-            OrganizationBindingSource.AddNew()
+            OrganizationBindingSource_AddingNew(OrganizationBindingSource, New System.ComponentModel.AddingNewEventArgs)
 
             SetOrganizationBindingSources()
         Catch ex As Exception

@@ -60,7 +60,6 @@ Partial Class Program_Builder
         'tabObjective
         '
         Me.tabObjective.Controls.Add(Me.txtObjective)
-        Me.ProgramErrorProvider.SetIconAlignment(Me.tabObjective, System.Windows.Forms.ErrorIconAlignment.TopRight)
         Me.tabObjective.Location = New System.Drawing.Point(4, 23)
         Me.tabObjective.Name = "tabObjective"
         Me.tabObjective.Size = New System.Drawing.Size(338, 202)
@@ -82,7 +81,6 @@ Partial Class Program_Builder
         'tabDescription
         '
         Me.tabDescription.Controls.Add(Me.txtDescription)
-        Me.ProgramErrorProvider.SetIconAlignment(Me.tabDescription, System.Windows.Forms.ErrorIconAlignment.TopRight)
         Me.tabDescription.Location = New System.Drawing.Point(4, 23)
         Me.tabDescription.Name = "tabDescription"
         Me.tabDescription.Size = New System.Drawing.Size(338, 202)
@@ -104,7 +102,6 @@ Partial Class Program_Builder
         'tabContact
         '
         Me.tabContact.Controls.Add(Me.pmcContactControl)
-        Me.ProgramErrorProvider.SetIconAlignment(Me.tabContact, System.Windows.Forms.ErrorIconAlignment.TopRight)
         Me.tabContact.Location = New System.Drawing.Point(4, 23)
         Me.tabContact.Name = "tabContact"
         Me.tabContact.Size = New System.Drawing.Size(338, 202)

@@ -29,7 +29,7 @@ Public Class Program_Builder
             SetProgramBindingSources()
             ' Must follow SetProgramBindingSources, because AddNew needs the data source to raise
             ' AddingNew, and that handler assigns _ProgramDataRow, which the filter below reads.
-            ProgramBindingSource.AddNew()
+            ProgramBindingSource_AddingNew(ProgramBindingSource, New System.ComponentModel.AddingNewEventArgs)
 
             ' Narrows the binding source to this one row so the bound text boxes edit it and no
             ' other program.

@@ -20,7 +20,7 @@ Public Class ReferenceBook_Builder
             ' AddNew raises AddingNew, which creates the row and stores it in
             ' _Reference_BookDataRow. The filter below reads that field, so this call must come
             ' first.
-            Me.ReferenceBookBindingSource.AddNew()
+            Me.ReferenceBookBindingSource_AddingNew(Me.ReferenceBookBindingSource, New System.ComponentModel.AddingNewEventArgs)
 
             ' Filtering on the new GUID leaves only this row in the binding source, so the text
             ' boxes edit it and no other row. If AddingNew failed, the field is Nothing and this
@@ -183,7 +183,7 @@ Public Class ReferenceBook_Builder
                     ' the marked fields.
                     Return False
                 End If
-                If My.Application.CurrentProtocolManagerDataInstance.UpdateReference_Journal() Then
+                If My.Application.CurrentProtocolManagerDataInstance.UpdateReference_Book() Then
                     Return True
                 Else
                     MessageBox.Show("The form has errors." & Environment.NewLine & "Save cannot be committed until all the errors on the form have been resolved.", "Book has Errors", MessageBoxButtons.OK, MessageBoxIcon.Warning)

@@ -39,7 +39,7 @@ Public Class ReferenceJournal_Builder
             SetReference_JournalBindingSources()
 
             'Set the defaults and focus for adding a new record.
-            ReferenceJournalBindingSource.AddNew()
+            ReferenceJournalBindingSource_AddingNew(ReferenceJournalBindingSource, New System.ComponentModel.AddingNewEventArgs)
 
             'Set the filter.
             ReferenceJournalBindingSource.Filter = DataViewTools.GetFilterStringByGuid( _

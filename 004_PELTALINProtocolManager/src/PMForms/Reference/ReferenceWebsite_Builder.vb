@@ -19,7 +19,7 @@ Public Class ReferenceWebsite_Builder
             Me.SetReference_WebSiteBindingSources()
 
             'Add New Record:
-            Me.ReferenceWebSiteBindingSource.AddNew()
+            Me.ReferenceWebSiteBindingSource_AddingNew(Me.ReferenceWebSiteBindingSource, New System.ComponentModel.AddingNewEventArgs)
 
             'This is a new website.
             Me.ReferenceWebSiteBindingSource.Filter = PELTALIN.Utilities.DataViewTools.GetFilterStringByGuid( _

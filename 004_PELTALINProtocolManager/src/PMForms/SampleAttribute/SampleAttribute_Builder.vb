@@ -61,7 +61,7 @@ Public Class SampleAttribute_Builder
             ' AddNew raises AddingNew, which creates the row and stores it in
             ' _SampleAttributeDataRow. The filter below reads that row's GUID, so it must run
             ' after this call, and the bindings must already exist.
-            SampleAttributeBindingSource.AddNew()
+            SampleAttributeBindingSource_AddingNew(SampleAttributeBindingSource, New System.ComponentModel.AddingNewEventArgs)
             SampleAttributeBindingSource.Filter = Utilities.DataViewTools.GetFilterStringByGuid("SampleAtt_GUID", _SampleAttributeDataRow.SampleAtt_GUID)
             ' Limits the code manager to codes belonging to this attribute.
             pmcSampleAttributeCodeManager.SetSampleAttribute_GUID(_SampleAttributeDataRow.SampleAtt_GUID)
@@ -425,7 +425,7 @@ Public Class SampleAttribute_Builder
             ' "_temp", " pH" and an empty name fail.
             Dim reg As New System.Text.RegularExpressions.Regex("^[a-zA-Z0-9][a-zA-Z0-9()_\- ]*$")
             If Not reg.IsMatch(txtName.Text) Then
-                MsgBox("Names must only contain alphanumeric, space, -, or _ characters." & ControlChars.NewLine & "Also, names must begin with an alphanumeric character.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Sample Attribute Builder")
+                MsgBox("Names must only contain alphanumeric, space, -, or _ characters." & ControlChars.NewLine & "Also, names must begin with an alphanumeric character.", MsgBoxStyle.OkOnly Or MsgBoxStyle.Information, "Sample Attribute Builder")
                 Return False
             End If
             ' Errors on the row or in the code manager both block the save.
