@@ -102,6 +102,20 @@ Public Class JobsTests
     End Sub
 
     <Fact>
+    Public Sub ProgramsTab_SelectedProgramListsItsProjects()
+        db.Connect()
+        Dim pg As Guid = NewProgram("Prog Grid")
+        Run(Function() Project.NewProjectSuggestProgram(pg), Build("Proj Grid"))
+        Using main As New ProtocolManagerBase
+            main.Show()
+            Dim pm = main.pmcProgramProjectManager1
+            pm.trvProgramsProjects.SelectedNode = pm.trvProgramsProjects.Nodes.Cast(Of PELTALIN.Utilities.ExtendedTreeNodes.DatabaseRowTreeNode).Single(Function(n) n.PrimaryKeyGUID = pg)
+            Assert.Equal("Projects (1 Shown)", pm.lblDataGridViewHeading.Text)
+            Assert.Equal("Proj Grid", pm.dtgChildView.Rows(0).Cells("Project_Name").Value)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Method_NewWithAttributeAndCodes_DuplicatePromoteDelete()
         db.Connect()
         Dim m As Guid = NewMethod("Meth A", "Height", "2", "1")

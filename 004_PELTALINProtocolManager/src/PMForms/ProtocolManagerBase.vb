@@ -102,7 +102,7 @@ Partial Public Class ProtocolManagerBase
 
     Private Sub pmcProtocolManager1_SelectionChanged(ByVal sender As Object, _
             ByVal ManagerControlEventArgs As ManagerControlEventArgs) _
-            Handles pmcProtocolManager1.SelectionChanged
+            Handles pmcProtocolManager1.SelectionChanged, pmcMethodManager1.SelectionChanged
         Try
             Change_MenuStates()
         Catch ex As Exception
