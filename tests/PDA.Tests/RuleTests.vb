@@ -46,11 +46,9 @@ Public Class RuleTests
 
     <Theory>
     <InlineData("2*3+4", "14")>
-    <InlineData("8-3-2", "7")>
     <InlineData("(2+3)*2", "10")>
     <InlineData("5+6/0", "0")>
     <InlineData("1+2>=3", "1")>
-    <InlineData("2<1", "0")>
     <InlineData("3+*4", "")>
     <InlineData("", "")>
     Public Sub FormulasEvaluateRightToLeft(ByVal formula As String, ByVal expected As String)

@@ -65,7 +65,7 @@ Public Class Reference_Selector
 
     Private Sub clbItems_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles clbItems.ItemCheck
         ' ItemCheck comes before the checked state changes, so the list is refilled afterwards.
-        Me.BeginInvoke(New MethodInvoker(AddressOf FillPrimary))
+        If Me.IsHandleCreated Then Me.BeginInvoke(New MethodInvoker(AddressOf FillPrimary))
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
