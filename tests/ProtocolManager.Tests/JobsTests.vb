@@ -263,6 +263,14 @@ Public Class JobsTests
         Dim link As PMDataSet.MM_Method_ReferenceRow = Reload().Method.FindByMethod_GUID(m).GetMM_Method_ReferenceRows.Single
         Assert.Equal(book, link.MM_Reference_GUID)
         Assert.True(link.MM_Primary)
+        ' Opened again, the linked book stays checked, so OK keeps the link.
+        Run(Function() Method.EditMethod(m),
+            Sub(f)
+                Activate(CType(f, MB).pmcMethodReferenceManager.mnbSelectReferences)
+                Click(f, "btnSaveAndClose")
+            End Sub,
+            Sub(f) Click(f, "btnOK"))
+        Assert.Single(Reload().Method.FindByMethod_GUID(m).GetMM_Method_ReferenceRows)
         Assert.True(Run(Function() ReferenceBook.DeleteReferenceBook(book), Yes))
         Dim saved As PMDataSet = Reload()
         Assert.Null(saved.Reference_Book.FindByBook_GUID(book))
