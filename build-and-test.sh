@@ -10,7 +10,7 @@ export PELTALIN_SQL_SERVER="${PELTALIN_SQL_SERVER:-127.0.0.1,1433}"
 export PELTALIN_SQL_LOGIN="${PELTALIN_SQL_LOGIN:-sa}"
 export PELTALIN_SQL_PASSWORD="${PELTALIN_SQL_PASSWORD:-StandIn-Test-1}"
 dotnet build PELTALIN.slnx -nologo -v q -clp:ErrorsOnly || { echo "0 passed, 1 failed"; exit 1; }
-runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
+runner=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 standin=""
 port="${PELTALIN_SQL_SERVER##*,}"
 if ! (exec 3<>/dev/tcp/127.0.0.1/"$port") 2>/dev/null; then
