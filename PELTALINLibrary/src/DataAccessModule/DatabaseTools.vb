@@ -205,20 +205,23 @@ Namespace DataAccessModule
 
         ''' <summary>
         ''' Creates the named database and installs the schema of its type (Protocol Manager or
-        ''' PELTALIN "Data Capture"). Errors come back as exceptions.
+        ''' PELTALIN "Data Capture", which holds the Protocol Manager tables too). Errors come back as exceptions.
         ''' </summary>
         Public Function CreateDatabase(ByVal server As SqlServerInfoObject, ByVal databaseType As DataBaseType, ByVal databaseName As String) As Boolean
-            Dim scriptName As String
+            Dim moduleName As String
             Select Case databaseType
                 Case DataBaseType.ProtocolManagerDatabase
-                    scriptName = ProtocolManagerScript
+                    moduleName = ProtocolManagerModuleName
                 Case DataBaseType.PELTALINDatabase
-                    scriptName = DataCaptureScript
+                    moduleName = DataCaptureModuleName
                 Case Else
                     Throw New ArgumentException("No schema for database type " & databaseType.ToString())
             End Select
             ExecuteNonQuery(server.ConnectionString, "CREATE DATABASE " & QuoteName(databaseName))
-            RunScript(server.ConnectionStringForDatabase(databaseName), ReadScript(scriptName))
+            Dim databaseConnectionString As String = server.ConnectionStringForDatabase(databaseName)
+            RunScript(databaseConnectionString, ReadScript(ProtocolManagerScript))
+            If databaseType = DataBaseType.PELTALINDatabase Then RunScript(databaseConnectionString, ReadScript(DataCaptureScript))
+            AddSchemaVersionRow(databaseConnectionString, moduleName)
             Return True
         End Function
 
@@ -227,13 +230,20 @@ Namespace DataAccessModule
         ''' </summary>
         Public Function CreateMTDatabase(ByVal server As SqlServerInfoObject, ByVal databaseName As String) As Boolean
             CreateDatabase(server, DataBaseType.PELTALINDatabase, databaseName)
-            Dim guidParam As New SqlParameter("@Schema_GUID", SqlDbType.UniqueIdentifier)
-            guidParam.Value = Guid.NewGuid()
-            ExecuteNonQuery(server.ConnectionStringForDatabase(databaseName), _
-                "INSERT INTO dbo.Schema_Version (Schema_GUID, Schema_Name, Schema_Version) VALUES (@Schema_GUID, @Schema_Name, @Schema_Version)", _
-                guidParam, PathParameter("@Schema_Name", MTSchemaName), PathParameter("@Schema_Version", CurrentSchemaVersion))
+            AddSchemaVersionRow(server.ConnectionStringForDatabase(databaseName), MTSchemaName)
             Return True
         End Function
+
+        ''' <summary>
+        ''' Writes a Schema_Version row of the current version under the given name.
+        ''' </summary>
+        Private Sub AddSchemaVersionRow(ByVal connectionString As String, ByVal schemaName As String)
+            Dim guidParam As New SqlParameter("@Schema_GUID", SqlDbType.UniqueIdentifier)
+            guidParam.Value = Guid.NewGuid()
+            ExecuteNonQuery(connectionString, _
+                "INSERT INTO dbo.Schema_Version (Schema_GUID, Schema_Name, Schema_Version) VALUES (@Schema_GUID, @Schema_Name, @Schema_Version)", _
+                guidParam, PathParameter("@Schema_Name", schemaName), PathParameter("@Schema_Version", CurrentSchemaVersion))
+        End Sub
 
         ''' <summary>
         ''' Asks for confirmation, then drops the database. True when it was dropped.

@@ -1,4 +1,5 @@
--- Protocol Manager database schema (PELTALIN suite 1.05.14). Run by DatabaseTools.CreateDatabase on a new, empty database.
+-- Protocol Manager database schema (PELTALIN suite 1.05.14): its tables and lookup rows, which a Data Capture database
+-- holds too. Run by DatabaseTools.CreateDatabase on a new, empty database, which then writes the Schema_Version row.
 -- Tables and columns are those of the typed dataset PMDataSet (003's PELTALINDataSet plus the two *_ID code columns).
 -- Batches are separated by lines holding only GO.
 CREATE TABLE dbo.LU_Contact (
@@ -287,6 +288,4 @@ GO
 INSERT INTO dbo.LU_DataLevel ([LU_DataLevel_GUID], [LU_DataLevel_Name], [LU_DataLevel_Description]) VALUES ('DE2BD740-4469-417D-8DA9-B0615F0E14EE', N'NOT DEFINED', N'No data level')
 GO
 INSERT INTO dbo.LU_Shape ([LU_Shape_GUID], [LU_Shape_Name], [LU_Shape_Shape], [LU_Shape_bLength], [LU_Shape_bWidth], [LU_Shape_bRadius], [LU_Shape_bHeight], [LU_Shape_Description]) VALUES ('3F1C2A6E-5B0D-4C44-9E21-7D0A8B6C1E10', N'NOT DEFINED', NULL, 0, 0, 0, 0, N'No plot shape')
-GO
-INSERT INTO dbo.Schema_Version ([Schema_GUID], [Schema_Name], [Schema_Version]) VALUES ('3F1C2A6E-5B0D-4C44-9E21-7D0A8B6C1E20', N'Protocol Manager', N'1.05.14.00')
 GO
