@@ -100,11 +100,11 @@ Namespace DataAccessModule
             For Each column As DataColumn In table.Columns
                 If databaseColumns.Contains(column.ColumnName.ToUpperInvariant()) AndAlso column.Expression.Length = 0 Then valueColumns.Add(column)
             Next
-            Dim tableName As String = "[dbo]." & PELTALINDataInstance.QuoteName(table.TableName)
+            Dim tableName As String = "[dbo]." & DatabaseTools.QuoteName(table.TableName)
             Dim keyWhere As New StringBuilder
             For i As Integer = 0 To keyColumns.Count - 1
                 If i > 0 Then keyWhere.Append(" AND ")
-                keyWhere.Append(PELTALINDataInstance.QuoteName(keyColumns(i).ColumnName)).Append(" = @Key").Append(i)
+                keyWhere.Append(DatabaseTools.QuoteName(keyColumns(i).ColumnName)).Append(" = @Key").Append(i)
             Next
             For Each row As DataRow In table.Rows
                 If row.RowState = DataRowState.Deleted Then Continue For
@@ -124,7 +124,7 @@ Namespace DataAccessModule
                             For i As Integer = 0 To valueColumns.Count - 1
                                 If keyColumns.Contains(valueColumns(i)) Then Continue For
                                 If Not first Then sql.Append(", ")
-                                sql.Append(PELTALINDataInstance.QuoteName(valueColumns(i).ColumnName)).Append(" = @p").Append(i)
+                                sql.Append(DatabaseTools.QuoteName(valueColumns(i).ColumnName)).Append(" = @p").Append(i)
                                 first = False
                             Next
                             ' A table of keys only has nothing to update.
@@ -141,7 +141,7 @@ Namespace DataAccessModule
                                     names.Append(", ")
                                     values.Append(", ")
                                 End If
-                                names.Append(PELTALINDataInstance.QuoteName(valueColumns(i).ColumnName))
+                                names.Append(DatabaseTools.QuoteName(valueColumns(i).ColumnName))
                                 values.Append("@p").Append(i)
                             Next
                             sql.Append("INSERT INTO ").Append(tableName).Append(" (").Append(names.ToString()).Append(") VALUES (").Append(values.ToString()).Append(")")

@@ -131,10 +131,6 @@ Namespace DataAccessModule.PELTALINDataAccess
             End Select
         End Function
 
-        Friend Shared Function QuoteName(ByVal name As String) As String
-            Return "[" & name.Replace("]", "]]") & "]"
-        End Function
-
         ''' <summary>
         ''' Creates the table if the database lacks it; otherwise, when asked, adds the attribute
         ''' columns it lacks. Columns are never dropped, so data of removed attributes stays.
@@ -144,14 +140,14 @@ Namespace DataAccessModule.PELTALINDataAccess
             Dim existing As List(Of String) = TableColumns(conn, tableName)
             If existing.Count = 0 Then
                 Dim sql As New StringBuilder
-                sql.Append("CREATE TABLE [dbo].").Append(QuoteName(tableName)).Append(" (")
-                sql.Append(QuoteName(keyColumn)).Append(" uniqueidentifier NOT NULL PRIMARY KEY, ")
-                sql.Append(QuoteName(parentColumn)).Append(" uniqueidentifier NULL")
+                sql.Append("CREATE TABLE [dbo].").Append(DatabaseTools.QuoteName(tableName)).Append(" (")
+                sql.Append(DatabaseTools.QuoteName(keyColumn)).Append(" uniqueidentifier NOT NULL PRIMARY KEY, ")
+                sql.Append(DatabaseTools.QuoteName(parentColumn)).Append(" uniqueidentifier NULL")
                 Dim added As New List(Of String)
                 For Each column As KeyValuePair(Of String, String) In columns
                     If added.Contains(column.Key.ToUpperInvariant()) Then Continue For
                     added.Add(column.Key.ToUpperInvariant())
-                    sql.Append(", ").Append(QuoteName(column.Key)).Append(" ").Append(column.Value).Append(" NULL")
+                    sql.Append(", ").Append(DatabaseTools.QuoteName(column.Key)).Append(" ").Append(column.Value).Append(" NULL")
                 Next
                 sql.Append(")")
                 Using cmd As New SqlCommand(sql.ToString(), conn)
@@ -160,7 +156,7 @@ Namespace DataAccessModule.PELTALINDataAccess
             ElseIf addMissingColumns Then
                 For Each column As KeyValuePair(Of String, String) In columns
                     If existing.Contains(column.Key.ToUpperInvariant()) Then Continue For
-                    Using cmd As New SqlCommand("ALTER TABLE [dbo]." & QuoteName(tableName) & " ADD " & QuoteName(column.Key) & " " & column.Value & " NULL", conn)
+                    Using cmd As New SqlCommand("ALTER TABLE [dbo]." & DatabaseTools.QuoteName(tableName) & " ADD " & DatabaseTools.QuoteName(column.Key) & " " & column.Value & " NULL", conn)
                         cmd.ExecuteNonQuery()
                     End Using
                     existing.Add(column.Key.ToUpperInvariant())
@@ -225,7 +221,7 @@ Namespace DataAccessModule.PELTALINDataAccess
         End Function
 
         Private Shared Sub FillTable(ByVal conn As SqlConnection, ByVal table As DataTable)
-            Using adapter As New SqlDataAdapter("SELECT * FROM [dbo]." & QuoteName(table.TableName), conn)
+            Using adapter As New SqlDataAdapter("SELECT * FROM [dbo]." & DatabaseTools.QuoteName(table.TableName), conn)
                 adapter.Fill(table)
             End Using
             ' A method data table is keyed by its first column (its row GUID).
