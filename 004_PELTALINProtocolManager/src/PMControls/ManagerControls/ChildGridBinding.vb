@@ -13,7 +13,20 @@ Namespace PMControls.ManagerControls
 ' in the old columns.
 
 Friend Module ChildGridBinding
-    Friend Sub Rebind(ByVal Grid As DataGridView)
+    ''' <summary>
+    ''' Binds the grid again whenever the binding source reports a new table.
+    ''' </summary>
+    Friend Sub Attach(ByVal Source As BindingSource, ByVal Grid As DataGridView)
+        AddHandler Source.CurrencyManager.MetaDataChanged, Sub(sender As Object, e As EventArgs)
+                                                               Try
+                                                                   Rebind(Grid)
+                                                               Catch _Exception As Exception
+                                                                   LogExceptionInHandler(_Exception, False)
+                                                               End Try
+                                                           End Sub
+    End Sub
+
+    Private Sub Rebind(ByVal Grid As DataGridView)
         If Grid.DataSource Is Nothing Then Exit Sub
         Dim Source As Object = Grid.DataSource
         ' The old rows still stand on the old columns while the list is already the new table's, so
@@ -30,30 +43,14 @@ End Module
 Partial Class ProgramProjectManager
     Public Sub New()
         InitializeComponent()
-        AddHandler ChildBindingSource.CurrencyManager.MetaDataChanged, AddressOf ChildBindingSource_MetaDataChanged
-    End Sub
-
-    Private Sub ChildBindingSource_MetaDataChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        Try
-            ChildGridBinding.Rebind(dtgChildView)
-        Catch _Exception As Exception
-            LogExceptionInHandler(_Exception, False)
-        End Try
+        ChildGridBinding.Attach(ChildBindingSource, dtgChildView)
     End Sub
 End Class
 
 Partial Class ProtocolManager
     Public Sub New()
         InitializeComponent()
-        AddHandler ChildBindingSource.CurrencyManager.MetaDataChanged, AddressOf ChildBindingSource_MetaDataChanged
-    End Sub
-
-    Private Sub ChildBindingSource_MetaDataChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        Try
-            ChildGridBinding.Rebind(dtgChildView)
-        Catch _Exception As Exception
-            LogExceptionInHandler(_Exception, False)
-        End Try
+        ChildGridBinding.Attach(ChildBindingSource, dtgChildView)
     End Sub
 End Class
 
