@@ -952,13 +952,13 @@ Public Class CBIDattaEntry
             If _CBIInfo.SampleAttributeDataView.Count = 0 Then
                 ' The seven sample rows are created together and kept in step. Save and the
                 ' filters below read row 0 of every view on that basis.
-                _CBIInfo.SampleAttributeDataView.AddNew()
-                _CBIA.SampleAttributeDataView.AddNew()
-                _CBIB.SampleAttributeDataView.AddNew()
-                _CBIC.SampleAttributeDataView.AddNew()
-                _CBId.SampleAttributeDataView.AddNew()
-                _CBIE.SampleAttributeDataView.AddNew()
-                _CBIF.SampleAttributeDataView.AddNew()
+                _CBIInfo.SampleAttributeDataView.AddNew().EndEdit()
+                _CBIA.SampleAttributeDataView.AddNew().EndEdit()
+                _CBIB.SampleAttributeDataView.AddNew().EndEdit()
+                _CBIC.SampleAttributeDataView.AddNew().EndEdit()
+                _CBId.SampleAttributeDataView.AddNew().EndEdit()
+                _CBIE.SampleAttributeDataView.AddNew().EndEdit()
+                _CBIF.SampleAttributeDataView.AddNew().EndEdit()
                 Dim bindin As BindingManagerBase
                 bindin = dtvCBIInfo.BindingContext(_CBIInfo.SampleAttributeDataView)
                 ' Each binding is moved to the last row, the one just added, so the entry views

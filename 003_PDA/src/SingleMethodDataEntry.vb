@@ -414,7 +414,7 @@ Public Class SingleMethodDataEntry
                 ' Makes sure a sample row exists. The filter below reads Item(0), which is only
                 ' safe with Count >= 1.
                 If _MethodDetails.SampleAttributeDataView.Count = 0 Then
-                    _MethodDetails.SampleAttributeDataView.AddNew()
+                    _MethodDetails.SampleAttributeDataView.AddNew().EndEdit()
                     Dim BindSampleDataEntry As BindingManagerBase = DetailViewSampleDataEntry.BindingContext(_MethodDetails.SampleAttributeDataView)
                     BindSampleDataEntry.Position = _MethodDetails.SampleAttributeDataView.Count - 1
                 Else

@@ -136,6 +136,28 @@ Public Class JobTests
         End Using
     End Sub
     <Fact>
+    Public Sub FirstRecordKeepsItsSampleValuesInOneSampleRow()
+        Using unit As New TestUnit()
+            Dim entry As DataEntry = OpenProtocol(unit, "Demo Protocol")
+            Dim trees As SingleMethodDataEntry = MethodTab(entry, "Trees")
+            trees.TabControl1.SelectedIndex = 1
+            TestUnit.Pump()
+            Current(trees.DetailViewSampleDataEntry)("Crew") = "Ann and Bo"
+            Dim ds As PELTALINDataSet = TestUnit.Field(Of PELTALINDataSet)(entry, "_DataSet")
+            Current(trees.DetailViewAttributeDataEntry)("Species") = ds.LocalSpecies.Rows.Cast(Of PELTALINDataSet.LocalSpeciesRow)().Single(Function(s) s.LocalSpecies_Symbol = "PIPO").LocalSpecies_GUID
+            Click(entry, 1)
+            Dim method As String = unit.EntryFolder & "/" & TestUnit.Field(Of MethodEntryDetails)(trees, "_MethodDetails").MethodRow.Method_GUID.ToString()
+            Dim sample As New DataTable(), records As New DataTable()
+            sample.ReadXml(method & "_Sample")
+            records.ReadXml(method & "_Attribute")
+            Assert.Equal("Ann and Bo", sample.Rows.Cast(Of DataRow)().Single()("Crew"))
+            Assert.Equal(sample.Rows(0)("SampleData_SampleRow_GUID"), records.Rows(0)("AttributeData_SampleRow_GUID"))
+            entry.Close()
+            Assert.Empty(unit.Messages)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SaveWithAnErrorIsRefusedAndMarksTheValue()
         Using unit As New TestUnit()
             Dim entry As DataEntry = OpenProtocol(unit, "Demo Protocol")
