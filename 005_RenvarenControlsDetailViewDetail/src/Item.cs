@@ -358,7 +358,7 @@ namespace Renvaren.Controls.DetailView
 
 		internal virtual void OnEditorValidating(CancelEventArgs e)
 		{
-			if (!RaiseValidating(Text))
+			if (Text != _textOnEnter && !RaiseValidating(Text))
 				Text = _textOnEnter == null ? "" : _textOnEnter;
 		}
 

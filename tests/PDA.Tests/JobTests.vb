@@ -158,6 +158,34 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub SpeciesChosenInTheComboSurvivesAnUntouchedMatchBox()
+        Using unit As New TestUnit()
+            Dim entry As DataEntry = OpenProtocol(unit, "Demo Protocol")
+            Dim trees As SingleMethodDataEntry = MethodTab(entry, "Trees")
+            trees.TabControl1.SelectedIndex = 1
+            TestUnit.Pump()
+            Dim items As ItemCollection = trees.DetailViewAttributeDataEntry.Items
+            Dim species As Item = items.Cast(Of Item)().Single(Function(i) i.DataMember = "Species")
+            species.Text = "PIPO"
+            ' Focus passes from the combo through the empty Match box to the next item.
+            For i As Integer = 0 To 2
+                TestUnit.Field(Of Control)(items(items.IndexOf(species) + i), "Editor").Focus()
+                TestUnit.Pump()
+            Next
+            Assert.Equal("PIPO", species.Text)
+            ' A typed prefix still picks the first matching symbol.
+            TestUnit.Field(Of Control)(items(items.IndexOf(species) + 1), "Editor").Focus()
+            items(items.IndexOf(species) + 1).Text = "AR"
+            TestUnit.Field(Of Control)(items(items.IndexOf(species) + 2), "Editor").Focus()
+            TestUnit.Pump()
+            Assert.Equal("ARTR", species.Text)
+            Click(entry, 3)
+            entry.Close()
+            Assert.Empty(unit.Messages)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SaveWithAnErrorIsRefusedAndMarksTheValue()
         Using unit As New TestUnit()
             Dim entry As DataEntry = OpenProtocol(unit, "Demo Protocol")
