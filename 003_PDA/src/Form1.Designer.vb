@@ -88,7 +88,7 @@ Partial Class Form1
         '
         Me.btnDataEntry.Location = New System.Drawing.Point(3, 113)
         Me.btnDataEntry.Name = "btnDataEntry"
-        Me.btnDataEntry.Size = New System.Drawing.Size(229, 20)
+        Me.btnDataEntry.Size = New System.Drawing.Size(229, 23)
         Me.btnDataEntry.TabIndex = 10
         Me.btnDataEntry.Text = "Data Entry"
         '
