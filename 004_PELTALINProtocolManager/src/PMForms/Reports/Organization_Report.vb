@@ -217,11 +217,11 @@ Public Class Organization_Report
                     If RootNode.Checked Then
                         tmpCurrentPrograms += 1
                         Dim InsertText As String
-                        ' Relies on PrintHeader writing each organization title as "\fs24
+                        ' Relies on PrintHeader writing each organization title as "\fs24\b
                         ' Organization". Each checked root node must yield exactly one such
                         ' header, in tree order, or footers attach to the wrong section. If none
                         ' is found, the index is -1 and Insert throws.
-                        Dim CurrentPos As Integer = SB.ToString.IndexOf("\fs24 Organization", currentPosition)
+                        Dim CurrentPos As Integer = SB.ToString.IndexOf("\fs24\b Organization", currentPosition)
 
                         'insert the title text before the node information
                         InsertText = "{\footerr\pard\tx7500\b0\fs16 Organization (" & tmpCurrentPrograms & " of " & tmpTotalPrograms & "):   " & RootNode.Text & "\tab PAGE: {\field{\*\fldinst { PAGE }}{\fldrslt {1}}}\sectd  { of } {\field{\*\fldinst { SECTIONPAGES }}{\fldrslt {1}}} \par}"
@@ -262,7 +262,7 @@ Public Class Organization_Report
             SharedReports.SaveTextToFile(SB.ToString, SaveFile.FileName)
 
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -444,9 +444,9 @@ Public Class ProgramProjectProtocol_Report
                     ' protocol. It sits before the first protocol heading found after
                     ' endofcurrentline. This runs even when the project itself is unchecked.
                     If protocolnum > 0 Then
-                        ' "\fs24" must match the size the RichTextBox emits for the protocol
-                        ' heading written in WriteNode.
-                        index = TextAndFooter.ToString.IndexOf("\fs24 PELTALIN PROTOCOL", endofcurrentline)
+                        ' "\fs24\b\ul" must match the size and style the RichTextBox emits for the
+                        ' protocol heading written in WriteNode.
+                        index = TextAndFooter.ToString.IndexOf("\fs24\b\ul PELTALIN PROTOCOL", endofcurrentline)
                         TextAndFooter.Insert(index, "{\footerr\pard\tx7500\b0\fs16 Program (" _
                                              & currentprogram _
                                              & " of " _
@@ -527,7 +527,7 @@ Public Class ProgramProjectProtocol_Report
             End If
         Catch ex As Exception
             ' Any failure while building or saving ends here, and no file is written.
-            MsgBox(ex)
+            MsgBox(ex.Message)
 
         End Try
     End Sub
