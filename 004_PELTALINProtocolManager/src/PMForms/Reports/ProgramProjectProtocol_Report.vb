@@ -334,7 +334,7 @@ Public Class ProgramProjectProtocol_Report
                 If Progr.Checked Then
                     currentprogram += 1
                     'if the program is checked, then write the program stuff
-                    index = TextAndFooter.ToString.IndexOf("\fs32 PELTALIN PROGRAM", endofcurrentline)
+                    index = TextAndFooter.ToString.IndexOf("PELTALIN PROGRAM:" & vbCrLf & "\par", endofcurrentline)
                     ' The footer group goes directly in front of the heading so it belongs to the
                     ' section that heading opens. The last argument to Insert is a repeat count of
                     ' one copy. The "{1}" results are only cached placeholders until the reader
@@ -386,7 +386,7 @@ Public Class ProgramProjectProtocol_Report
                     If Proj.Checked Then
                         currentproject += 1
                         'if the project is checked, then write the project stuff
-                        index = TextAndFooter.ToString.IndexOf("PELTALIN PROJECT:\par", endofcurrentline)
+                        index = TextAndFooter.ToString.IndexOf("PELTALIN PROJECT:" & vbCrLf & "\par", endofcurrentline)
                         TextAndFooter.Insert(index, "{\footerr\pard\tx7500\b0\fs16 Program (" _
                                                  & currentprogram _
                                                  & " of " _
