@@ -57,7 +57,7 @@ Namespace ErrorModule
                 Directory.CreateDirectory(Path.GetDirectoryName(logFile))
                 File.WriteAllText(logFile, "")
             End If
-            Process.Start(logFile)
+            If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", """" & logFile & """") Else Process.Start(logFile)
         End Sub
 
         ''' <summary>
