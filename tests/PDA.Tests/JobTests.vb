@@ -135,6 +135,7 @@ Public Class JobTests
             Assert.Empty(unit.Messages)
         End Using
     End Sub
+
     <Fact>
     Public Sub FirstRecordKeepsItsSampleValuesInOneSampleRow()
         Using unit As New TestUnit()

@@ -239,9 +239,9 @@ Public Class Organization_Report
 
                         ' Move the search start past this organization's header so the next
                         ' IndexOf finds the next one. Without a section break, CurrentPos plus
-                        ' InsertText.Length lands on the start of "\fs24 Organization", and adding
+                        ' InsertText.Length lands on the start of "\fs24\b Organization", and adding
                         ' 30 skips into it. With the 16-character "\pgnrestart\sect" also
-                        ' inserted, it still lands 14 characters into the 18-character header.
+                        ' inserted, it still lands 14 characters into the 21-character header.
                         currentPosition = CurrentPos + footerLengthOffset + InsertText.Length
                     End If
                 Next
