@@ -167,7 +167,7 @@ Public Class ReferenceJournal_Builder
             Me.dtpPublicationDate.DataBindings.Add(New System.Windows.Forms.Binding( _
                                              "Value", _
                                              Me.ReferenceJournalBindingSource, _
-                                             My.Application.CurrentProtocolManagerDataInstance.DataSet.Reference_Journal.Journal_PublicationDateColumn.ColumnName, True))
+                                             My.Application.CurrentProtocolManagerDataInstance.DataSet.Reference_Journal.Journal_PublicationDateColumn.ColumnName, True, DataSourceUpdateMode.OnValidation, Now))
 
             'Volume
             Me.txtVolume.DataBindings.Add(New System.Windows.Forms.Binding( _

@@ -130,10 +130,10 @@ Public Class ReferenceWebsite_Builder
                 "Text", Me.ReferenceWebSiteBindingSource, My.Application.CurrentProtocolManagerDataInstance.DataSet.Reference_WebSite.WebSite_URLColumn.ColumnName, True))
 
             Me.dtpDateViewed.DataBindings.Add(New System.Windows.Forms.Binding( _
-                "Value", Me.ReferenceWebSiteBindingSource, My.Application.CurrentProtocolManagerDataInstance.DataSet.Reference_WebSite.WebSite_DateViewedColumn.ColumnName, True))
+                "Value", Me.ReferenceWebSiteBindingSource, My.Application.CurrentProtocolManagerDataInstance.DataSet.Reference_WebSite.WebSite_DateViewedColumn.ColumnName, True, DataSourceUpdateMode.OnValidation, Now))
 
             Me.dtpDate.DataBindings.Add(New System.Windows.Forms.Binding( _
-                "Value", Me.ReferenceWebSiteBindingSource, My.Application.CurrentProtocolManagerDataInstance.DataSet.Reference_WebSite.WebSite_DateColumn.ColumnName, True))
+                "Value", Me.ReferenceWebSiteBindingSource, My.Application.CurrentProtocolManagerDataInstance.DataSet.Reference_WebSite.WebSite_DateColumn.ColumnName, True, DataSourceUpdateMode.OnValidation, Now))
 
             Me.txtNotes.DataBindings.Add(New System.Windows.Forms.Binding( _
                 "Text", Me.ReferenceWebSiteBindingSource, My.Application.CurrentProtocolManagerDataInstance.DataSet.Reference_WebSite.WebSite_NotesColumn.ColumnName, True))

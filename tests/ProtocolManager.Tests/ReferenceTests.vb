@@ -1,0 +1,87 @@
+Imports PELTALIN.DataAccessModule.ProtocolManagerDataAccess
+Imports PELTALIN.ProtocolManager.PMElements
+Imports PELTALIN.ProtocolManager.PMForms
+Imports App = PELTALIN.ProtocolManager.My.MyProject
+Imports MB = PELTALIN.ProtocolManager.PMForms.Method.Method_Builder
+
+''' <summary>
+''' Journal and website references (builders with date pickers), through 004's own element
+''' code, menus and dialogs.
+''' </summary>
+<Collection("Dialogs")>
+Public Class ReferenceTests
+    Implements IClassFixture(Of PMDatabase)
+
+    Private ReadOnly db As PMDatabase
+
+    Public Sub New(ByVal fixture As PMDatabase)
+        db = fixture
+    End Sub
+
+    Private Shared Sub Pick(ByVal f As Control, ByVal name As String, ByVal day As Date)
+        Dim picker As DateTimePicker = Find(Of DateTimePicker)(f, name)
+        picker.Value = day
+        Leave(picker)
+    End Sub
+
+    <Fact>
+    Public Sub JournalAndWebsite_OpenWithEmptyDates_SavedListedLinkedDeleted()
+        db.Connect()
+        Dim day As New Date(2001, 2, 3)
+        Dim manager As New Reference.Reference_Manager
+        manager.Show()
+        ' New on the Journals and Websites tabs: the website's dates are left empty.
+        Run(Sub() Activate(manager.pmcReferenceJournalControl.cmbReferenceNew),
+            Sub(f)
+                Type(f, "txtShortName", "Jones 2001")
+                Pick(f, "dtpPublicationDate", day)
+                Click(f, "btnSaveAndClose")
+            End Sub)
+        Run(Sub() Activate(manager.pmcReferenceWebsiteControl.cmbReferenceNew), Sub(f)
+                                                                                  Type(f, "txtShortName", "Site A")
+                                                                                  Click(f, "btnSaveAndClose")
+                                                                              End Sub)
+        Assert.Equal(1, manager.pmcReferenceJournalControl.dtgReference.Rows.Count)
+        Assert.Equal(1, manager.pmcReferenceWebsiteControl.dtgReference.Rows.Count)
+        manager.Close()
+        Dim journal As PMDataSet.Reference_JournalRow = Reload().Reference_Journal(0)
+        Dim site As Guid = DS.Reference_WebSite(0).WebSite_GUID
+        Assert.Equal(day, journal.Journal_PublicationDate)
+        Assert.True(DS.Reference_WebSite(0).IsWebSite_DateViewedNull)
+        ' Edit of the website whose dates are empty.
+        Assert.True(Run(Function() ReferenceWebsite.EditReferenceWebsite(site), Sub(f)
+                                                                                   Pick(f, "dtpDateViewed", day)
+                                                                                   Click(f, "btnSaveAndClose")
+                                                                               End Sub))
+        Assert.Equal(day, Reload().Reference_WebSite.FindByWebSite_GUID(site).WebSite_DateViewed)
+        Dim m As Guid = Run(Function() Method.NewMethod(), Build("Journal Meth"), Version("v1"))
+        Run(Function() Method.EditMethod(m),
+            Sub(f)
+                Activate(CType(f, MB).pmcMethodReferenceManager.mnbSelectReferences)
+                Click(f, "btnSaveAndClose")
+            End Sub,
+            Sub(f)
+                Dim list As CheckedListBox = Find(Of CheckedListBox)(f, "clbItems")
+                list.SetItemChecked(list.Items.IndexOf("Journal: Jones 2001"), True)
+                Click(f, "btnOK")
+            End Sub)
+        Assert.Equal(journal.Journal_GUID, Reload().Method.FindByMethod_GUID(m).GetMM_Method_ReferenceRows.Single.MM_Reference_GUID)
+        Assert.True(Run(Function() ReferenceJournal.DeleteReferenceJournal(journal.Journal_GUID), Yes))
+        Assert.True(Run(Function() ReferenceWebsite.DeleteReferenceWebsite(site), Yes))
+        Dim saved As PMDataSet = Reload()
+        Assert.Equal(0, saved.Reference_Journal.Count)
+        Assert.Equal(0, saved.Reference_WebSite.Count)
+        Assert.Empty(saved.Method.FindByMethod_GUID(m).GetMM_Method_ReferenceRows)
+    End Sub
+
+    Private ReadOnly Property DS As PMDataSet
+        Get
+            Return App.Application.CurrentProtocolManagerDataInstance.DataSet
+        End Get
+    End Property
+
+    Private Function Reload() As PMDataSet
+        Return db.Connect().DataSet
+    End Function
+
+End Class
