@@ -5,8 +5,8 @@ Imports App = PELTALIN.ProtocolManager.My.MyProject
 Imports MB = PELTALIN.ProtocolManager.PMForms.Method.Method_Builder
 
 ''' <summary>
-''' Journal and website references (builders with date pickers), through 004's own element
-''' code, menus and dialogs.
+''' Journal and website references (builders with date pickers) and a builder field whose text
+''' its column can't take, through 004's own element code, menus and dialogs.
 ''' </summary>
 <Collection("Dialogs")>
 Public Class ReferenceTests
@@ -22,6 +22,16 @@ Public Class ReferenceTests
         Dim picker As DateTimePicker = Find(Of DateTimePicker)(f, name)
         picker.Value = day
         Leave(picker)
+    End Sub
+
+    ''' <summary>
+    ''' A button clicked with the mouse: it takes the focus first, which validates the field left;
+    ''' when that field keeps the focus, the click is lost.
+    ''' </summary>
+    Private Shared Sub ClickAsUser(ByVal f As ContainerControl, ByVal name As String)
+        Dim button As Button = Find(Of Button)(f, name)
+        button.Select()
+        If f.ActiveControl Is button Then button.PerformClick()
     End Sub
 
     <Fact>
@@ -72,6 +82,28 @@ Public Class ReferenceTests
         Assert.Equal(0, saved.Reference_Journal.Count)
         Assert.Equal(0, saved.Reference_WebSite.Count)
         Assert.Empty(saved.Method.FindByMethod_GUID(m).GetMM_Method_ReferenceRows)
+    End Sub
+
+    <Fact>
+    Public Sub Book_YearThatIsNoNumber_SaveRefused_CancelDiscards()
+        db.Connect()
+        Dim seen As New List(Of String)
+        Dim book As Guid = Run(Function() ReferenceBook.NewReferenceBook(),
+                               Sub(f)
+                                   Type(f, "txtShortName", "Bad Year")
+                                   Dim year As TextBox = Find(Of TextBox)(f, "txtPublicationYear")
+                                   year.Select()
+                                   year.Text = "nineteen"
+                                   ClickAsUser(f, "btnSaveAndClose")
+                                   Assert.True(seen.Count = 1 AndAlso f.Visible, "Save & Close did not refuse the year")
+                                   ClickAsUser(f, "btnCancel")
+                                   ' Checked here, so a form that stays open fails the test instead of hanging it.
+                                   Assert.True(f.DialogResult <> DialogResult.None, "Cancel left the form open")
+                               End Sub, Press(DialogResult.OK, seen), Press(DialogResult.No))
+        Assert.Equal(Guid.Empty, book)
+        Assert.Contains("Book_PublicationYear", seen(0))
+        Assert.Equal(0, DS.Reference_Book.Count)
+        Assert.Equal(0, Reload().Reference_Book.Count)
     End Sub
 
     Private ReadOnly Property DS As PMDataSet

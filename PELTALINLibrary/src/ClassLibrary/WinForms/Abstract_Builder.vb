@@ -35,6 +35,7 @@ Namespace ClassLibrary.WinForms
         Private _Shown As Boolean
         Private _ClosingSaved As Boolean
         Private _SavedOnce As Boolean
+        Private ReadOnly _RefusedFields As New List(Of Control)
 
         ''' <summary>
         ''' For the designer: no DataSet, so nothing is tracked.
@@ -128,7 +129,14 @@ Namespace ClassLibrary.WinForms
         End Sub
 
         Private Function SaveNow() As Boolean
-            WriteActiveControl()
+            Dim problem As String = WriteActiveControl()
+            For Each field As Control In _RefusedFields
+                If problem Is Nothing Then problem = WriteActiveControl(field)
+            Next
+            If problem IsNot Nothing Then
+                MessageBox.Show("The form has errors." & Environment.NewLine & problem, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Return False
+            End If
             EndEdit()
             Return Save_Records()
         End Function
@@ -136,21 +144,47 @@ Namespace ClassLibrary.WinForms
         ''' <summary>
         ''' Writes the value of the control that has the focus to its data source, as leaving the
         ''' control would, so a value still being typed is part of the save or the change check.
+        ''' Given a field, writes that one. Gives the field and the error when its column can't take
+        ''' the text (Mono's WriteValue throws there), else Nothing.
         ''' </summary>
-        Private Sub WriteActiveControl()
-            Dim active As Control = Me.ActiveControl
+        Private Function WriteActiveControl(Optional ByVal active As Control = Nothing) As String
+            If active Is Nothing Then active = Me.ActiveControl
             While TypeOf active Is ContainerControl AndAlso DirectCast(active, ContainerControl).ActiveControl IsNot Nothing
                 active = DirectCast(active, ContainerControl).ActiveControl
             End While
-            If active Is Nothing Then Return
+            If active Is Nothing Then Return Nothing
             For Each activeBinding As Binding In active.DataBindings
-                activeBinding.WriteValue()
+                Try
+                    activeBinding.WriteValue()
+                Catch ex As Exception
+                    Return activeBinding.BindingMemberInfo.BindingField & ": " & ex.Message
+                End Try
             Next
+            Return Nothing
+        End Function
+
+        Private Sub WatchFields(ByVal parent As Control)
+            For Each child As Control In parent.Controls
+                If child.DataBindings.Count > 0 Then AddHandler child.Validating, AddressOf Field_Validating
+                WatchFields(child)
+            Next
+        End Sub
+
+        ''' <summary>
+        ''' Mono's Binding cancels the Validating of a field whose column can't take its text, without
+        ''' a word, so the focus could not leave it and no button could be clicked. The field is let
+        ''' go and noted, and the save refuses it.
+        ''' </summary>
+        Private Sub Field_Validating(ByVal sender As Object, ByVal e As CancelEventArgs)
+            _RefusedFields.Remove(DirectCast(sender, Control))
+            If e.Cancel Then _RefusedFields.Add(DirectCast(sender, Control))
+            e.Cancel = False
         End Sub
 
         Protected Overrides Sub OnShown(ByVal e As EventArgs)
             TakeShownValues()
             _Shown = True
+            WatchFields(Me)
             MyBase.OnShown(e)
         End Sub
 
@@ -170,7 +204,7 @@ Namespace ClassLibrary.WinForms
                                                     If(_SolutionName.Length > 0, _SolutionName, Me.Text), _
                                                     MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                             Case DialogResult.Yes
-                                If Save_Records() Then
+                                If SaveNow() Then
                                     _ClosingSaved = True
                                     Me.DialogResult = DialogResult.OK
                                 Else
