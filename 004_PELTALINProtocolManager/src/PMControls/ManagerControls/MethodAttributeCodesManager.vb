@@ -47,6 +47,22 @@ Public Class MethodAttributeCodesManager
 
   End Sub
 
+  Private Sub MethodAttributeCodeBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles MethodAttributeCodeBindingSource.ListChanged
+
+    Try
+
+      ' Mono's DataGridView never raises DefaultValuesNeeded, so the grid row of a code just added
+      ' gets the same values here, before the grid commits it to the table.
+      If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(MethodAttributeCodeBindingSource(e.NewIndex), DataRowView).IsNew Then
+        dtgMethodAttributeCodes_DefaultValuesNeeded(sender, New DataGridViewRowEventArgs(dtgMethodAttributeCodes.Rows(e.NewIndex)))
+      End If
+
+    Catch ex As Exception
+      ErrorModule.ExceptionHandling.LogExceptionInHandler(ex, False)
+    End Try
+
+  End Sub
+
 #End Region
 
 #Region "Menu Events"

@@ -33,6 +33,17 @@ Public Class SampleAttributeCodeManager
       ErrorModule.ExceptionHandling.LogExceptionInHandler(ex, False)
     End Try
   End Sub
+  Private Sub SampleAttributeCodeBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles SampleAttributeCodeBindingSource.ListChanged
+    Try
+      ' Mono's DataGridView never raises DefaultValuesNeeded, so the grid row of a code just added
+      ' gets the same values here, before the grid commits it to the table.
+      If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.SampleAttributeCodeBindingSource(e.NewIndex), DataRowView).IsNew Then
+        dtgSampleAttributeCodes_DefaultValuesNeeded(sender, New DataGridViewRowEventArgs(Me.dtgSampleAttributeCodes.Rows(e.NewIndex)))
+      End If
+    Catch ex As Exception
+      ErrorModule.ExceptionHandling.LogExceptionInHandler(ex, False)
+    End Try
+  End Sub
 #End Region
 
 #Region "Menu Events"
