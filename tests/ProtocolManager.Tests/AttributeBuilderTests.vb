@@ -1,10 +1,13 @@
+Imports System.Reflection
 Imports PELTALIN.DataAccessModule.ProtocolManagerDataAccess
+Imports PELTALIN.ProtocolManager.PMControls.ManagerControls
 Imports PELTALIN.ProtocolManager.PMElements
 Imports MB = PELTALIN.ProtocolManager.PMForms.Method.Method_Builder
 
 ''' <summary>
-''' The method and sample attribute builders of a method: codes typed into the Codes grids,
-''' checked after the method is saved and reloaded.
+''' The method and sample attribute builders of a method: codes typed into the Codes grids, and a
+''' calculation built with Edit Calculation on the Calculation tab. Each is checked after the
+''' method is saved and reloaded.
 ''' </summary>
 <Collection("Dialogs")>
 Public Class AttributeBuilderTests
@@ -37,6 +40,12 @@ Public Class AttributeBuilderTests
         answers.Add(Version("v1"))
         Return Run(Function() Method.NewMethod(), answers.ToArray)
     End Function
+
+    ''' <summary> Selects the row whose column holds the value, as a click on the row does. </summary>
+    Private Shared Sub SelectRow(ByVal grid As DataGridView, ByVal column As String, ByVal value As String)
+        grid.ClearSelection()
+        grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) value.Equals(r.Cells(column).Value)).Selected = True
+    End Sub
 
     ''' <summary> Clicks a builder's tab. </summary>
     Private Shared Function ShowTab(ByVal f As Form, ByVal name As String) As TabPage
@@ -83,6 +92,41 @@ Public Class AttributeBuilderTests
         Dim ann As PMDataSet.SampleAttributeCodeRow = saved.GetSampleAttributeRows.Single(Function(a) a.SampleAtt_FieldName = "Observer").GetSampleAttributeCodeRows.Single(Function(c) "A".Equals(c("SampleAttributeCode_Code")))
         Assert.Equal("Ann", ann.SampleAttributeCode_Text)
         Assert.True(ann.SampleAttributeCode_Active)
+    End Sub
+
+    <Fact>
+    Public Sub Calculation_BuiltWithEditCalculation_SavedWithMethod()
+        db.Connect()
+        Dim m As Guid = NewMethod(Nothing, "Length", "Width", "Area")
+        Dim shown As String = Nothing
+        Run(Function() Method.EditMethod(m),
+            Sub(f)
+                SelectRow(Find(Of DataGridView)(f, "dtgMethodAttributes"), "MethodAtt_FieldName", "Area")
+                Activate(CType(f, MB).pmcMethodAttributeManager.mnbMethodAttribute_Edit)
+                Click(f, "btnSaveAndClose")
+            End Sub,
+            Sub(f)
+                ShowTab(f, "tabCalculation")
+                Activate(Find(Of CalculationManager)(f, "pmcCalculationManager").mnbEditCalculation)
+                shown = Find(Of Label)(f, "lblEquation").Text
+                Click(f, "btnSaveAndClose")
+            End Sub,
+            Sub(f)
+                ' A double-click on a listed attribute puts it into the formula.
+                Dim fields As DataGridView = Find(Of DataGridView)(f, "dtgMethodAttributes")
+                Dim pick As Action(Of String) = Sub(name)
+                                                    SelectRow(fields, "MethodAtt_FieldName", name)
+                                                    GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(fields, New Object() {EventArgs.Empty})
+                                                End Sub
+                pick("Length")
+                ' A click after the inserted name puts the caret there (the first insertion leaves it at 0).
+                Find(Of TextBox)(f, "txtEquation").Select(Find(Of TextBox)(f, "txtEquation").TextLength, 0)
+                Click(f, "Multiply")
+                pick("Width")
+                Click(f, "btnSaveAndClose")
+            End Sub)
+        Assert.Equal("[MethodAttribute.Length]*[MethodAttribute.Width]", shown)
+        Assert.Equal(shown, Reload().Method.FindByMethod_GUID(m).GetMethodAttributeRows.Single(Function(a) a.MethodAtt_FieldName = "Area").MethodAtt_Calculation)
     End Sub
 
     Private Function Reload() As PMDataSet

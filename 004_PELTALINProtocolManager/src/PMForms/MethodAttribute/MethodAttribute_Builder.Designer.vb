@@ -53,6 +53,8 @@ Partial Class MethodAttribute_Builder
         Me.cboUnit = New System.Windows.Forms.ComboBox()
         Me.tabCodes = New System.Windows.Forms.TabPage()
         Me.pmcMethodAttributeCodesManager = New PELTALIN.ProtocolManager.PMControls.ManagerControls.MethodAttributeCodesManager()
+        Me.tabCalculation = New System.Windows.Forms.TabPage()
+        Me.pmcCalculationManager = New PELTALIN.ProtocolManager.PMControls.ManagerControls.CalculationManager()
         Me.tabDescription = New System.Windows.Forms.TabPage()
         Me.txtDescription = New System.Windows.Forms.TextBox()
         Me.ErrorImageList = New System.Windows.Forms.ImageList(Me.components)
@@ -74,6 +76,7 @@ Partial Class MethodAttribute_Builder
         CType(Me.nudValueLength, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.nudPrecision, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.tabCodes.SuspendLayout()
+        Me.tabCalculation.SuspendLayout()
         Me.tabDescription.SuspendLayout()
         Me.gbxInfo.SuspendLayout()
         Me.pnlMethodAttributeCaption.SuspendLayout()
@@ -102,6 +105,7 @@ Partial Class MethodAttribute_Builder
         '
         Me.tabcMethodAttribute.Controls.Add(Me.tabValueDefinition)
         Me.tabcMethodAttribute.Controls.Add(Me.tabCodes)
+        Me.tabcMethodAttribute.Controls.Add(Me.tabCalculation)
         Me.tabcMethodAttribute.Controls.Add(Me.tabDescription)
         Me.tabcMethodAttribute.Dock = System.Windows.Forms.DockStyle.Fill
         Me.tabcMethodAttribute.ImageList = Me.ErrorImageList
@@ -453,6 +457,25 @@ Partial Class MethodAttribute_Builder
         Me.pmcMethodAttributeCodesManager.Size = New System.Drawing.Size(511, 244)
         Me.pmcMethodAttributeCodesManager.TabIndex = 0
         '
+        'tabCalculation
+        '
+        Me.tabCalculation.Controls.Add(Me.pmcCalculationManager)
+        Me.tabCalculation.Location = New System.Drawing.Point(4, 26)
+        Me.tabCalculation.Name = "tabCalculation"
+        Me.tabCalculation.Padding = New System.Windows.Forms.Padding(3)
+        Me.tabCalculation.Size = New System.Drawing.Size(517, 250)
+        Me.tabCalculation.TabIndex = 3
+        Me.tabCalculation.Text = "Calculation"
+        Me.tabCalculation.UseVisualStyleBackColor = True
+        '
+        'pmcCalculationManager
+        '
+        Me.pmcCalculationManager.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.pmcCalculationManager.Location = New System.Drawing.Point(3, 3)
+        Me.pmcCalculationManager.Name = "pmcCalculationManager"
+        Me.pmcCalculationManager.Size = New System.Drawing.Size(511, 244)
+        Me.pmcCalculationManager.TabIndex = 0
+        '
         'tabDescription
         '
         Me.tabDescription.Controls.Add(Me.txtDescription)
@@ -585,6 +608,7 @@ Partial Class MethodAttribute_Builder
         CType(Me.nudValueLength, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.nudPrecision, System.ComponentModel.ISupportInitialize).EndInit()
         Me.tabCodes.ResumeLayout(False)
+        Me.tabCalculation.ResumeLayout(False)
         Me.tabDescription.ResumeLayout(False)
         Me.tabDescription.PerformLayout()
         Me.gbxInfo.ResumeLayout(False)
@@ -640,6 +664,8 @@ Partial Class MethodAttribute_Builder
     Friend WithEvents chkRollDown As System.Windows.Forms.CheckBox
     Friend WithEvents MethodAttributeBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents pmcMethodAttributeCodesManager As PELTALIN.ProtocolManager.PMControls.ManagerControls.MethodAttributeCodesManager
+    Friend WithEvents tabCalculation As System.Windows.Forms.TabPage
+    Friend WithEvents pmcCalculationManager As PELTALIN.ProtocolManager.PMControls.ManagerControls.CalculationManager
     Friend WithEvents pnlMethodAttributeCaption As System.Windows.Forms.Panel
     Friend WithEvents pnlMethodAttributeName As System.Windows.Forms.Panel
     Friend WithEvents ErrorImageList As System.Windows.Forms.ImageList

@@ -55,6 +55,8 @@ Namespace PMForms.MethodAttribute
                 ' The codes tab is keyed by the attribute GUID, so it works with the same
                 ' attribute as the rest of the form.
                 pmcMethodAttributeCodesManager.SetMethodAttribute_GUID(_MethodAttributeDataRow.MethodAtt_GUID)
+                ' The Calculation tab's Edit Calculation works on this attribute.
+                pmcCalculationManager.SetAttributeGUID(_MethodAttributeDataRow.MethodAtt_GUID)
             Catch ex As Exception
                 ' An exception is logged and the form is still constructed, possibly with no row
                 ' assigned.
@@ -84,6 +86,7 @@ Namespace PMForms.MethodAttribute
                 End If
                 MethodAttributeBindingSource.Filter = DataViewTools.GetFilterStringByGuid("MethodAtt_GUID", _MethodAttributeDataRow.MethodAtt_GUID)
                 pmcMethodAttributeCodesManager.SetMethodAttribute_GUID(_MethodAttributeDataRow.MethodAtt_GUID)
+                pmcCalculationManager.SetAttributeGUID(_MethodAttributeDataRow.MethodAtt_GUID)
             Catch ex As Exception
                 ErrorModule.ExceptionHandling.LogExceptionInFormNew(ex, False)
             End Try

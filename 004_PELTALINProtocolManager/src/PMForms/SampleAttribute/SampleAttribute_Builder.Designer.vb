@@ -52,6 +52,8 @@ Partial Class SampleAttribute_Builder
         Me.cboUnit = New System.Windows.Forms.ComboBox
         Me.tabCodes = New System.Windows.Forms.TabPage
         Me.pmcSampleAttributeCodeManager = New PELTALIN.ProtocolManager.PMControls.ManagerControls.SampleAttributeCodeManager
+        Me.tabCalculation = New System.Windows.Forms.TabPage
+        Me.pmcCalculationManager = New PELTALIN.ProtocolManager.PMControls.ManagerControls.CalculationManager
         Me.tabDescription = New System.Windows.Forms.TabPage
         Me.txtDescription = New System.Windows.Forms.TextBox
         Me.ErrorImageList = New System.Windows.Forms.ImageList(Me.components)
@@ -73,6 +75,7 @@ Partial Class SampleAttribute_Builder
         CType(Me.nudValueLength, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.nudPrecision, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.tabCodes.SuspendLayout()
+        Me.tabCalculation.SuspendLayout()
         Me.tabDescription.SuspendLayout()
         Me.gbxInfo.SuspendLayout()
         Me.pnlSampleAttributeCaption.SuspendLayout()
@@ -101,6 +104,7 @@ Partial Class SampleAttribute_Builder
         '
         Me.tabcSampleAttribute.Controls.Add(Me.tabValueDefinition)
         Me.tabcSampleAttribute.Controls.Add(Me.tabCodes)
+        Me.tabcSampleAttribute.Controls.Add(Me.tabCalculation)
         Me.tabcSampleAttribute.Controls.Add(Me.tabDescription)
         Me.tabcSampleAttribute.Dock = System.Windows.Forms.DockStyle.Fill
         Me.tabcSampleAttribute.ImageList = Me.ErrorImageList
@@ -456,6 +460,25 @@ Partial Class SampleAttribute_Builder
         Me.pmcSampleAttributeCodeManager.Size = New System.Drawing.Size(462, 243)
         Me.pmcSampleAttributeCodeManager.TabIndex = 0
         '
+        'tabCalculation
+        '
+        Me.tabCalculation.Controls.Add(Me.pmcCalculationManager)
+        Me.tabCalculation.Location = New System.Drawing.Point(4, 26)
+        Me.tabCalculation.Name = "tabCalculation"
+        Me.tabCalculation.Padding = New System.Windows.Forms.Padding(3)
+        Me.tabCalculation.Size = New System.Drawing.Size(468, 249)
+        Me.tabCalculation.TabIndex = 3
+        Me.tabCalculation.Text = "Calculation"
+        Me.tabCalculation.UseVisualStyleBackColor = True
+        '
+        'pmcCalculationManager
+        '
+        Me.pmcCalculationManager.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.pmcCalculationManager.Location = New System.Drawing.Point(3, 3)
+        Me.pmcCalculationManager.Name = "pmcCalculationManager"
+        Me.pmcCalculationManager.Size = New System.Drawing.Size(462, 243)
+        Me.pmcCalculationManager.TabIndex = 0
+        '
         'tabDescription
         '
         Me.tabDescription.BackColor = System.Drawing.SystemColors.AppWorkspace
@@ -589,6 +612,7 @@ Partial Class SampleAttribute_Builder
         CType(Me.nudValueLength, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.nudPrecision, System.ComponentModel.ISupportInitialize).EndInit()
         Me.tabCodes.ResumeLayout(False)
+        Me.tabCalculation.ResumeLayout(False)
         Me.tabDescription.ResumeLayout(False)
         Me.tabDescription.PerformLayout()
         Me.gbxInfo.ResumeLayout(False)
@@ -641,6 +665,8 @@ Partial Class SampleAttribute_Builder
     Friend WithEvents cboUnit As System.Windows.Forms.ComboBox
     Friend WithEvents tabCodes As System.Windows.Forms.TabPage
     Friend WithEvents pmcSampleAttributeCodeManager As PELTALIN.ProtocolManager.PMControls.ManagerControls.SampleAttributeCodeManager
+    Friend WithEvents tabCalculation As System.Windows.Forms.TabPage
+    Friend WithEvents pmcCalculationManager As PELTALIN.ProtocolManager.PMControls.ManagerControls.CalculationManager
     Friend WithEvents tabDescription As System.Windows.Forms.TabPage
     Friend WithEvents txtDescription As System.Windows.Forms.TextBox
 End Class

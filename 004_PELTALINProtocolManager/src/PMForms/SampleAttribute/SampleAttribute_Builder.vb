@@ -65,6 +65,8 @@ Public Class SampleAttribute_Builder
             SampleAttributeBindingSource.Filter = Utilities.DataViewTools.GetFilterStringByGuid("SampleAtt_GUID", _SampleAttributeDataRow.SampleAtt_GUID)
             ' Limits the code manager to codes belonging to this attribute.
             pmcSampleAttributeCodeManager.SetSampleAttribute_GUID(_SampleAttributeDataRow.SampleAtt_GUID)
+            ' The Calculation tab's Edit Calculation works on this attribute.
+            pmcCalculationManager.SetAttributeGUID(_SampleAttributeDataRow.SampleAtt_GUID)
         Catch ex As Exception
             ErrorModule.ExceptionHandling.LogExceptionInFormNew(ex, False)
         End Try
@@ -98,6 +100,7 @@ Public Class SampleAttribute_Builder
             ' control shows and edits this attribute.
             SampleAttributeBindingSource.Filter = Utilities.DataViewTools.GetFilterStringByGuid("SampleAtt_GUID", _SampleAttributeDataRow.SampleAtt_GUID)
             pmcSampleAttributeCodeManager.SetSampleAttribute_GUID(_SampleAttributeDataRow.SampleAtt_GUID)
+            pmcCalculationManager.SetAttributeGUID(_SampleAttributeDataRow.SampleAtt_GUID)
         Catch ex As Exception
             ErrorModule.ExceptionHandling.LogExceptionInFormNew(ex, False)
         End Try
@@ -282,8 +285,8 @@ Public Class SampleAttribute_Builder
                         Case .SampleAtt_AllowNullColumn.ColumnName
                             SampleAttributeErrorProvider.SetError(chkAllowNull, _SampleAttributeDataRow.GetColumnError(CurrentColumn))
 
-                        ' Calculation, method GUID and order have no control on this form, so they
-                        ' get no icon.
+                        ' Method GUID and order have no control on this form, and the calculation is
+                        ' edited in its own builder from the Calculation tab, so they get no icon.
                         Case .SampleAtt_CalculationColumn.ColumnName
 
                         Case .SampleAtt_CaptionColumn.ColumnName
