@@ -51,14 +51,7 @@ Public Class JobsTests
 
     Private Function NewProtocol(ByVal name As String, ByVal ParamArray methods() As Guid) As Guid
         Dim p As Guid = Run(Function() Protocol.NewProtocol(), Build(name), Version(name & " v1"))
-        Run(Function() Protocol.EditMethodsInProtocol(p),
-            Sub(f)
-                Dim list As CheckedListBox = Find(Of CheckedListBox)(f, "clbItems")
-                For Each m As Guid In methods
-                    list.SetItemChecked(list.Items.IndexOf(DS.Method.FindByMethod_GUID(m).Method_Name), True)
-                Next
-                Click(f, "btnOK")
-            End Sub)
+        Run(Function() Protocol.EditMethodsInProtocol(p), Tick(methods.Select(Function(m) DS.Method.FindByMethod_GUID(m).Method_Name).ToArray))
         Return p
     End Function
 

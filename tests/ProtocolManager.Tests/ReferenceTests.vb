@@ -70,11 +70,7 @@ Public Class ReferenceTests
                 Activate(CType(f, MB).pmcMethodReferenceManager.mnbSelectReferences)
                 Click(f, "btnSaveAndClose")
             End Sub,
-            Sub(f)
-                Dim list As CheckedListBox = Find(Of CheckedListBox)(f, "clbItems")
-                list.SetItemChecked(list.Items.IndexOf("Journal: Jones 2001"), True)
-                Click(f, "btnOK")
-            End Sub)
+            Tick("Journal: Jones 2001"))
         Assert.Equal(journal.Journal_GUID, Reload().Method.FindByMethod_GUID(m).GetMM_Method_ReferenceRows.Single.MM_Reference_GUID)
         Assert.True(Run(Function() ReferenceJournal.DeleteReferenceJournal(journal.Journal_GUID), Yes))
         Assert.True(Run(Function() ReferenceWebsite.DeleteReferenceWebsite(site), Yes))

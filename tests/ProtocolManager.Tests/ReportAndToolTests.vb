@@ -20,17 +20,6 @@ Public Class ReportAndToolTests
         db = fixture
     End Sub
 
-    ''' <summary> The selector dialogs: tick the named items and press OK. </summary>
-    Private Shared Function Tick(ByVal ParamArray names() As String) As Action(Of Form)
-        Return Sub(f)
-                   Dim list As CheckedListBox = Find(Of CheckedListBox)(f, "clbItems")
-                   For Each name As String In names
-                       list.SetItemChecked(list.Items.IndexOf(name), True)
-                   Next
-                   Click(f, "btnOK")
-               End Sub
-    End Function
-
     ''' <summary> A fresh file name in the temp folder; the caller deletes it. </summary>
     Private Shared Function TempFile() As String
         Return IO.Path.Combine(IO.Path.GetTempPath, "pmreport_" & Guid.NewGuid.ToString("N") & ".rtf")

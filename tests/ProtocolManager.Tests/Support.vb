@@ -152,6 +152,17 @@ Public Module Ui
                End Sub
     End Function
 
+    ''' <summary> The selector dialogs: tick the named items and press OK. </summary>
+    Public Function Tick(ByVal ParamArray names() As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim list As CheckedListBox = Find(Of CheckedListBox)(f, "clbItems")
+                   For Each name As String In names
+                       list.SetItemChecked(list.Items.IndexOf(name), True)
+                   Next
+                   Click(f, "btnOK")
+               End Sub
+    End Function
+
     ''' <summary> A file dialog: type the full path as the file name and press its Save/Open button. </summary>
     Public Function FileName(ByVal path As String) As Action(Of Form)
         Return Sub(f)
