@@ -55,43 +55,58 @@ Public Class AttributeBuilderTests
         Return page
     End Function
 
+    ''' <summary> The leftmost column a grid shows. </summary>
+    Private Shared Function FirstShown(ByVal grid As DataGridView) As DataGridViewColumn
+        Return grid.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).First
+    End Function
+
     ''' <summary>
-    ''' An attribute builder's Codes tab: clicks the grid's new row, types the code and its text
-    ''' into the row the grid then stands on, clicks the first row (which commits the typed one)
-    ''' and saves.
+    ''' An attribute builder's Codes tab as a user fills it: for each code a click on the first cell
+    ''' of the grid's new row, then the code, Tab, the text and Enter, each typed where the grid
+    ''' stands; then Save &amp; Close.
     ''' </summary>
-    Private Shared Function TypeCode(ByVal table As String, ByVal ParamArray values() As String) As Action(Of Form)
+    Private Shared Function TypeCodes(ByVal grid As String, ByVal ParamArray typed() As String) As Action(Of Form)
         Return Sub(f)
-                   Dim grid As DataGridView = Find(Of DataGridView)(ShowTab(f, "tabCodes"), "dtg" & table & "s")
-                   grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(table & "_Code")
-                   For i As Integer = 0 To 1
-                       grid.CurrentCell = grid.CurrentRow.Cells(table & {"_Code", "_Text"}(i))
-                       grid.BeginEdit(True)
-                       grid.EditingControl.Text = values(i)
-                       grid.EndEdit()
+                   Dim codes As DataGridView = Find(Of DataGridView)(ShowTab(f, "tabCodes"), grid)
+                   For i As Integer = 0 To typed.Length - 1
+                       If i Mod 2 = 0 Then codes.CurrentCell = codes.Rows(codes.NewRowIndex).Cells(FirstShown(codes).Index)
+                       codes.BeginEdit(True)
+                       codes.EditingControl.Text = typed(i)
+                       GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(codes, New Object() {If(i Mod 2 = 0, Keys.Tab, Keys.Enter)})
                    Next
-                   grid.CurrentCell = grid.Rows(0).Cells(table & "_Code")
                    Click(f, "btnSaveAndClose")
                End Sub
     End Function
 
     <Fact>
-    Public Sub Codes_TypedIntoMethodAndSampleAttributeGrids_SavedWithMethod()
+    Public Sub Codes_TypedIntoMethodAndSampleAttributeGrids_SavedAsTyped()
         Dim ds As PMDataSet = db.Connect().DataSet
         Dim m As Guid = NewMethod("Observer", "Cond")
         ' The attribute builders as the method builder's Edit buttons open them; then the method is saved.
         Run(Function() MethodAttribute.EditMethodAttribute(m, ds.Method.FindByMethod_GUID(m).GetMethodAttributeRows.Single.MethodAtt_GUID),
-            TypeCode("MethodAttributeCode", "G", "Good"))
+            TypeCodes("dtgMethodAttributeCodes", "G", "Good", "P", "Poor"))
         Run(Function() SampleAttribute.EditSampleAttribute(m, ds.Method.FindByMethod_GUID(m).GetSampleAttributeRows.Single(Function(a) a.SampleAtt_FieldName = "Observer").SampleAtt_GUID),
-            TypeCode("SampleAttributeCode", "A", "Ann"))
+            TypeCodes("dtgSampleAttributeCodes", "A", "Ann"))
         Run(Function() Method.EditMethod(m), Sub(f) Click(f, "btnSaveAndClose"))
         Dim saved As PMDataSet.MethodRow = Reload().Method.FindByMethod_GUID(m)
-        Dim good As PMDataSet.MethodAttributeCodeRow = saved.GetMethodAttributeRows.Single.GetMethodAttributeCodeRows.Single(Function(c) "G".Equals(c("MethodAttributeCode_Code")))
-        Assert.Equal("Good", good.MethodAttributeCode_Text)
-        Assert.True(good.MethodAttributeCode_Active)
-        Dim ann As PMDataSet.SampleAttributeCodeRow = saved.GetSampleAttributeRows.Single(Function(a) a.SampleAtt_FieldName = "Observer").GetSampleAttributeCodeRows.Single(Function(c) "A".Equals(c("SampleAttributeCode_Code")))
-        Assert.Equal("Ann", ann.SampleAttributeCode_Text)
-        Assert.True(ann.SampleAttributeCode_Active)
+        Assert.Equal({"G Good True", "P Poor True"}, saved.GetMethodAttributeRows.Single.GetMethodAttributeCodeRows.Select(Function(c) c("MethodAttributeCode_Code").ToString & " " & c("MethodAttributeCode_Text").ToString & " " & c("MethodAttributeCode_Active").ToString).OrderBy(Function(c) c))
+        Assert.Equal({"A Ann True"}, saved.GetSampleAttributeRows.Single(Function(a) a.SampleAtt_FieldName = "Observer").GetSampleAttributeCodeRows.Select(Function(c) c("SampleAttributeCode_Code").ToString & " " & c("SampleAttributeCode_Text").ToString & " " & c("SampleAttributeCode_Active").ToString))
+    End Sub
+
+    <Fact>
+    Public Sub MethodBuilder_AttributeGridShownFormatted_LookUpShowsName()
+        db.Connect()
+        Dim m As Guid = NewMethod(Nothing, "Depth")
+        Run(Function() Method.EditMethod(m),
+            Sub(f)
+                ' The grid was formatted before its tab is first shown here.
+                Dim grid As DataGridView = Find(Of DataGridView)(ShowTab(f, "tabMethodAttributes"), "dtgMethodAttributes")
+                Assert.Equal("MethodAtt_FieldName", FirstShown(grid).Name)
+                Dim shown As IEnumerable(Of String) = grid.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).Select(Function(c) CStr(grid.Rows(0).Cells(c.Index).FormattedValue))
+                Assert.DoesNotContain(shown, Function(v) Guid.TryParse(v, Nothing))
+                Assert.Equal("Decimal number", grid.Rows(0).Cells("MethodAtt_DataType_GUID").FormattedValue)
+                Click(f, "btnSaveAndClose")
+            End Sub)
     End Sub
 
     <Fact>

@@ -29,6 +29,16 @@ Public MustInherit Class DataGridView_Helpers
         ' reach this Catch.
         Try
 
+            ' Mono rebinds a grid when its window is made, the first time it is shown, and remakes
+            ' the columns it generated; the window is made now, so the formatting below stays. A grid
+            ' whose window was made hidden lays out its scroll bars again when it is shown.
+            If Not DataGrid.IsHandleCreated Then
+                Dim GridWindow As IntPtr = DataGrid.Handle
+                AddHandler DataGrid.VisibleChanged, Sub(sender As Object, e As EventArgs) CType(sender, Control).PerformLayout()
+            End If
+            RemoveHandler DataGrid.CellFormatting, AddressOf ShowLookupText
+            AddHandler DataGrid.CellFormatting, AddressOf ShowLookupText
+
             Select Case TableName
                 Case Is = "Program"
                     FormatProgramGrid(DataGrid)
@@ -66,6 +76,21 @@ Public MustInherit Class DataGridView_Helpers
             'log error
             LogExceptionInFunction(ex, False)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' A look-up combo cell shows the DisplayMember of the look-up row whose ValueMember holds the
+    ''' cell's value, as .NET draws it; Mono's combo cell shows the value itself.
+    ''' </summary>
+    Private Shared Sub ShowLookupText(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs)
+        Dim LookupColumn As DataGridViewComboBoxColumn = TryCast(CType(sender, DataGridView).Columns(e.ColumnIndex), DataGridViewComboBoxColumn)
+        If LookupColumn Is Nothing OrElse Not TypeOf LookupColumn.DataSource Is DataTable OrElse e.Value Is Nothing Then Return
+        For Each LookupRow As DataRow In CType(LookupColumn.DataSource, DataTable).Rows
+            If e.Value.Equals(LookupRow(LookupColumn.ValueMember)) Then
+                e.Value = LookupRow(LookupColumn.DisplayMember)
+                e.FormattingApplied = True
+            End If
+        Next
     End Sub
 
     ''' <summary>

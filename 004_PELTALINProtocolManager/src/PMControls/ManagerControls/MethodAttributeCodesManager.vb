@@ -63,6 +63,28 @@ Public Class MethodAttributeCodesManager
 
   End Sub
 
+  Private Sub dtgMethodAttributeCodes_RowLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgMethodAttributeCodes.RowLeave
+
+    Try
+
+      ' Mono's grid leaves a new code pending when the user leaves its row, and cancels it when the
+      ' user enters the grid's new row again. A code typed in is committed here, as .NET commits a row
+      ' that is left, without telling the grid, which would add a second row for it.
+      If e.RowIndex >= 0 AndAlso e.RowIndex < MethodAttributeCodeBindingSource.Count Then
+        Dim LeftCode As DataRowView = CType(MethodAttributeCodeBindingSource(e.RowIndex), DataRowView)
+        If LeftCode.IsNew AndAlso IsTyped(LeftCode) Then
+          MethodAttributeCodeBindingSource.RaiseListChangedEvents = False
+          MethodAttributeCodeBindingSource.EndEdit()
+          MethodAttributeCodeBindingSource.RaiseListChangedEvents = True
+        End If
+      End If
+
+    Catch ex As Exception
+      ErrorModule.ExceptionHandling.LogExceptionInHandler(ex, False)
+    End Try
+
+  End Sub
+
 #End Region
 
 #Region "Menu Events"
@@ -195,6 +217,15 @@ Public Class MethodAttributeCodesManager
 
   End Function
 
+  ''' <summary>
+  ''' True when a code, text or description was typed into the code.
+  ''' </summary>
+  Private Shared Function IsTyped(ByVal Code As DataRowView) As Boolean
+
+    Return Not (IsDBNull(Code("MethodAttributeCode_Code")) AndAlso IsDBNull(Code("MethodAttributeCode_Text")) AndAlso IsDBNull(Code("MethodAttributeCode_Description")))
+
+  End Function
+
   Public Sub EndEdit()
 
     Try
@@ -208,6 +239,17 @@ Public Class MethodAttributeCodesManager
         Next
 
       End Using
+
+      ' Entering the grid's new row makes Mono's grid add a row and commit it untouched, which .NET
+      ' never commits: a new code that nothing was typed into is not kept, nor the grid's new row. The
+      ' grid takes no new row meanwhile, as Mono's grid adds and commits one on each change.
+      dtgMethodAttributeCodes.AllowUserToAddRows = False
+      MethodAttributeCodeBindingSource.EndEdit()
+      For Each UntouchedCode As DataRow In My.Application.CurrentProtocolManagerDataInstance.DataSet.MethodAttributeCode.Select( _
+        "(" & MethodAttributeCodeBindingSource.Filter & ") AND MethodAttributeCode_Code IS NULL AND MethodAttributeCode_Text IS NULL AND MethodAttributeCode_Description IS NULL", "", DataViewRowState.Added)
+        UntouchedCode.Delete()
+      Next
+      dtgMethodAttributeCodes.AllowUserToAddRows = True
 
     Catch ex As Exception
       ErrorModule.ExceptionHandling.LogExceptionInFunction(ex, False)

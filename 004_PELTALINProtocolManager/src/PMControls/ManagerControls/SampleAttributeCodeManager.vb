@@ -44,6 +44,23 @@ Public Class SampleAttributeCodeManager
       ErrorModule.ExceptionHandling.LogExceptionInHandler(ex, False)
     End Try
   End Sub
+  Private Sub dtgSampleAttributeCodes_RowLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgSampleAttributeCodes.RowLeave
+    Try
+      ' Mono's grid leaves a new code pending when the user leaves its row, and cancels it when the
+      ' user enters the grid's new row again. A code typed in is committed here, as .NET commits a row
+      ' that is left, without telling the grid, which would add a second row for it.
+      If e.RowIndex >= 0 AndAlso e.RowIndex < Me.SampleAttributeCodeBindingSource.Count Then
+        Dim LeftCode As DataRowView = CType(Me.SampleAttributeCodeBindingSource(e.RowIndex), DataRowView)
+        If LeftCode.IsNew AndAlso IsTyped(LeftCode) Then
+          Me.SampleAttributeCodeBindingSource.RaiseListChangedEvents = False
+          Me.SampleAttributeCodeBindingSource.EndEdit()
+          Me.SampleAttributeCodeBindingSource.RaiseListChangedEvents = True
+        End If
+      End If
+    Catch ex As Exception
+      ErrorModule.ExceptionHandling.LogExceptionInHandler(ex, False)
+    End Try
+  End Sub
 #End Region
 
 #Region "Menu Events"
@@ -123,6 +140,13 @@ Public Class SampleAttributeCodeManager
   End Function
 
   ''' <summary>
+  ''' True when a code, text or description was typed into the code.
+  ''' </summary>
+  Private Shared Function IsTyped(ByVal Code As DataRowView) As Boolean
+    Return Not (IsDBNull(Code("SampleAttributeCode_Code")) AndAlso IsDBNull(Code("SampleAttributeCode_Text")) AndAlso IsDBNull(Code("SampleAttributeCode_Description")))
+  End Function
+
+  ''' <summary>
   ''' This commits pending edits on every current row of this attribute, not just the grid's current
   ''' row. Rows outside the filter are left as they are.
   ''' </summary>
@@ -133,6 +157,15 @@ Public Class SampleAttributeCodeManager
           drv.Row.EndEdit()
         Next
       End Using
+      ' Entering the grid's new row makes Mono's grid add a row and commit it untouched, which .NET
+      ' never commits: a new code that nothing was typed into is not kept, nor the grid's new row. The
+      ' grid takes no new row meanwhile, as Mono's grid adds and commits one on each change.
+      Me.dtgSampleAttributeCodes.AllowUserToAddRows = False
+      Me.SampleAttributeCodeBindingSource.EndEdit()
+      For Each UntouchedCode As DataRow In My.Application.CurrentProtocolManagerDataInstance.DataSet.SampleAttributeCode.Select("(" & SampleAttributeCodeBindingSource.Filter & ") AND SampleAttributeCode_Code IS NULL AND SampleAttributeCode_Text IS NULL AND SampleAttributeCode_Description IS NULL", "", DataViewRowState.Added)
+        UntouchedCode.Delete()
+      Next
+      Me.dtgSampleAttributeCodes.AllowUserToAddRows = True
     Catch ex As Exception
       ErrorModule.ExceptionHandling.LogExceptionInFunction(ex, False)
     End Try
