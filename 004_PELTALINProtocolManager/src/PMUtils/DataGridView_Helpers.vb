@@ -89,6 +89,7 @@ Public MustInherit Class DataGridView_Helpers
             If e.Value.Equals(LookupRow(LookupColumn.ValueMember)) Then
                 e.Value = LookupRow(LookupColumn.DisplayMember)
                 e.FormattingApplied = True
+                Exit For
             End If
         Next
     End Sub

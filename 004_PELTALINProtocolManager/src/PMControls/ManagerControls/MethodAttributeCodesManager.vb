@@ -230,25 +230,23 @@ Public Class MethodAttributeCodesManager
 
     Try
 
+      ' Entering the grid's new row makes Mono's grid add a row and commit it untouched, which .NET
+      ' never commits: a new code that nothing was typed into is not kept, nor the grid's new row. The
+      ' grid takes no new row meanwhile, as Mono's grid adds and commits one on each change.
+      dtgMethodAttributeCodes.AllowUserToAddRows = False
+      MethodAttributeCodeBindingSource.EndEdit()
+
       ' Commits pending edits on every non-deleted code of this attribute, including rows not
       ' shown in the grid.
       Using ActiveCodes As New DataView(My.Application.CurrentProtocolManagerDataInstance.DataSet.MethodAttributeCode, MethodAttributeCodeBindingSource.Filter, "", DataViewRowState.CurrentRows)
 
         For Each drv As DataRowView In ActiveCodes
           drv.Row.EndEdit()
+          If drv.Row.RowState = DataRowState.Added AndAlso Not IsTyped(drv) Then drv.Row.Delete()
         Next
 
       End Using
 
-      ' Entering the grid's new row makes Mono's grid add a row and commit it untouched, which .NET
-      ' never commits: a new code that nothing was typed into is not kept, nor the grid's new row. The
-      ' grid takes no new row meanwhile, as Mono's grid adds and commits one on each change.
-      dtgMethodAttributeCodes.AllowUserToAddRows = False
-      MethodAttributeCodeBindingSource.EndEdit()
-      For Each UntouchedCode As DataRow In My.Application.CurrentProtocolManagerDataInstance.DataSet.MethodAttributeCode.Select( _
-        "(" & MethodAttributeCodeBindingSource.Filter & ") AND MethodAttributeCode_Code IS NULL AND MethodAttributeCode_Text IS NULL AND MethodAttributeCode_Description IS NULL", "", DataViewRowState.Added)
-        UntouchedCode.Delete()
-      Next
       dtgMethodAttributeCodes.AllowUserToAddRows = True
 
     Catch ex As Exception

@@ -152,19 +152,17 @@ Public Class SampleAttributeCodeManager
   ''' </summary>
   Public Sub EndEdit()
     Try
-      Using dv As New DataView(My.Application.CurrentProtocolManagerDataInstance.DataSet.SampleAttributeCode, SampleAttributeCodeBindingSource.Filter, "", DataViewRowState.CurrentRows)
-        For Each drv As DataRowView In dv
-          drv.Row.EndEdit()
-        Next
-      End Using
       ' Entering the grid's new row makes Mono's grid add a row and commit it untouched, which .NET
       ' never commits: a new code that nothing was typed into is not kept, nor the grid's new row. The
       ' grid takes no new row meanwhile, as Mono's grid adds and commits one on each change.
       Me.dtgSampleAttributeCodes.AllowUserToAddRows = False
       Me.SampleAttributeCodeBindingSource.EndEdit()
-      For Each UntouchedCode As DataRow In My.Application.CurrentProtocolManagerDataInstance.DataSet.SampleAttributeCode.Select("(" & SampleAttributeCodeBindingSource.Filter & ") AND SampleAttributeCode_Code IS NULL AND SampleAttributeCode_Text IS NULL AND SampleAttributeCode_Description IS NULL", "", DataViewRowState.Added)
-        UntouchedCode.Delete()
-      Next
+      Using dv As New DataView(My.Application.CurrentProtocolManagerDataInstance.DataSet.SampleAttributeCode, SampleAttributeCodeBindingSource.Filter, "", DataViewRowState.CurrentRows)
+        For Each drv As DataRowView In dv
+          drv.Row.EndEdit()
+          If drv.Row.RowState = DataRowState.Added AndAlso Not IsTyped(drv) Then drv.Row.Delete()
+        Next
+      End Using
       Me.dtgSampleAttributeCodes.AllowUserToAddRows = True
     Catch ex As Exception
       ErrorModule.ExceptionHandling.LogExceptionInFunction(ex, False)
