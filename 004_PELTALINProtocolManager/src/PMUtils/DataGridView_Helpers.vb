@@ -1584,7 +1584,7 @@ Public MustInherit Class DataGridView_Helpers
             End With
             gridCol = Nothing
 
-            gridCol = DataGrid.Columns(DataTable.WebSite_DateViewedColumn.ColumnName)
+            gridCol = DataGrid.Columns(DataTable.WebSite_DateColumn.ColumnName)
             With gridCol
                 .HeaderText = "Date"
                 .DisplayIndex = 7
