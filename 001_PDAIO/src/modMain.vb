@@ -362,10 +362,11 @@ Module modMain
                             ' mapped first. For example varchar becomes NVarChar and char
                             ' becomes NChar.
                             .Append("""" & Get_SqlDbType(dvRow("TYPE_NAME")).ToString & """")
-                            ' Only NVarChar gets a length, taken from PRECISION. That includes
-                            ' mapped varchar columns. For example PRECISION 50 gives
-                            ' NVarChar(50).
-                            If (Get_SqlDbType(dvRow("TYPE_NAME")).ToString.ToLower Like "nvarchar") Then
+                            ' Only NVarChar and NChar get a length, taken from PRECISION. That
+                            ' includes mapped varchar and char columns. For example PRECISION 50
+                            ' gives NVarChar(50).
+                            If (Get_SqlDbType(dvRow("TYPE_NAME")).ToString.ToLower Like "nvarchar") _
+                               Or (Get_SqlDbType(dvRow("TYPE_NAME")).ToString.ToLower Like "nchar") Then
                                 .Append("(" & dvRow("PRECISION") & ")")
                             End If
 
@@ -737,11 +738,14 @@ Module modMain
 
             ' Open an XML Reader on the file.
             Dim XmlFileReader As New XmlTextReader(fs)
-            ' With no resolver, external references in the transfer file are not fetched.
-            XmlFileReader.XmlResolver = Nothing
-            ds = New DataSet()
-            ds.ReadXml(XmlFileReader)
-            XmlFileReader.Close()
+            Try
+                ' With no resolver, external references in the transfer file are not fetched.
+                XmlFileReader.XmlResolver = Nothing
+                ds = New DataSet()
+                ds.ReadXml(XmlFileReader)
+            Finally
+                XmlFileReader.Close()
+            End Try
 
         Catch exSql As SqlCeException
             LogWriter.AppendError("ReadXML", exSql)
@@ -771,8 +775,15 @@ Module modMain
             Dim fs As New FileStream(xmlfile, FileMode.Create, FileAccess.Write)
             Dim XmlFileReader As New XmlTextWriter(fs, System.Text.Encoding.Unicode)
 
-            ds.WriteXml(XmlFileReader, XmlWriteMode.WriteSchema)
-            XmlFileReader.Close()
+            Try
+                ds.WriteXml(XmlFileReader, XmlWriteMode.WriteSchema)
+            Finally
+                Try
+                    XmlFileReader.Close()
+                Finally
+                    fs.Close()
+                End Try
+            End Try
 
         Catch exSql As SqlCeException
             LogWriter.AppendError("WriteXML", exSql)
