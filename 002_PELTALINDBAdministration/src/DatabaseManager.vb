@@ -36,8 +36,8 @@ Partial Public Class DatabaseManager
         Server
         Databases
         Database
-        Users
         User
+        Users
     End Enum
 #End Region
 
@@ -400,18 +400,18 @@ Partial Public Class DatabaseManager
 #End Region
 
     ''' <summary>
-    ''' The restore form is built from _ServerLogin's server information, which is the most recently
-    ''' connected server. The tree refresh below uses the selected node's server instead. Any dialog
-    ''' result other than Cancel rebuilds the server node.
+    ''' The restore form is built from the selected node's server information, which the tree
+    ''' refresh below also uses. Any dialog result other than Cancel rebuilds the server node.
     ''' </summary>
     Private Sub mnbDatabaseRestore_Activate(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnbDatabaseRestore.Activate
-        Dim tmpdbRestoreForm As New WinForms.DatabaseRestore(_ServerLogin.SQLServerInformation)
+        Dim tmpdbRestoreForm As WinForms.DatabaseRestore
         Try
             If IsNothing(trvServerExplorer.SelectedNode) Then
                 MsgBox("No server selected")
             Else
                 If TypeOf trvServerExplorer.SelectedNode Is ServerTreeNode Then
                     Dim tmpServerInformation As SQLServerTools.SqlServerInfoObject = DirectCast(trvServerExplorer.SelectedNode, ServerTreeNode).SqlServerInformation
+                    tmpdbRestoreForm = New WinForms.DatabaseRestore(tmpServerInformation)
                     If tmpdbRestoreForm.ShowDialog() <> Windows.Forms.DialogResult.Cancel Then
                         trvServerExplorer.SelectedNode.Remove()
                         AddServerNode(_ServerLogin.SQLServerInformation.UserID, tmpServerInformation)
@@ -643,7 +643,7 @@ Partial Public Class DatabaseManager
                 System.Windows.Forms.MessageBox.Show("There is no database selected to delete a user." & System.Environment.NewLine & "Please select a database in the tree view and try again.", "No Database Selected", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information)
             End If
         Catch ex As Exception
-
+            ExceptionHandling.LogExceptionInHandler(ex)
         End Try
     End Sub
 
@@ -948,6 +948,7 @@ Partial Public Class DatabaseManager
                 System.Windows.Forms.MessageBox.Show("There is no database selected to export ." & System.Environment.NewLine & "Please select a database in the tree view and try again.", "No Database Selected", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information)
             End If
         Catch ex As Exception
+            _LoadingList = False
             ExceptionHandling.LogExceptionInHandler(ex)
         End Try
     End Sub
@@ -993,6 +994,7 @@ Partial Public Class DatabaseManager
                 System.Windows.Forms.MessageBox.Show("There is no database selected to import data to." & System.Environment.NewLine & "Please select a database in the tree view and try again.", "No Database Selected", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information)
             End If
         Catch ex As Exception
+            _LoadingList = False
             ExceptionHandling.LogExceptionInHandler(ex)
         End Try
     End Sub
