@@ -37,13 +37,15 @@ Public Class DatabaseTreeNode
 
     Public Function CompareTo(ByVal other As DatabaseTreeNode) As Integer Implements System.IComparable(Of PELTALIN.DBAdministration.ExtendedTreeNodes.DatabaseTreeNode).CompareTo
         Try
-            ' While Text still holds the database name, equal names on different servers also
-            ' compare as 0 through String.Compare.
+            ' While Text still holds the database name, equal names on different servers are
+            ' ordered by server name.
             If (other.DatabaseInfoObject.DatabaseName = Me.DatabaseInfoObject.DatabaseName) And _
                (other.DatabaseInfoObject.ServerName = Me.DatabaseInfoObject.ServerName) Then
                 Return 0
             Else
-                Return String.Compare(Me.Text, other.Text)
+                Dim result As Integer = String.Compare(Me.Text, other.Text)
+                If result = 0 Then result = String.Compare(Me.DatabaseInfoObject.ServerName, other.DatabaseInfoObject.ServerName)
+                Return result
             End If
         Catch ex As Exception
             ' A failed comparison is logged and returns 0.
