@@ -32,6 +32,8 @@ Public Class PM75Translator
     ''' saved in one UpdateEntireDataset call.
     ''' </summary>
     Private _DestinationPMDataInstance As PMDataInstance
+    ' Set when filling or translating logs an exception; nothing is saved for that run.
+    Private _ImportFailed As Boolean
 
 #End Region
 
@@ -102,10 +104,14 @@ Public Class PM75Translator
                 ' translation then use this instance's DataSet, not the one built by the
                 ' constructor or an earlier attempt.
                 _DestinationPMDataInstance = New PMDataInstance(_DestinationPMDatabaseInfo)
+                _ImportFailed = False
 
-                ' Fill errors are logged inside FillOriginalDataset and do not stop the steps
-                ' below.
+                ' Fill errors are logged inside FillOriginalDataset and end the run before
+                ' anything is translated.
                 FillOriginalDataset()
+                If _ImportFailed Then
+                    Exit Sub
+                End If
 
                 ' Despite its name, this check reads the destination DataSet. The import runs only
                 ' when every listed destination table is empty.
@@ -121,9 +127,12 @@ Public Class PM75Translator
                     TranslateTables()
 
                     ' Exceptions inside TranslateTables are logged there and never reach this
-                    ' handler, so the save runs with whatever rows were added. An exception from
+                    ' handler; they mark the run as failed, and then nothing is saved. An exception from
                     ' the save itself goes to the catch below, and the success message is not
                     ' shown.
+                    If _ImportFailed Then
+                        Exit Sub
+                    End If
                     _DestinationPMDataInstance.UpdateEntireDataset()
                     MsgBox("Import Succeeded.")
 
@@ -219,6 +228,7 @@ Public Class PM75Translator
 
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     ''' <summary>
@@ -290,6 +300,7 @@ Public Class PM75Translator
 
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     ''' <summary>
@@ -328,6 +339,7 @@ Public Class PM75Translator
             Next
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     ''' <summary>
@@ -358,7 +370,7 @@ Public Class PM75Translator
                 End If
                 ' A Text that is empty or only spaces is also replaced by the Code when the Code
                 ' is not empty.
-                If Trim(Row.MethodAttributeCode_Text).Length = 0 And OriginRow.MA_Code_Code.Length > 0 Then
+                If Not OriginRow.IsMA_Code_CodeNull AndAlso Trim(Row.MethodAttributeCode_Text).Length = 0 AndAlso OriginRow.MA_Code_Code.Length > 0 Then
                     Row.MethodAttributeCode_Text = OriginRow.MA_Code_Code
                 End If
                 ' A null Active becomes True.
@@ -389,6 +401,7 @@ Public Class PM75Translator
             Next
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     ''' <summary>
@@ -482,6 +495,7 @@ Public Class PM75Translator
             Next
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     Private Sub Translate_Method_Version()
@@ -516,7 +530,7 @@ Public Class PM75Translator
                 ' A null or empty parent puts the version in its own method's family. Any other
                 ' parent is stored as the family for now and queued, so the loop below can replace
                 ' it with that parent's family.
-                If IsDBNull(OriginRow.MV_ParentMethod_GUID) OrElse OriginRow.MV_ParentMethod_GUID = Guid.Empty Then 'funky determination.
+                If OriginRow.IsNull(_OriginalPMDataSet.Method_Version.MV_ParentMethod_GUIDColumn) OrElse OriginRow.MV_ParentMethod_GUID = Guid.Empty Then 'funky determination.
                     Row.MethodVersion_Family_GUID = OriginRow.MV_Method_GUID
                 Else
                     Row.MethodVersion_Family_GUID = OriginRow.MV_ParentMethod_GUID
@@ -571,6 +585,7 @@ Public Class PM75Translator
             End While
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     ''' <summary>
@@ -607,6 +622,8 @@ Public Class PM75Translator
                 End If
                 ' The record count is always cleared, never copied.
                 Row.SetMethod_RecordCountNull()
+                ' 0.75 has no Retired column; the destination requires one.
+                Row.Method_Retired = False
                 If Not OriginRow.IsMethod_UnitSystemNull Then
                     Row.Method_UnitSystem = OriginRow.Method_UnitSystem
                 End If
@@ -620,6 +637,7 @@ Public Class PM75Translator
             Next
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     ''' <summary>
@@ -672,6 +690,7 @@ Public Class PM75Translator
             Next
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     ''' <summary>
@@ -710,6 +729,7 @@ Public Class PM75Translator
             Next
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     ''' <summary>
@@ -747,6 +767,7 @@ Public Class PM75Translator
             Next
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     ''' <summary>
@@ -787,6 +808,7 @@ Public Class PM75Translator
             Next
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     ''' <summary>
@@ -815,6 +837,7 @@ Public Class PM75Translator
             Next
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     ''' <summary>
@@ -842,12 +865,13 @@ Public Class PM75Translator
                 End If
 
                 'Add it to the data set in detination database
-                If Not _DestinationPMDataInstance.DataSet.OrganizationGroup.FindByOrganizationGroup_GUID(Row.Organization_OrganizationGroup_GUID) Is Nothing Then
+                If Not OriginRow.IsOrganization_Type_GUIDNull AndAlso Not _DestinationPMDataInstance.DataSet.OrganizationGroup.FindByOrganizationGroup_GUID(Row.Organization_OrganizationGroup_GUID) Is Nothing Then
                     _DestinationPMDataInstance.DataSet.Organization.AddOrganizationRow(Row)
                 End If
             Next
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     ''' <summary>
@@ -885,6 +909,7 @@ Public Class PM75Translator
             Next
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     ''' <summary>
@@ -923,6 +948,7 @@ Public Class PM75Translator
             Next
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     Private Sub Translate_Protocol_Version()
@@ -959,7 +985,7 @@ Public Class PM75Translator
                 Row.ProtocolVersion_GUID = OriginRow.PV_GUID
                 ' A null or empty parent puts the version in its own protocol's family. Any other
                 ' parent is kept for now and queued for the loop below.
-                If IsDBNull(OriginRow.PV_ParentProtocol_GUID) OrElse OriginRow.PV_ParentProtocol_GUID = Guid.Empty Then  'funky determination. 
+                If OriginRow.IsNull(_OriginalPMDataSet.Protocol_Version.PV_ParentProtocol_GUIDColumn) OrElse OriginRow.PV_ParentProtocol_GUID = Guid.Empty Then  'funky determination. 
                     Row.ProtocolVersion_Family_GUID = OriginRow.PV_Protocol_GUID
                 Else
                     Row.ProtocolVersion_Family_GUID = OriginRow.PV_ParentProtocol_GUID
@@ -1004,6 +1030,7 @@ Public Class PM75Translator
 
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     ''' <summary>
@@ -1036,6 +1063,8 @@ Public Class PM75Translator
                 If Not OriginRow.IsProtocol_Contact_GUIDNull Then
                     Row.Protocol_Contact_GUID = OriginRow.Protocol_Contact_GUID
                 End If
+                ' 0.75 has no Retired column; the destination requires one.
+                Row.Protocol_Retired = False
 
 
                 'Add it to the destination Database
@@ -1044,6 +1073,7 @@ Public Class PM75Translator
             Next
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     ''' <summary>
@@ -1087,6 +1117,7 @@ Public Class PM75Translator
             Next
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     Private Sub Translate_Reference_Journal()
@@ -1126,6 +1157,7 @@ Public Class PM75Translator
             Next
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
     Private Sub Translate_Reference_WebSite()
@@ -1165,6 +1197,7 @@ Public Class PM75Translator
             Next
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            _ImportFailed = True
         End Try
     End Sub
 
