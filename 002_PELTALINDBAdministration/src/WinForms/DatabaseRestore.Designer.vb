@@ -109,7 +109,7 @@ Partial Class DatabaseRestore
         '
         'fbdDatabaseRestorationLocation
         '
-        Me.fbdDatabaseRestorationLocation.RootFolder = System.Environment.SpecialFolder.ProgramFiles
+        Me.fbdDatabaseRestorationLocation.RootFolder = System.Environment.SpecialFolder.MyComputer
         '
         'lblDatabaseName
         '
