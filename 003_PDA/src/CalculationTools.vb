@@ -2,6 +2,7 @@ Option Explicit On
 Option Strict On
 
 Imports System.Text.RegularExpressions
+Imports System.Globalization
 Imports System.Text
 Imports System.Data
 
@@ -23,7 +24,7 @@ Public Module CalculationTools
     ''' All groups here are non-capturing, so Regex.Split returns only operands and yields exactly
     ''' one more piece than Matches. The pairing of pieces with operators by index depends on that.
     ''' </summary>
-    Private _Operator As String = "(?:\*|\/|\+|\-|\>|\<|\>\=|\<\=|\=|\<\>)"
+    Private _Operator As String = "(?:\*|\/|\+|(?<=[0-9.\]])\-|\>|\<|\>\=|\<\=|\=|\<\>)"
     Private _TwoDigitOperator As String = "(?:\>\=|\<\=|\<\>)"
     Private _TableField As String = "(?:\[(?<TableName>" & _TableName & ")\.(?<FieldName>" & _TableName & ")\])"
     Private _NonOperator As String = "(?:" & _TableField & "|" & _Calculation & "|\(.*\))"
@@ -39,12 +40,12 @@ Public Module CalculationTools
         Dim mysplit(0) As String
         mysplit(0) = ""
         Try
-            Dim mycalc As Regex = New Regex("^" & _Calculation & "$")
+            Dim mycalc As Regex = New Regex("^\-?" & _Calculation & "$")
             ' A number that matches but will not parse, such as one beyond the Decimal range,
             ' falls through and ends as "error in calculation".
             If mycalc.IsMatch(Text) Then
                 Try
-                    Return Decimal.Parse(Text)
+                    Return Decimal.Parse(Text, CultureInfo.InvariantCulture)
                 Catch ex As Exception
 
                 End Try
@@ -57,8 +58,7 @@ Public Module CalculationTools
                 Return GetCalculatedColumnValue(Text, f_stringbuilder, table, Method_Row, Data_Row, Method_GUID, myTableAdapter)
             End If
 
-            ' An empty operand comes from two adjacent operators, as in "3+*4", and also from a
-            ' leading sign, as in "-5".
+            ' An empty operand comes from two adjacent operators, as in "3+*4".
             If Text.Length = 0 Then
                 If f_stringbuilder.Length > 0 Then f_stringbuilder.Append(vbCrLf)
                 f_stringbuilder.Append("Multiple Simultaneous Operators")
@@ -83,7 +83,7 @@ Public Module CalculationTools
                             ' "2*(3+4)", i = 2 and OpenPlace = 6: "7" goes in at 7, then five
                             ' characters from 2 are removed, leaving "2*7". Everything left of i
                             ' is untouched, so the scan can go on.
-                            Text = Text.Insert(OpenPlace + 1, (CheckEverything(Text.Substring(i + 1, OpenPlace - i - 1), f_stringbuilder, table, Method_Row, Data_Row, Method_GUID, myTableAdapter).ToString))
+                            Text = Text.Insert(OpenPlace + 1, (CheckEverything(Text.Substring(i + 1, OpenPlace - i - 1), f_stringbuilder, table, Method_Row, Data_Row, Method_GUID, myTableAdapter).ToString(CultureInfo.InvariantCulture)))
                             Text = Text.Remove(i, OpenPlace - i + 1)
                         End If
                     End If
@@ -127,23 +127,26 @@ Public Module CalculationTools
                         Case "*"
                             retval = CheckEverything(mysplit(i), f_stringbuilder, table, Method_Row, Data_Row, Method_GUID, myTableAdapter) * retval
                         Case "/"
-                            ' A zero divisor ends this whole level with 0 and no message. So
-                            ' "5+6/0" yields 0, not 5, and the caller gets a number rather than an
-                            ' empty string.
-                            If retval = 0 Then Return 0
+                            ' A zero divisor ends the calculation with a message, so the caller
+                            ' gets an empty string.
+                            If retval = 0 Then
+                                If f_stringbuilder.Length > 0 Then f_stringbuilder.Append(vbCrLf)
+                                f_stringbuilder.Append("Division by zero: " & Text)
+                                Return 0
+                            End If
                             retval = CheckEverything(mysplit(i), f_stringbuilder, table, Method_Row, Data_Row, Method_GUID, myTableAdapter) / retval
                         Case "+"
                             retval = CheckEverything(mysplit(i), f_stringbuilder, table, Method_Row, Data_Row, Method_GUID, myTableAdapter) + retval
                         Case "-"
                             retval = CheckEverything(mysplit(i), f_stringbuilder, table, Method_Row, Data_Row, Method_GUID, myTableAdapter) - retval
                         Case ">"
-                            ' CDec of True is -1 in VB, so >, < and = give -1 when true and 0 when
-                            ' false, while >=, <= and <> below give 1 or 0.
-                            retval = CDec(CheckEverything(mysplit(i), f_stringbuilder, table, Method_Row, Data_Row, Method_GUID, myTableAdapter) > retval)
+                            ' >, < and = give 1 when true and 0 when false, as >=, <= and <>
+                            ' below do.
+                            If CheckEverything(mysplit(i), f_stringbuilder, table, Method_Row, Data_Row, Method_GUID, myTableAdapter) > retval Then retval = 1 Else retval = 0
                         Case "<"
-                            retval = CDec(CheckEverything(mysplit(i), f_stringbuilder, table, Method_Row, Data_Row, Method_GUID, myTableAdapter) < retval)
+                            If CheckEverything(mysplit(i), f_stringbuilder, table, Method_Row, Data_Row, Method_GUID, myTableAdapter) < retval Then retval = 1 Else retval = 0
                         Case "="
-                            retval = CDec(CheckEverything(mysplit(i), f_stringbuilder, table, Method_Row, Data_Row, Method_GUID, myTableAdapter) = retval)
+                            If CheckEverything(mysplit(i), f_stringbuilder, table, Method_Row, Data_Row, Method_GUID, myTableAdapter) = retval Then retval = 1 Else retval = 0
                         Case Else
                             f_stringbuilder.Append("Unhandled Operator in calculation")
                             Return 0

@@ -47,7 +47,7 @@ Public Class RuleTests
     <Theory>
     <InlineData("2*3+4", "14")>
     <InlineData("(2+3)*2", "10")>
-    <InlineData("5+6/0", "0")>
+    <InlineData("5+6/0", "")>
     <InlineData("1+2>=3", "1")>
     <InlineData("3+*4", "")>
     <InlineData("", "")>
