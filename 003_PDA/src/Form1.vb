@@ -62,8 +62,8 @@ Public Class Form1
             lstAdministrativeUnits.Items.Clear()
 
             For Each currentFile As String In arrfiles
-                ' The check is case-sensitive: "unit.sdf" is opened but "UNIT.SDF" is skipped.
-                F3 = Strings.Right(currentFile, 3)
+                ' The check ignores case: "unit.sdf" and "UNIT.SDF" are both opened.
+                F3 = Strings.Right(currentFile, 3).ToLower()
                 FStr = Mid(currentFile, Len(mySource) + 2, Len(currentFile) - Len(mySource))
                 FStr = Strings.Left(FStr, Len(FStr) - 4)
                 If F3 = "sdf" Then
@@ -108,10 +108,12 @@ Public Class Form1
                                 End If
                                 ' A database without exactly one Schema_Version row is shown with
                                 ' the app's own version, so it passes the version check. A single
-                                ' row with a null version adds no sixth column.
+                                ' row with a null version gets an empty sixth column.
                                 If SVNav1Table.Rows.Count = 1 Then
                                     If CType(SVNav1Table.Rows(0), PELTALINDataSet.Schema_VersionRow).IsSchema_VersionNull = False Then
                                         lvi.SubItems.Add(CType(SVNav1Table.Rows(0), PELTALINDataSet.Schema_VersionRow).Schema_Version)
+                                    Else
+                                        lvi.SubItems.Add("")
                                     End If
                                 Else
                                     lvi.SubItems.Add(gbl_Version)
@@ -166,15 +168,17 @@ Public Class Form1
             ' clears.
             If _CurrentAdminUnit Is Nothing = False Then
                 If gbl_Version = txtAdminUnitVersion.Text Then
-                    Dim dataEntry As New DataEntry(getSQLConnection(_CurrentAdminUnit.Tag.ToString))
-                    Cursor.Current = Cursors.WaitCursor
-                    ' Exceptions from the dialog are dropped here, so they never reach the outer
-                    ' message box.
-                    Try
-                        dataEntry.ShowDialog()
-                    Catch ex As Exception
-
-                    End Try
+                    Using sqlConn As SqlCeConnection = getSQLConnection(_CurrentAdminUnit.Tag.ToString)
+                        Using dataEntry As New DataEntry(sqlConn)
+                            Cursor.Current = Cursors.WaitCursor
+                            ' Exceptions from the dialog are shown here in a message box.
+                            Try
+                                dataEntry.ShowDialog()
+                            Catch ex As Exception
+                                MsgBox(ex.Message)
+                            End Try
+                        End Using
+                    End Using
                 Else
                     MsgBox("The versions of the database and the PDA software don't match, please either reinstall the PDA or get a new database.")
                 End If
