@@ -17,7 +17,9 @@ Partial Public Class PELTALINDataSet
         Public Overloads Function AddOrganizationRow(ByVal Organization_GUID As Global.System.Guid, ByVal parentOrganizationGroupRowByOrganizationGroup_Organization_FK1 As OrganizationGroupRow, ByVal Organization_Name As String, ByVal Organization_Description As String) As OrganizationRow
             Dim rowOrganizationRow As OrganizationRow = CType(Me.NewRow,OrganizationRow)
             Dim columnValuesArray() As Object = New Object() {Organization_GUID, Nothing, Organization_Name, Organization_Description}
-            columnValuesArray(1) = parentOrganizationGroupRowByOrganizationGroup_Organization_FK1(0)
+            If (Not (parentOrganizationGroupRowByOrganizationGroup_Organization_FK1) Is Nothing) Then
+                columnValuesArray(1) = parentOrganizationGroupRowByOrganizationGroup_Organization_FK1(0)
+            End If
             rowOrganizationRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowOrganizationRow)
             Return rowOrganizationRow
