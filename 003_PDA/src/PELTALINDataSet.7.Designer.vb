@@ -386,7 +386,13 @@ Partial Public Class PELTALINDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overloads Function AddLocalSpeciesRow(ByVal LocalSpecies_GUID As System.Guid, ByVal parentRegistrationUnitRowByRegistrationUnit_LocalSpecies_FK As RegistrationUnitRow, ByVal parentMasterSpeciesRowByMasterSpecies_LocalSpecies_FK As MasterSpeciesRow, ByVal parentAuxSpeciesRowByAuxSpecies_LocalSpecies_FK As AuxSpeciesRow, ByVal LocalSpecies_Symbol As String, ByVal LocalSpecies_Description As String, ByVal parentLU_LifeFormRowByLU_LifeForm_LocalSpecies_FK As LU_LifeFormRow, ByVal LocalSpecies_CommonName As String, ByVal LocalSpecies_LifeCycle As String, ByVal LocalSpecies_UserAdded As Boolean, ByVal LocalSpecies_Nativity As Boolean, ByVal LocalSpecies_Invasive As Boolean, ByVal LocalSpecies_Cultural As Boolean, ByVal LocalSpecies_Concern As Boolean, ByVal LocalSpecies_Retired As Boolean, ByVal LocalSpecies_Comment As String, ByVal LocalSpecies_UV1 As String, ByVal LocalSpecies_UV2 As String, ByVal LocalSpecies_UV3 As String) As LocalSpeciesRow
             Dim rowLocalSpeciesRow As LocalSpeciesRow = CType(Me.NewRow,LocalSpeciesRow)
-            Dim columnValuesArray() As Object = New Object() {LocalSpecies_GUID, parentRegistrationUnitRowByRegistrationUnit_LocalSpecies_FK(0), parentMasterSpeciesRowByMasterSpecies_LocalSpecies_FK(0), parentAuxSpeciesRowByAuxSpecies_LocalSpecies_FK(0), LocalSpecies_Symbol, LocalSpecies_Description, parentLU_LifeFormRowByLU_LifeForm_LocalSpecies_FK(0), LocalSpecies_CommonName, LocalSpecies_LifeCycle, LocalSpecies_UserAdded, LocalSpecies_Nativity, LocalSpecies_Invasive, LocalSpecies_Cultural, LocalSpecies_Concern, LocalSpecies_Retired, LocalSpecies_Comment, LocalSpecies_UV1, LocalSpecies_UV2, LocalSpecies_UV3}
+            Dim columnValuesArray() As Object = New Object() {LocalSpecies_GUID, parentRegistrationUnitRowByRegistrationUnit_LocalSpecies_FK(0), parentMasterSpeciesRowByMasterSpecies_LocalSpecies_FK(0), Nothing, LocalSpecies_Symbol, LocalSpecies_Description, Nothing, LocalSpecies_CommonName, LocalSpecies_LifeCycle, LocalSpecies_UserAdded, LocalSpecies_Nativity, LocalSpecies_Invasive, LocalSpecies_Cultural, LocalSpecies_Concern, LocalSpecies_Retired, LocalSpecies_Comment, LocalSpecies_UV1, LocalSpecies_UV2, LocalSpecies_UV3}
+            If (Not (parentAuxSpeciesRowByAuxSpecies_LocalSpecies_FK) Is Nothing) Then
+                columnValuesArray(3) = parentAuxSpeciesRowByAuxSpecies_LocalSpecies_FK(0)
+            End If
+            If (Not (parentLU_LifeFormRowByLU_LifeForm_LocalSpecies_FK) Is Nothing) Then
+                columnValuesArray(6) = parentLU_LifeFormRowByLU_LifeForm_LocalSpecies_FK(0)
+            End If
             rowLocalSpeciesRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowLocalSpeciesRow)
             Return rowLocalSpeciesRow
