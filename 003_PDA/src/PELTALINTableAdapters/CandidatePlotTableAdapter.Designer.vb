@@ -124,7 +124,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[CandidatePlot] ([CandidatePlot_GUID], [CandidatePlot_Registrati"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [CandidatePlot] ([CandidatePlot_GUID], [CandidatePlot_Registrati"& _ 
                 "onUnitGUID], [CandidatePlot_ProjectUnit_GUID], [CandidatePlot_Name], [Candidate"& _ 
                 "Plot_UTM_X], [CandidatePlot_UTM_Y], [CandidatePlot_UTMzone], [CandidatePlot_Crea"& _ 
                 "teDate], [CandidatePlot_DNBRpoint], [CandidatePlot_DNBRmean], [CandidatePlot_DBN"& _ 
@@ -136,13 +136,7 @@ Namespace PELTALINTableAdapters
                 "eateDate, @CandidatePlot_DNBRpoint, @CandidatePlot_DNBRmean, @CandidatePlot_DBNR"& _ 
                 "min, @CandidatePlot_DNBRmax, @CandidatePlot_Accept, @CandidatePlot_Reject, @Cand"& _ 
                 "idatePlot_RejectWhy, @CandidatePlot_Comment, @CandidatePlot_UV1, @CandidatePlot_"& _ 
-                "UV2, @CandidatePlot_UV3);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT CandidatePlot_GUID, CandidatePlot_R"& _ 
-                "egistrationUnitGUID, CandidatePlot_ProjectUnit_GUID, CandidatePlot_Name, Candidat"& _ 
-                "ePlot_UTM_X, CandidatePlot_UTM_Y, CandidatePlot_UTMzone, CandidatePlot_CreateDat"& _ 
-                "e, CandidatePlot_DNBRpoint, CandidatePlot_DNBRmean, CandidatePlot_DBNRmin, Candid"& _ 
-                "atePlot_DNBRmax, CandidatePlot_Accept, CandidatePlot_Reject, CandidatePlot_Reject"& _ 
-                "Why, CandidatePlot_Comment, CandidatePlot_UV1, CandidatePlot_UV2, CandidatePlot_"& _ 
-                "UV3 FROM CandidatePlot WHERE (CandidatePlot_GUID = @CandidatePlot_GUID)"
+                "UV2, @CandidatePlot_UV3)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@CandidatePlot_GUID"
@@ -254,7 +248,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[CandidatePlot] SET [CandidatePlot_GUID] = @CandidatePlot_GUID, [Cand"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [CandidatePlot] SET [CandidatePlot_GUID] = @CandidatePlot_GUID, [Cand"& _ 
                 "idatePlot_RegistrationUnitGUID] = @CandidatePlot_RegistrationUnitGUID, [Candidat"& _ 
                 "ePlot_ProjectUnit_GUID] = @CandidatePlot_ProjectUnit_GUID, [CandidatePlot_Name] "& _ 
                 "= @CandidatePlot_Name, [CandidatePlot_UTM_X] = @CandidatePlot_UTM_X, [CandidateP"& _ 
@@ -267,13 +261,7 @@ Namespace PELTALINTableAdapters
                 "Plot_RejectWhy, [CandidatePlot_Comment] = @CandidatePlot_Comment, [CandidatePlot"& _ 
                 "_UV1] = @CandidatePlot_UV1, [CandidatePlot_UV2] = @CandidatePlot_UV2, [Candidate"& _ 
                 "Plot_UV3] = @CandidatePlot_UV3 WHERE (([CandidatePlot_GUID] = @Original_Candidate"& _ 
-                "Plot_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT CandidatePlot_GUID, CandidatePlot_Regist"& _ 
-                "rationUnitGUID, CandidatePlot_ProjectUnit_GUID, CandidatePlot_Name, CandidatePlo"& _ 
-                "t_UTM_X, CandidatePlot_UTM_Y, CandidatePlot_UTMzone, CandidatePlot_CreateDate, C"& _ 
-                "andidatePlot_DNBRpoint, CandidatePlot_DNBRmean, CandidatePlot_DBNRmin, CandidateP"& _ 
-                "lot_DNBRmax, CandidatePlot_Accept, CandidatePlot_Reject, CandidatePlot_RejectWhy"& _ 
-                ", CandidatePlot_Comment, CandidatePlot_UV1, CandidatePlot_UV2, CandidatePlot_UV3"& _ 
-                " FROM CandidatePlot WHERE (CandidatePlot_GUID = @CandidatePlot_GUID)"
+                "Plot_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@CandidatePlot_GUID"
