@@ -102,11 +102,9 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[LU_MacroPlot_Type] ([LU_MacroPlotType_GUID], [LU_MacroPlotTyp"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [LU_MacroPlot_Type] ([LU_MacroPlotType_GUID], [LU_MacroPlotTyp"& _ 
                 "e_Name], [LU_MacroPlotType_Description]) VALUES (@LU_MacroPlotType_GUID, @LU_Ma"& _ 
-                "croPlotType_Name, @LU_MacroPlotType_Description);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT LU_MacroPlotType_GU"& _ 
-                "ID, LU_MacroPlotType_Name, LU_MacroPlotType_Description FROM LU_MacroPlot_Type "& _ 
-                "WHERE (LU_MacroPlotType_GUID = @LU_MacroPlotType_GUID)"
+                "croPlotType_Name, @LU_MacroPlotType_Description)"
             Me._adapter.InsertCommand.CommandType = System.Data.CommandType.Text
             param = New System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@LU_MacroPlotType_GUID"
@@ -126,12 +124,10 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[LU_MacroPlot_Type] SET [LU_MacroPlotType_GUID] = @LU_MacroPlotType"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [LU_MacroPlot_Type] SET [LU_MacroPlotType_GUID] = @LU_MacroPlotType"& _ 
                 "_GUID, [LU_MacroPlotType_Name] = @LU_MacroPlotType_Name, [LU_MacroPlotType_Descr"& _ 
                 "iption] = @LU_MacroPlotType_Description WHERE (([LU_MacroPlotType_GUID] = @Origi"& _ 
-                "nal_LU_MacroPlotType_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT LU_MacroPlotType_GUID, LU_MacroPlotTy"& _ 
-                "pe_Name, LU_MacroPlotType_Description FROM LU_MacroPlot_Type WHERE (LU_MacroPlot"& _ 
-                "Type_GUID = @LU_MacroPlotType_GUID)"
+                "nal_LU_MacroPlotType_GUID))"
             Me._adapter.UpdateCommand.CommandType = System.Data.CommandType.Text
             param = New System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@LU_MacroPlotType_GUID"
