@@ -110,13 +110,11 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[LU_Shape] ([LU_Shape_GUID], [LU_Shape_Name], [LU_Shape_Shape],"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [LU_Shape] ([LU_Shape_GUID], [LU_Shape_Name], [LU_Shape_Shape],"& _ 
                 " [LU_Shape_bLength], [LU_Shape_bWidth], [LU_Shape_bRadius], [LU_Shape_bHeight], "& _ 
                 "[LU_Shape_Description]) VALUES (@LU_Shape_GUID, @LU_Shape_Name, @LU_Shape_Shape,"& _ 
                 " @LU_Shape_bLength, @LU_Shape_bWidth, @LU_Shape_bRadius, @LU_Shape_bHeight, @LU_"& _ 
-                "Shape_Description);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT LU_Shape_GUID, LU_Shape_Name, LU_Shape_Shape, LU_Shape_b"& _ 
-                "Length, LU_Shape_bWidth, LU_Shape_bRadius, LU_Shape_bHeight, LU_Shape_Descriptio"& _ 
-                "n FROM LU_Shape WHERE (LU_Shape_GUID = @LU_Shape_GUID)"
+                "Shape_Description)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@LU_Shape_GUID"
@@ -165,14 +163,11 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[LU_Shape] SET [LU_Shape_GUID] = @LU_Shape_GUID, [LU_Shape_Name] = "& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [LU_Shape] SET [LU_Shape_GUID] = @LU_Shape_GUID, [LU_Shape_Name] = "& _ 
                 "@LU_Shape_Name, [LU_Shape_Shape] = @LU_Shape_Shape, [LU_Shape_bLength] = @LU_Sha"& _ 
                 "pe_bLength, [LU_Shape_bWidth] = @LU_Shape_bWidth, [LU_Shape_bRadius] = @LU_Shape"& _ 
                 "_bRadius, [LU_Shape_bHeight] = @LU_Shape_bHeight, [LU_Shape_Description] = @LU_S"& _ 
-                "hape_Description WHERE (([LU_Shape_GUID] = @Original_LU_Shape_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT LU_S"& _ 
-                "hape_GUID, LU_Shape_Name, LU_Shape_Shape, LU_Shape_bLength, LU_Shape_bWidth, LU_"& _ 
-                "Shape_bRadius, LU_Shape_bHeight, LU_Shape_Description FROM LU_Shape WHERE (LU_Sh"& _ 
-                "ape_GUID = @LU_Shape_GUID)"
+                "hape_Description WHERE (([LU_Shape_GUID] = @Original_LU_Shape_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@LU_Shape_GUID"
