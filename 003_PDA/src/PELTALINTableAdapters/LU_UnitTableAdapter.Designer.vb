@@ -105,12 +105,10 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[LU_Unit] ([LU_Unit_GUID], [LU_Unit_Name], [LU_Unit_Symbol], [L"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [LU_Unit] ([LU_Unit_GUID], [LU_Unit_Name], [LU_Unit_Symbol], [L"& _ 
                 "U_Unit_System], [LU_Unit_Description], [LU_Unit_Format], [LU_Unit_Type]) VALUES "& _ 
                 "(@LU_Unit_GUID, @LU_Unit_Name, @LU_Unit_Symbol, @LU_Unit_System, @LU_Unit_Descri"& _ 
-                "ption, @LU_Unit_Format, @LU_Unit_Type);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT LU_Unit_GUID, LU_Unit_Name, LU_Unit"& _ 
-                "_Symbol, LU_Unit_System, LU_Unit_Description, LU_Unit_Format, LU_Unit_Type FROM "& _ 
-                "LU_Unit WHERE (LU_Unit_GUID = @LU_Unit_GUID)"
+                "ption, @LU_Unit_Format, @LU_Unit_Type)"
             Me._adapter.InsertCommand.CommandType = System.Data.CommandType.Text
             param = New System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@LU_Unit_GUID"
@@ -150,13 +148,11 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[LU_Unit] SET [LU_Unit_GUID] = @LU_Unit_GUID, [LU_Unit_Name] = @LU_"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [LU_Unit] SET [LU_Unit_GUID] = @LU_Unit_GUID, [LU_Unit_Name] = @LU_"& _ 
                 "Unit_Name, [LU_Unit_Symbol] = @LU_Unit_Symbol, [LU_Unit_System] = @LU_Unit_Syste"& _ 
                 "m, [LU_Unit_Description] = @LU_Unit_Description, [LU_Unit_Format] = @LU_Unit_For"& _ 
                 "mat, [LU_Unit_Type] = @LU_Unit_Type WHERE (([LU_Unit_GUID] = @Original_LU_Unit_G"& _ 
-                "UID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT LU_Unit_GUID, LU_Unit_Name, LU_Unit_Symbol, LU_Unit_System, LU_Un"& _ 
-                "it_Description, LU_Unit_Format, LU_Unit_Type FROM LU_Unit WHERE (LU_Unit_GUID = @"& _ 
-                "LU_Unit_GUID)"
+                "UID))"
             Me._adapter.UpdateCommand.CommandType = System.Data.CommandType.Text
             param = New System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@LU_Unit_GUID"
