@@ -125,12 +125,10 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.InsertCommand.Connection = Me.Connection
-            ' The trailing SELECT returns the inserted pair, so Adapter.Update can refresh the row
-            ' it has just sent.
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[MM_Organization_Method] ([MM_Organization_GUID], [MM_Method_GU"& _
-                "ID]) VALUES (@MM_Organization_GUID, @MM_Method_GUID);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT MM_Or"& _
-                "ganization_GUID, MM_Method_GUID FROM MM_Organization_Method WHERE (MM_Method_GUI"& _
-                "D = @MM_Method_GUID) AND (MM_Organization_GUID = @MM_Organization_GUID)"
+            ' The row sent already holds the whole stored pair, so Adapter.Update has nothing to
+            ' read back after the insert.
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [MM_Organization_Method] ([MM_Organization_GUID], [MM_Method_GU"& _
+                "ID]) VALUES (@MM_Organization_GUID, @MM_Method_GUID)"
             Me._adapter.InsertCommand.CommandType = System.Data.CommandType.Text
             param = New System.Data.SqlServerCe.SqlCeParameter
             param.ParameterName = "@MM_Organization_GUID"
@@ -149,12 +147,9 @@ Namespace PELTALINTableAdapters
             ' The WHERE clause matches the old pair and SET stores the new one, so changing a GUID
             ' relinks the row rather than adding one. If Adapter.Update's update or delete touches
             ' no row, the data adapter throws a concurrency exception.
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[MM_Organization_Method] SET [MM_Organization_GUID] = @MM_Organizatio"& _
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [MM_Organization_Method] SET [MM_Organization_GUID] = @MM_Organizatio"& _
                 "n_GUID, [MM_Method_GUID] = @MM_Method_GUID WHERE (([MM_Organization_GUID] = @Ori"& _
-                "ginal_MM_Organization_GUID) AND ([MM_Method_GUID] = @Original_MM_Method_GUID));"& _
-                Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT MM_Organization_GUID, MM_Method_GUID FROM MM_Organi"& _
-                "zation_Method WHERE (MM_Method_GUID = @MM_Method_GUID) AND (MM_Organization_GUID"& _
-                " = @MM_Organization_GUID)"
+                "ginal_MM_Organization_GUID) AND ([MM_Method_GUID] = @Original_MM_Method_GUID))"
             Me._adapter.UpdateCommand.CommandType = System.Data.CommandType.Text
             param = New System.Data.SqlServerCe.SqlCeParameter
             param.ParameterName = "@MM_Organization_GUID"
