@@ -120,7 +120,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[MasterSpecies] ([MasterSpecies_GUID], [MasterSpecies_PLANTS_GU"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [MasterSpecies] ([MasterSpecies_GUID], [MasterSpecies_PLANTS_GU"& _ 
                 "ID], [MasterSpecies_SymbolKey], [MasterSpecies_Synonym_SymbolKey], [MasterSpecie"& _ 
                 "s_Symbol], [MasterSpecies_DefaultLifeFormGUID], [MasterSpecies_ScientificName], "& _ 
                 "[MasterSpecies_CommonName], [MasterSpecies_ITIS_TSN], [MasterSpecies_Genus], [Ma"& _ 
@@ -133,14 +133,7 @@ Namespace PELTALINTableAdapters
                 "S_TSN, @MasterSpecies_Genus, @MasterSpecies_Family, @MasterSpecies_LifeForm1GUID"& _ 
                 ", @MasterSpecies_LifeForm2GUID, @MasterSpecies_LifeForm3GUID, @MasterSpecies_NotB"& _ 
                 "iological, @MasterSpecies_Nativity, @MasterSpecies_Lifecycle, @MasterSpecies_Pref"& _ 
-                "erredName);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT MasterSpecies"& _ 
-                "_GUID, MasterSpecies_PLANTS_GUID, MasterSpecies_SymbolKey, MasterSpecies_Synonym"& _ 
-                "_SymbolKey, MasterSpecies_Symbol, MasterSpecies_DefaultLifeFormGUID, MasterSpeci"& _ 
-                "es_ScientificName, MasterSpecies_CommonName, MasterSpecies_ITIS_TSN, MasterSpeci"& _ 
-                "es_Genus, MasterSpecies_Family, MasterSpecies_LifeForm1GUID, MasterSpecies_LifeFo"& _ 
-                "rm2GUID, MasterSpecies_LifeForm3GUID, MasterSpecies_NotBiological, MasterSpecies_"& _ 
-                "Nativity, MasterSpecies_Lifecycle, MasterSpecies_PreferredName FROM MasterSpecies"& _ 
-                " WHERE (MasterSpecies_GUID = @MasterSpecies_GUID)"
+                "erredName)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@MasterSpecies_GUID"
@@ -244,7 +237,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[MasterSpecies] SET [MasterSpecies_GUID] = @MasterSpecies_GUID, [Mas"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [MasterSpecies] SET [MasterSpecies_GUID] = @MasterSpecies_GUID, [Mas"& _ 
                 "terSpecies_PLANTS_GUID] = @MasterSpecies_PLANTS_GUID, [MasterSpecies_SymbolKey] "& _ 
                 "= @MasterSpecies_SymbolKey, [MasterSpecies_Synonym_SymbolKey] = @MasterSpecies_S"& _ 
                 "ynonym_SymbolKey, [MasterSpecies_Symbol] = @MasterSpecies_Symbol, [MasterSpecies"& _ 
@@ -257,14 +250,7 @@ Namespace PELTALINTableAdapters
                 "sterSpecies_LifeForm3GUID, [MasterSpecies_NotBiological] = @MasterSpecies_NotBiol"& _ 
                 "ogical, [MasterSpecies_Nativity] = @MasterSpecies_Nativity, [MasterSpecies_Lifecy"& _ 
                 "cle] = @MasterSpecies_Lifecycle, [MasterSpecies_PreferredName] = @MasterSpecies_P"& _ 
-                "referredName WHERE (([MasterSpecies_GUID] = @Original_MasterSpecies_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELEC"& _ 
-                "T MasterSpecies_GUID, MasterSpecies_PLANTS_GUID, MasterSpecies_SymbolKey, Master"& _ 
-                "Species_Synonym_SymbolKey, MasterSpecies_Symbol, MasterSpecies_DefaultLifeFormGU"& _ 
-                "ID, MasterSpecies_ScientificName, MasterSpecies_CommonName, MasterSpecies_ITIS_TS"& _ 
-                "N, MasterSpecies_Genus, MasterSpecies_Family, MasterSpecies_LifeForm1GUID, Master"& _ 
-                "Species_LifeForm2GUID, MasterSpecies_LifeForm3GUID, MasterSpecies_NotBiological, "& _ 
-                "MasterSpecies_Nativity, MasterSpecies_Lifecycle, MasterSpecies_PreferredName FROM"& _ 
-                " MasterSpecies WHERE (MasterSpecies_GUID = @MasterSpecies_GUID)"
+                "referredName WHERE (([MasterSpecies_GUID] = @Original_MasterSpecies_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@MasterSpecies_GUID"
