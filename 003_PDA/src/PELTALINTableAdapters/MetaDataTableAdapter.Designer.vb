@@ -117,7 +117,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[MetaData] ([MetaData_GUID], [MetaData_ProjectUnit_GUID], [Met"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [MetaData] ([MetaData_GUID], [MetaData_ProjectUnit_GUID], [Met"& _ 
                 "aData_Code], [MetaData_Name], [MetaData_BurnPrescribe], [MetaData_ManageObj], ["& _ 
                 "MetaData_MonitoringObj], [MetaData_ObjVar], [MetaData_PysDesc], [MetaData_BioDes"& _ 
                 "c], [MetaData_RejectCriteria], [MetaData_FieldInst], [MetaData_Date], [MetaData_"& _ 
@@ -125,11 +125,7 @@ Namespace PELTALINTableAdapters
                 "etaData_Code, @MetaData_Name, @MetaData_BurnPrescribe, @MetaData_ManageObj, @Met"& _ 
                 "aData_MonitoringObj, @MetaData_ObjVar, @MetaData_PysDesc, @MetaData_BioDesc, @Me"& _ 
                 "taData_RejectCriteria, @MetaData_FieldInst, @MetaData_Date, @MetaData_Comment, @"& _ 
-                "MetaData_lock);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT MetaData_GUID, MetaData_ProjectUnit_GUID,"& _ 
-                " MetaData_Code, MetaData_Name, MetaData_BurnPrescribe, MetaData_ManageObj, MetaD"& _ 
-                "ata_MonitoringObj, MetaData_ObjVar, MetaData_PysDesc, MetaData_BioDesc, MetaData_"& _ 
-                "RejectCriteria, MetaData_FieldInst, MetaData_Date, MetaData_Comment, MetaData_lo"& _ 
-                "ck FROM MetaData WHERE (MetaData_GUID = @MetaData_GUID)"
+                "MetaData_lock)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter
             param.ParameterName = "@MetaData_GUID"
@@ -212,7 +208,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[MetaData] SET [MetaData_GUID] = @MetaData_GUID, [MetaData_ProjectU"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [MetaData] SET [MetaData_GUID] = @MetaData_GUID, [MetaData_ProjectU"& _ 
                 "nit_GUID] = @MetaData_ProjectUnit_GUID, [MetaData_Code] = @MetaData_Code, [MetaD"& _ 
                 "ata_Name] = @MetaData_Name, [MetaData_BurnPrescribe] = @MetaData_BurnPrescribe, "& _ 
                 "[MetaData_ManageObj] = @MetaData_ManageObj, [MetaData_MonitoringObj] = @MetaData"& _ 
@@ -220,12 +216,7 @@ Namespace PELTALINTableAdapters
                 "Data_PysDesc, [MetaData_BioDesc] = @MetaData_BioDesc, [MetaData_RejectCriteria] "& _ 
                 "= @MetaData_RejectCriteria, [MetaData_FieldInst] = @MetaData_FieldInst, [MetaDat"& _ 
                 "a_Date] = @MetaData_Date, [MetaData_Comment] = @MetaData_Comment, [MetaData_lock"& _ 
-                "] = @MetaData_lock WHERE (([MetaData_GUID] = @Original_MetaData_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Me"& _ 
-                "taData_GUID, MetaData_ProjectUnit_GUID, MetaData_Code, MetaData_Name, MetaData_B"& _ 
-                "urnPrescribe, MetaData_ManageObj, MetaData_MonitoringObj, MetaData_ObjVar, MetaD"& _ 
-                "ata_PysDesc, MetaData_BioDesc, MetaData_RejectCriteria, MetaData_FieldInst, MetaD"& _ 
-                "ata_Date, MetaData_Comment, MetaData_lock FROM MetaData WHERE (MetaData_GUID = @"& _ 
-                "MetaData_GUID)"
+                "] = @MetaData_lock WHERE (([MetaData_GUID] = @Original_MetaData_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter
             param.ParameterName = "@MetaData_GUID"
