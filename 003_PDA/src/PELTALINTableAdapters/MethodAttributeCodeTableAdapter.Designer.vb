@@ -97,7 +97,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[MethodAttributeCode] WHERE (([MethodAttributeCode_GUID] = @Or"& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [MethodAttributeCode] WHERE (([MethodAttributeCode_GUID] = @Or"& _ 
                 "iginal_MethodAttributeCode_GUID))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
@@ -109,16 +109,13 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[MethodAttributeCode] ([MethodAttributeCode_GUID], [MethodAttri"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [MethodAttributeCode] ([MethodAttributeCode_GUID], [MethodAttri"& _ 
                 "buteCode_MethodAttribute_GUID], [MethodAttributeCode_Code], [MethodAttributeCode"& _ 
                 "_Text], [MethodAttributeCode_Active], [MethodAttributeCode_Order], [MethodAttrib"& _ 
                 "uteCode_Description]) VALUES (@MethodAttributeCode_GUID, @MethodAttributeCode_Me"& _ 
                 "thodAttribute_GUID, @MethodAttributeCode_Code, @MethodAttributeCode_Text, @Metho"& _ 
                 "dAttributeCode_Active, @MethodAttributeCode_Order, @MethodAttributeCode_Descript"& _ 
-                "ion);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT MethodAttributeCode_GUID, MethodAttributeCode_MethodAttribute_GU"& _ 
-                "ID, MethodAttributeCode_Code, MethodAttributeCode_Text, MethodAttributeCode_Acti"& _ 
-                "ve, MethodAttributeCode_Order, MethodAttributeCode_Description FROM MethodAttrib"& _ 
-                "uteCode WHERE (MethodAttributeCode_GUID = @MethodAttributeCode_GUID)"
+                "ion)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@MethodAttributeCode_GUID"
@@ -161,17 +158,13 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[MethodAttributeCode] SET [MethodAttributeCode_GUID] = @MethodAttrib"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [MethodAttributeCode] SET [MethodAttributeCode_GUID] = @MethodAttrib"& _ 
                 "uteCode_GUID, [MethodAttributeCode_MethodAttribute_GUID] = @MethodAttributeCode"& _ 
                 "_MethodAttribute_GUID, [MethodAttributeCode_Code] = @MethodAttributeCode_Code, ["& _ 
                 "MethodAttributeCode_Text] = @MethodAttributeCode_Text, [MethodAttributeCode_Acti"& _ 
                 "ve] = @MethodAttributeCode_Active, [MethodAttributeCode_Order] = @MethodAttribut"& _ 
                 "eCode_Order, [MethodAttributeCode_Description] = @MethodAttributeCode_Descriptio"& _ 
-                "n WHERE (([MethodAttributeCode_GUID] = @Original_MethodAttributeCode_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELE"& _ 
-                "CT MethodAttributeCode_GUID, MethodAttributeCode_MethodAttribute_GUID, MethodAtt"& _ 
-                "ributeCode_Code, MethodAttributeCode_Text, MethodAttributeCode_Active, MethodAtt"& _ 
-                "ributeCode_Order, MethodAttributeCode_Description FROM MethodAttributeCode WHERE"& _ 
-                " (MethodAttributeCode_GUID = @MethodAttributeCode_GUID)"
+                "n WHERE (([MethodAttributeCode_GUID] = @Original_MethodAttributeCode_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@MethodAttributeCode_GUID"
