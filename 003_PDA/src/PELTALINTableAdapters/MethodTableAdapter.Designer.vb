@@ -110,14 +110,11 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[Method] ([Method_GUID], [Method_Shape_GUID], [Method_Name], [" & _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [Method] ([Method_GUID], [Method_Shape_GUID], [Method_Name], [" & _ 
                 "Method_Description], [Method_SingleRecord], [Method_RecordCount], [Method_UnitSy"& _ 
                 "stem], [Method_Production], [Method_Retired]) VALUES (@Method_GUID, @Method_Shap"& _ 
                 "e_GUID, @Method_Name, @Method_Description, @Method_SingleRecord, @Method_RecordC"& _ 
-                "ount, @Method_UnitSystem, @Method_Production, @Method_Retired);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Method_GUID,"& _ 
-                " Method_Shape_GUID, Method_Name, Method_Description, Method_SingleRecord, Method"& _ 
-                "_RecordCount, Method_UnitSystem, Method_Production, Method_Retired FROM Method W"& _ 
-                "HERE (Method_GUID = @Method_GUID)"
+                "ount, @Method_UnitSystem, @Method_Production, @Method_Retired)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@Method_GUID"
@@ -172,14 +169,12 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[Method] SET [Method_GUID] = @Method_GUID, [Method_Shape_GUID] = @Me"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [Method] SET [Method_GUID] = @Method_GUID, [Method_Shape_GUID] = @Me"& _ 
                 "thod_Shape_GUID, [Method_Name] = @Method_Name, [Method_Description] = @Method_De"& _ 
                 "scription, [Method_SingleRecord] = @Method_SingleRecord, [Method_RecordCount] = "& _ 
                 "@Method_RecordCount, [Method_UnitSystem] = @Method_UnitSystem, [Method_Productio"& _ 
                 "n] = @Method_Production, [Method_Retired] = @Method_Retired WHERE (([Method_GUID"& _ 
-                "] = @Original_Method_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Method_GUID, Method_Shape_GUID, Method_Name, Meth"& _ 
-                "od_Description, Method_SingleRecord, Method_RecordCount, Method_UnitSystem, Meth"& _ 
-                "od_Production, Method_Retired FROM Method WHERE (Method_GUID = @Method_GUID)"
+                "] = @Original_Method_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@Method_GUID"
