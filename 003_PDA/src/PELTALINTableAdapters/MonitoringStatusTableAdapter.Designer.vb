@@ -112,18 +112,14 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[MonitoringStatus] ([MonitoringStatus_GUID], [MonitoringStatus_P"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [MonitoringStatus] ([MonitoringStatus_GUID], [MonitoringStatus_P"& _ 
                 "rojectUnit_GUID], [MonitoringStatus_Prefix], [MonitoringStatus_Base], [Monitoring"& _ 
                 "Status_Suffix], [MonitoringStatus_Order], [MonitoringStatus_Comment], [Monitorin"& _ 
                 "gStatus_UV1], [MonitoringStatus_UV2], [MonitoringStatus_UV3]) VALUES (@Monitoring"& _ 
                 "Status_GUID, @MonitoringStatus_ProjectUnit_GUID, @MonitoringStatus_Prefix, @Monit"& _ 
                 "oringStatus_Base, @MonitoringStatus_Suffix, @MonitoringStatus_Order, @Monitoring"& _ 
                 "Status_Comment, @MonitoringStatus_UV1, @MonitoringStatus_UV2, @MonitoringStatus_"& _ 
-                "UV3);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT MonitoringStatus_GUID, MonitoringStatus_ProjectUnit_GUID, Monito"& _ 
-                "ringStatus_Prefix, MonitoringStatus_Base, MonitoringStatus_Suffix, MonitoringSta"& _ 
-                "tus_Order, MonitoringStatus_Comment, MonitoringStatus_UV1, MonitoringStatus_UV2,"& _ 
-                " MonitoringStatus_UV3 FROM MonitoringStatus WHERE (MonitoringStatus_GUID = @Moni"& _ 
-                "toringStatus_GUID)"
+                "UV3)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@MonitoringStatus_GUID"
@@ -180,19 +176,14 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[MonitoringStatus] SET [MonitoringStatus_GUID] = @MonitoringStatus_GU"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [MonitoringStatus] SET [MonitoringStatus_GUID] = @MonitoringStatus_GU"& _ 
                 "ID, [MonitoringStatus_ProjectUnit_GUID] = @MonitoringStatus_ProjectUnit_GUID, [M"& _ 
                 "onitoringStatus_Prefix] = @MonitoringStatus_Prefix, [MonitoringStatus_Base] = @M"& _ 
                 "onitoringStatus_Base, [MonitoringStatus_Suffix] = @MonitoringStatus_Suffix, [Mon"& _ 
                 "itoringStatus_Order] = @MonitoringStatus_Order, [MonitoringStatus_Comment] = @Mo"& _ 
                 "nitoringStatus_Comment, [MonitoringStatus_UV1] = @MonitoringStatus_UV1, [Monitor"& _ 
                 "ingStatus_UV2] = @MonitoringStatus_UV2, [MonitoringStatus_UV3] = @MonitoringStat"& _ 
-                "us_UV3 WHERE (([MonitoringStatus_GUID] = @Original_MonitoringStatus_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT M"& _ 
-                "onitoringStatus_GUID, MonitoringStatus_ProjectUnit_GUID, MonitoringStatus_Prefix"& _ 
-                ", MonitoringStatus_Base, MonitoringStatus_Suffix, MonitoringStatus_Order, Monito"& _ 
-                "ringStatus_Comment, MonitoringStatus_UV1, MonitoringStatus_UV2, MonitoringStatus"& _ 
-                "_UV3 FROM MonitoringStatus WHERE (MonitoringStatus_GUID = @MonitoringStatus_GUID"& _ 
-                ")"
+                "us_UV3 WHERE (([MonitoringStatus_GUID] = @Original_MonitoringStatus_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@MonitoringStatus_GUID"
