@@ -115,11 +115,8 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[MM_LocalSpecies_SpeciesPickList] ([MM_SpeciesPickList_GUID], ["& _
-                "MM_LocalSpecies_GUID]) VALUES (@MM_SpeciesPickList_GUID, @MM_LocalSpecies_GUID);"& _
-                vbCrLf & "SELECT MM_SpeciesPickList_GUID, MM_LocalSpecies_GUID FROM MM_LocalSpecies"& _
-                "_SpeciesPickList WHERE (MM_LocalSpecies_GUID = @MM_LocalSpecies_GUID) AND (MM_Sp"& _
-                "eciesPickList_GUID = @MM_SpeciesPickList_GUID)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [MM_LocalSpecies_SpeciesPickList] ([MM_SpeciesPickList_GUID], ["& _
+                "MM_LocalSpecies_GUID]) VALUES (@MM_SpeciesPickList_GUID, @MM_LocalSpecies_GUID)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@MM_SpeciesPickList_GUID"
@@ -135,12 +132,10 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[MM_LocalSpecies_SpeciesPickList] SET [MM_SpeciesPickList_GUID] = @MM"& _
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [MM_LocalSpecies_SpeciesPickList] SET [MM_SpeciesPickList_GUID] = @MM"& _
                 "_SpeciesPickList_GUID, [MM_LocalSpecies_GUID] = @MM_LocalSpecies_GUID WHERE ((["& _
                 "MM_SpeciesPickList_GUID] = @Original_MM_SpeciesPickList_GUID) AND ([MM_LocalSpec"& _
-                "ies_GUID] = @Original_MM_LocalSpecies_GUID));" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "SELECT MM_SpeciesPickList_GUID, MM_LocalSpe"& _
-                "cies_GUID FROM MM_LocalSpecies_SpeciesPickList WHERE (MM_LocalSpecies_GUID = @MM"& _
-                "_LocalSpecies_GUID) AND (MM_SpeciesPickList_GUID = @MM_SpeciesPickList_GUID)"
+                "ies_GUID] = @Original_MM_LocalSpecies_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@MM_SpeciesPickList_GUID"
@@ -402,10 +397,8 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[MM_Method_Reference] ([MM_Reference_GUID], [MM_Method_GUID], ["& _
-                "MM_Primary]) VALUES (@MM_Reference_GUID, @MM_Method_GUID, @MM_Primary);" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "SELECT MM_Refe"& _
-                "rence_GUID, MM_Method_GUID, MM_Primary FROM MM_Method_Reference WHERE (MM_Method"& _
-                "_GUID = @MM_Method_GUID) AND (MM_Reference_GUID = @MM_Reference_GUID)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [MM_Method_Reference] ([MM_Reference_GUID], [MM_Method_GUID], ["& _
+                "MM_Primary]) VALUES (@MM_Reference_GUID, @MM_Method_GUID, @MM_Primary)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@MM_Reference_GUID"
@@ -427,12 +420,10 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[MM_Method_Reference] SET [MM_Reference_GUID] = @MM_Reference_GUID, ["& _
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [MM_Method_Reference] SET [MM_Reference_GUID] = @MM_Reference_GUID, ["& _
                 "MM_Method_GUID] = @MM_Method_GUID, [MM_Primary] = @MM_Primary WHERE (([MM_Refere"& _
                 "nce_GUID] = @Original_MM_Reference_GUID) AND ([MM_Method_GUID] = @Original_MM_Me"& _
-                "thod_GUID));" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "SELECT MM_Reference_GUID, MM_Method_GUID, MM_Primary FROM MM_Method_Refe"& _
-                "rence WHERE (MM_Method_GUID = @MM_Method_GUID) AND (MM_Reference_GUID = @MM_Refer"& _
-                "ence_GUID)"
+                "thod_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@MM_Reference_GUID"
