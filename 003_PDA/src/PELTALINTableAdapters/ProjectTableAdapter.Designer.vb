@@ -107,12 +107,10 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[Project] ([Project_GUID], [Project_Program_GUID], [Project_Nam"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [Project] ([Project_GUID], [Project_Program_GUID], [Project_Nam"& _ 
                 "e], [Project_Description], [Project_Objective], [Project_Contact_GUID]) VALUES "& _ 
                 "(@Project_GUID, @Project_Program_GUID, @Project_Name, @Project_Description, @Pro"& _ 
-                "ject_Objective, @Project_Contact_GUID);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Project_GUID, Project_Program_GUID,"& _ 
-                " Project_Name, Project_Description, Project_Objective, Project_Contact_GUID FRO"& _ 
-                "M Project WHERE (Project_GUID = @Project_GUID)"
+                "ject_Objective, @Project_Contact_GUID)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@Project_GUID"
@@ -149,13 +147,11 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[Project] SET [Project_GUID] = @Project_GUID, [Project_Program_GUID]"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [Project] SET [Project_GUID] = @Project_GUID, [Project_Program_GUID]"& _ 
                 " = @Project_Program_GUID, [Project_Name] = @Project_Name, [Project_Description] "& _ 
                 "= @Project_Description, [Project_Objective] = @Project_Objective, [Project_Contac"& _ 
                 "t_GUID] = @Project_Contact_GUID WHERE (([Project_GUID] = @Original_Project_GUID)"& _ 
-                ");"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Project_GUID, Project_Program_GUID, Project_Name, Projec"& _ 
-                "t_Description, Project_Objective, Project_Contact_GUID FROM Project WHERE (Proje"& _ 
-                "ct_GUID = @Project_GUID)"
+                ")"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@Project_GUID"
