@@ -118,7 +118,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[ProjectUnit] ([ProjectUnit_GUID], [ProjectUnit_RegistrationUni" & _
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [ProjectUnit] ([ProjectUnit_GUID], [ProjectUnit_RegistrationUni" & _
                 "tGUID], [ProjectUnit_Name], [ProjectUnit_Agency], [ProjectUnit_Area], [ProjectUn" & _
                 "it_AreaUnits], [ProjectUnit_DateIn], [ProjectUnit_DateOut], [ProjectUnit_Grid], " & _
                 "[ProjectUnit_Objective], [ProjectUnit_Description], [ProjectUnit_CreateCode], [P" & _
@@ -127,12 +127,7 @@ Namespace PELTALINTableAdapters
                 "ProjectUnit_Agency, @ProjectUnit_Area, @ProjectUnit_AreaUnits, @ProjectUnit_Date" & _
                 "In, @ProjectUnit_DateOut, @ProjectUnit_Grid, @ProjectUnit_Objective, @ProjectUni" & _
                 "t_Description, @ProjectUnit_CreateCode, @ProjectUnit_Comment, @ProjectUnit_UV1, " & _
-                "@ProjectUnit_UV2, @ProjectUnit_UV3);" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "SELECT ProjectUnit_GUID, ProjectUnit_RegistrationUn" & _
-                "itGUID, ProjectUnit_Name, ProjectUnit_Agency, ProjectUnit_Area, ProjectUnit_Area" & _
-                "Units, ProjectUnit_DateIn, ProjectUnit_DateOut, ProjectUnit_Grid, ProjectUnit_Ob" & _
-                "jective, ProjectUnit_Description, ProjectUnit_CreateCode, ProjectUnit_Comment, P" & _
-                "rojectUnit_UV1, ProjectUnit_UV2, ProjectUnit_UV3 FROM ProjectUnit WHERE (ProjectU" & _
-                "nit_GUID = @ProjectUnit_GUID)"
+                "@ProjectUnit_UV2, @ProjectUnit_UV3)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter
             param.ParameterName = "@ProjectUnit_GUID"
@@ -221,7 +216,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[ProjectUnit] SET [ProjectUnit_GUID] = @ProjectUnit_GUID, [ProjectUni" & _
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [ProjectUnit] SET [ProjectUnit_GUID] = @ProjectUnit_GUID, [ProjectUni" & _
                 "t_RegistrationUnitGUID] = @ProjectUnit_RegistrationUnitGUID, [ProjectUnit_Name] " & _
                 "= @ProjectUnit_Name, [ProjectUnit_Agency] = @ProjectUnit_Agency, [ProjectUnit_Ar" & _
                 "ea] = @ProjectUnit_Area, [ProjectUnit_AreaUnits] = @ProjectUnit_AreaUnits, [Proj" & _
@@ -231,12 +226,7 @@ Namespace PELTALINTableAdapters
                 "_CreateCode] = @ProjectUnit_CreateCode, [ProjectUnit_Comment] = @ProjectUnit_Comm" & _
                 "ent, [ProjectUnit_UV1] = @ProjectUnit_UV1, [ProjectUnit_UV2] = @ProjectUnit_UV2," & _
                 " [ProjectUnit_UV3] = @ProjectUnit_UV3 WHERE (([ProjectUnit_GUID] = @Original_Proj" & _
-                "ectUnit_GUID));" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "SELECT ProjectUnit_GUID, ProjectUnit_Registr" & _
-                "ationUnitGUID, ProjectUnit_Name, ProjectUnit_Agency, ProjectUnit_Area, ProjectUnit" & _
-                "_AreaUnits, ProjectUnit_DateIn, ProjectUnit_DateOut, ProjectUnit_Grid, ProjectUni" & _
-                "t_Objective, ProjectUnit_Description, ProjectUnit_CreateCode, ProjectUnit_Comment" & _
-                ", ProjectUnit_UV1, ProjectUnit_UV2, ProjectUnit_UV3 FROM ProjectUnit WHERE (Proje" & _
-                "ctUnit_GUID = @ProjectUnit_GUID)"
+                "ectUnit_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter
             param.ParameterName = "@ProjectUnit_GUID"
