@@ -110,13 +110,11 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(Book_GUIDParam)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[Reference_Book] ([Book_GUID], [Book_ShortName], [Book_Authors], "& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [Reference_Book] ([Book_GUID], [Book_ShortName], [Book_Authors], "& _ 
                 "[Book_Title], [Book_Edition], [Book_PublisherLocation], [Book_PublisherName], [Book_Pub"& _ 
                 "licationYear], [Book_Notes]) VALUES (@Book_GUID, @Book_ShortName, @Book_Authors, @B"& _ 
                 "ook_Title, @Book_Edition, @Book_PublisherLocation, @Book_PublisherName, @Book_Public"& _ 
-                "ationYear, @Book_Notes);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Book_GUID, Book_ShortName, Book_Authors, Book_Tit"& _ 
-                "le, Book_Edition, Book_PublisherLocation, Book_PublisherName, Book_PublicationYear"& _ 
-                ", Book_Notes FROM Reference_Book WHERE (Book_GUID = @Book_GUID)"
+                "ationYear, @Book_Notes)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Dim Book_GUIDParam1 As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
             Book_GUIDParam1.ParameterName = "@Book_GUID"
@@ -167,14 +165,11 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(Book_NotesParam)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[Reference_Book] SET [Book_GUID] = @Book_GUID, [Book_ShortName] = @B"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [Reference_Book] SET [Book_GUID] = @Book_GUID, [Book_ShortName] = @B"& _ 
                 "ook_ShortName, [Book_Authors] = @Book_Authors, [Book_Title] = @Book_Title, [Book_"& _ 
                 "Edition] = @Book_Edition, [Book_PublisherLocation] = @Book_PublisherLocation, [Bo"& _ 
                 "ok_PublisherName] = @Book_PublisherName, [Book_PublicationYear] = @Book_Publicatio"& _ 
-                "nYear, [Book_Notes] = @Book_Notes WHERE (([Book_GUID] = @Original_Book_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT "& _ 
-                "Book_GUID, Book_ShortName, Book_Authors, Book_Title, Book_Edition, Book_Publisher"& _ 
-                "Location, Book_PublisherName, Book_PublicationYear, Book_Notes FROM Reference_Boo"& _ 
-                "k WHERE (Book_GUID = @Book_GUID)"
+                "nYear, [Book_Notes] = @Book_Notes WHERE (([Book_GUID] = @Original_Book_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Dim Book_GUIDParam2 As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
             Book_GUIDParam2.ParameterName = "@Book_GUID"
