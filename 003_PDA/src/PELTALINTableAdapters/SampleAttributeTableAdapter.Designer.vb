@@ -110,7 +110,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[SampleAttribute] WHERE (([SampleAtt_GUID] = @Original_SampleAt"& _
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [SampleAttribute] WHERE (([SampleAtt_GUID] = @Original_SampleAt"& _
                 "t_GUID))"
             Me._adapter.DeleteCommand.CommandType = System.Data.CommandType.Text
             Dim param As System.Data.SqlServerCe.SqlCeParameter = New System.Data.SqlServerCe.SqlCeParameter()
@@ -122,7 +122,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[SampleAttribute] ([SampleAtt_GUID], [SampleAtt_Method_GUID], ["& _
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [SampleAttribute] ([SampleAtt_GUID], [SampleAtt_Method_GUID], ["& _
                 "SampleAtt_FieldName], [SampleAtt_Caption], [SampleAtt_Order], [SampleAtt_ReadOnl"& _
                 "y], [SampleAtt_Unit_GUID], [SampleAtt_DataType_GUID], [SampleAtt_DecimalPlaces],"& _
                 " [SampleAtt_Calculation], [SampleAtt_Value_Default], [SampleAtt_Value_Minimum], "& _
@@ -134,13 +134,7 @@ Namespace PELTALINTableAdapters
                 "aces, @SampleAtt_Calculation, @SampleAtt_Value_Default, @SampleAtt_Value_Minimum"& _
                 ", @SampleAtt_Value_Maximum, @SampleAtt_Value_Length, @SampleAtt_DisplayLength, @"& _
                 "SampleAtt_AllowNull, @SampleAtt_Visible, @SampleAtt_Description, @SampleAtt_Data"& _
-                "Level_GUID, @SampleAtt_LimitToList);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT SampleAtt_GUID, SampleAtt_Method_GUID, SampleAtt_F"& _
-                "ieldName, SampleAtt_Caption, SampleAtt_Order, SampleAtt_ReadOnly, SampleAtt_Unit"& _
-                "_GUID, SampleAtt_DataType_GUID, SampleAtt_DecimalPlaces, SampleAtt_Calculation, "& _
-                "SampleAtt_Value_Default, SampleAtt_Value_Minimum, SampleAtt_Value_Maximum, Sampl"& _
-                "eAtt_Value_Length, SampleAtt_DisplayLength, SampleAtt_AllowNull, SampleAtt_Visib"& _
-                "le, SampleAtt_Description, SampleAtt_DataLevel_GUID, SampleAtt_LimitToList FROM "& _
-                "SampleAttribute WHERE (SampleAtt_GUID = @SampleAtt_GUID)"
+                "Level_GUID, @SampleAtt_LimitToList)"
             Me._adapter.InsertCommand.CommandType = System.Data.CommandType.Text
             param = New System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@SampleAtt_GUID"
@@ -257,7 +251,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[SampleAttribute] SET [SampleAtt_GUID] = @SampleAtt_GUID, [SampleAtt"& _
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [SampleAttribute] SET [SampleAtt_GUID] = @SampleAtt_GUID, [SampleAtt"& _
                 "_Method_GUID] = @SampleAtt_Method_GUID, [SampleAtt_FieldName] = @SampleAtt_Field"& _
                 "Name, [SampleAtt_Caption] = @SampleAtt_Caption, [SampleAtt_Order] = @SampleAtt_O"& _
                 "rder, [SampleAtt_ReadOnly] = @SampleAtt_ReadOnly, [SampleAtt_Unit_GUID] = @Sample"& _
@@ -270,13 +264,7 @@ Namespace PELTALINTableAdapters
                 "wNull, [SampleAtt_Visible] = @SampleAtt_Visible, [SampleAtt_Description] = @Samp"& _
                 "leAtt_Description, [SampleAtt_DataLevel_GUID] = @SampleAtt_DataLevel_GUID, [Sampl"& _
                 "eAtt_LimitToList] = @SampleAtt_LimitToList WHERE (([SampleAtt_GUID] = @Original_"& _
-                "SampleAtt_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT SampleAtt_GUID, SampleAtt_Method_GUID, SampleA"& _
-                "tt_FieldName, SampleAtt_Caption, SampleAtt_Order, SampleAtt_ReadOnly, SampleAtt_"& _
-                "Unit_GUID, SampleAtt_DataType_GUID, SampleAtt_DecimalPlaces, SampleAtt_Calculati"& _
-                "on, SampleAtt_Value_Default, SampleAtt_Value_Minimum, SampleAtt_Value_Maximum, S"& _
-                "ampleAtt_Value_Length, SampleAtt_DisplayLength, SampleAtt_AllowNull, SampleAtt_V"& _
-                "isible, SampleAtt_Description, SampleAtt_DataLevel_GUID, SampleAtt_LimitToList F"& _
-                "ROM SampleAttribute WHERE (SampleAtt_GUID = @SampleAtt_GUID)"
+                "SampleAtt_GUID))"
             Me._adapter.UpdateCommand.CommandType = System.Data.CommandType.Text
             param = New System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@SampleAtt_GUID"
