@@ -207,6 +207,9 @@ Public Class Calculation_Builder
             Else
                 ' An empty box has no selection to remove, so the text is set directly.
                 txtEquation.Text = InsertString
+                txtEquation.Focus()
+                txtEquation.SelectionStart = InsertString.Length
+                txtEquation.SelectionLength = 0
             End If
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
