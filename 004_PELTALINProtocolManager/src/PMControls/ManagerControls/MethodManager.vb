@@ -665,6 +665,7 @@ Public Class MethodManager
             ' This runs after the state is restored, so the grids follow the restored node rather
             ' than the first node that LoadTreeView selected.
             ChangeChildGridView()
+            UpdateSelectedElements()
             ChangeMenuState()
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
@@ -799,6 +800,12 @@ Public Class MethodManager
                         FormatGrid(dtgSampleAttributes, "SampleAttribute")
                         dtgSampleAttributes.Sort(dtgSampleAttributes.Columns("SampleAtt_Order"), ListSortDirection.Ascending)
                         lblSampleAttributeGridHeadLabel.Text = "Sample Attributes (" & SampleAttributesBindingSource.Count.ToString & " Shown)"
+                    Case "MethodAttribute"
+                        MethodAttributesBindingSource.DataMember = "MethodAttribute"
+                        MethodAttributesBindingSource.Filter = GetFilterStringByGuid("MethodAtt_Method_GUID", CType(trvMethods.SelectedNode.Parent, DatabaseRowTreeNode).PrimaryKeyGUID)
+                        FormatGrid(dtgMethodAttributes, "MethodAttribute")
+                        dtgMethodAttributes.Sort(dtgMethodAttributes.Columns("MethodAtt_Order"), ListSortDirection.Ascending)
+                        lblMethodAttributeGridHeadLabel.Text = "Method Attributes (" & MethodAttributesBindingSource.Count.ToString & " Shown)"
                 End Select
             End If
 
