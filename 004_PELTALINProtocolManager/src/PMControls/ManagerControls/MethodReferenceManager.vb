@@ -25,7 +25,12 @@ Public Class MethodReferenceManager
 
     Private Sub FillReferences()
         Try
+            Dim OldControls(Me.pnlReferenceMLAPanel.Controls.Count - 1) As Control
+            Me.pnlReferenceMLAPanel.Controls.CopyTo(OldControls, 0)
             Me.pnlReferenceMLAPanel.Controls.Clear()
+            For Each OldControl As Control In OldControls
+                OldControl.Dispose()
+            Next
             Dim Ref As ReferenceMLAControl
             ' CurrentRows leaves deleted links out, and the empty sort keeps the table order.
             Using ReferenceView As New DataView(My.Application.CurrentProtocolManagerDataInstance.DataSet.MM_Method_Reference, Utilities.DataViewTools.GetFilterStringByGuid(My.Application.CurrentProtocolManagerDataInstance.DataSet.MM_Method_Reference.MM_Method_GUIDColumn.ColumnName, Me._Method_GUID), "", DataViewRowState.CurrentRows)
