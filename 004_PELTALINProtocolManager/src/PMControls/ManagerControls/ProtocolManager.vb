@@ -1012,6 +1012,13 @@ Public Class ProtocolManager
                         dtgChildView.Sort(dtgChildView.Columns("MethodAtt_Order"), System.ComponentModel.ListSortDirection.Ascending)
                         lblDataGridViewHeading.Text = "Method Attributes (" & ChildBindingSource.Count.ToString & " Shown)"
 
+                    Case "MethodAttribute"
+                        ChildBindingSource.DataMember = "MethodAttribute"
+                        ChildBindingSource.Filter = GetFilterStringByGuid("MethodAtt_GUID", SelectedObjects.PrimaryKeyGUID)
+                        PMUtils.DataGridView_Helpers.FormatGrid(dtgChildView, "MethodAttribute")
+                        dtgChildView.Sort(dtgChildView.Columns("MethodAtt_Order"), System.ComponentModel.ListSortDirection.Ascending)
+                        lblDataGridViewHeading.Text = "Method Attributes (" & ChildBindingSource.Count.ToString & " Shown)"
+
                 End Select
             End If
             ' Makes the first child the grid's current row so a grid element enters the selection.
