@@ -149,6 +149,7 @@ Public Class FilterBar
             Return lstMethod_GUID
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            Return New Generic.List(Of Guid)
         End Try
     End Function
 
@@ -235,6 +236,7 @@ Public Class FilterBar
             For Each olsList As OrganizationList In Controls
                 If olsList.OrganizationGroup_GUID.Equals(OrganizationGroup_GUID) Then
                     Controls.Remove(olsList)
+                    olsList.Dispose()
                     RedrawOrganizationLists()
                     ReFilterOrganizations()
                 End If
