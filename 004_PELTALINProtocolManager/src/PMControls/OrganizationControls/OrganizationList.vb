@@ -334,7 +334,8 @@ Public Class OrganizationList
             Me.lblOrganizationGroup_Name.BorderStyle = Windows.Forms.BorderStyle.Fixed3D
             ' Only a drop onto the header label raises Dropped. A drop on the list or the control
             ' only resets the border.
-            If TypeOf sender Is Label AndAlso TypeOf DirectCast(sender, Label).Parent Is OrganizationList Then
+            If TypeOf sender Is Label AndAlso TypeOf DirectCast(sender, Label).Parent Is OrganizationList _
+                    AndAlso e.Data.GetDataPresent(GetType(OrganizationList)) Then
                 e.Data.GetData(GetType(OrganizationList))
                 ' The arguments carry the dragged list first and this list second. The two may be
                 ' the same control when dropped on itself.
