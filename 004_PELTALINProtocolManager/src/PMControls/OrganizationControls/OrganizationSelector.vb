@@ -113,6 +113,12 @@ Public Class OrganizationSelector
             ' Hidden during the rebuild; the Finally block always shows it again, even after an
             ' error.
             SplitContainer1.Visible = False
+            For j As Integer = SplitContainer1.Panel1.Controls.Count - 1 To 0 Step -1
+                SplitContainer1.Panel1.Controls(j).Dispose()
+            Next
+            For j As Integer = SplitContainer1.Panel2.Controls.Count - 1 To 0 Step -1
+                SplitContainer1.Panel2.Controls(j).Dispose()
+            Next
             SplitContainer1.Panel1.Controls.Clear()
             SplitContainer1.Panel2.Controls.Clear()
             'For each row in the organization group table
