@@ -31,8 +31,9 @@ Public MustInherit Class Method
                     ' Guid.Empty as the second argument means there is no source method.
                     ' DuplicateMethod passes the source GUID instead. The new GUID is returned
                     ' whatever the version dialog returns.
-                    Dim VB As New PELTALIN.ProtocolManager.PMForms.Version_Builder(MB.Method_GUID, Guid.Empty, PELTALIN.ProtocolManager.PMForms.Version_Builder.VersionTypeEnum.Method)
-                    VB.ShowDialog()
+                    Using VB As New PELTALIN.ProtocolManager.PMForms.Version_Builder(MB.Method_GUID, Guid.Empty, PELTALIN.ProtocolManager.PMForms.Version_Builder.VersionTypeEnum.Method)
+                        VB.ShowDialog()
+                    End Using
                     Return MB.Method_GUID
 
                 Case DialogResult.Cancel
@@ -41,6 +42,8 @@ Public MustInherit Class Method
             End Select
         Catch ex As Exception
             ExceptionHandling.LogExceptionFromFormLaunch(ex, False)
+        Finally
+            MB.Dispose()
         End Try
 
     End Function
@@ -227,6 +230,7 @@ Public MustInherit Class Method
                 End Try
                 Return True
             Else
+                Method.Method_Production = False
                 MessageBox.Show("The method has errors." & Environment.NewLine & _
                     "Save cannot be committed until all the errors on the method have been resolved.", "Method has Errors", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Return False
@@ -339,6 +343,8 @@ Public MustInherit Class Method
                 PMUtils.Export_Helpers.ExportDevelopmentDatasetToFile(GetExportMethodDataSet(Method_GUID))
 
             End If
+
+            Return True
 
 
         Catch ex As Exception
