@@ -22,13 +22,14 @@ Namespace PMElements
             ' Only OK yields the builder's new GUID. Cancel, any other dialog result, or a logged
             ' exception leave the function at its default return value, Guid.Empty.
             Try
-                Dim theForm As New MethodAttribute_Builder(Method_GUID)
+                Using theForm As New MethodAttribute_Builder(Method_GUID)
                 Select Case theForm.ShowDialog()
                     Case DialogResult.OK
                         Return theForm.MethodAttribute_GUID
                     Case DialogResult.Cancel
                         Return Guid.Empty
                 End Select
+                End Using
             Catch ex As System.Exception
                 Call ER.LogExceptionFromFormLaunch(ex, False)
             End Try
@@ -75,6 +76,7 @@ Namespace PMElements
                 Select Case MessageBox.Show(theMsg, "Delete Method Attribute", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
                     Case DialogResult.Yes
                         MethodAttributeMarkDeleted(MethodAttribute_GUID)
+                        Return True
                     Case DialogResult.No
                         Return False
                 End Select
