@@ -69,7 +69,7 @@ Public Class OrganizationGroup
                                                                                      My.Application.CurrentProtocolManagerDataInstance.DataSet.MM_Organization_Method.MM_Organization_GUIDColumn.ColumnName, _
                                                                                      MethodOrganizationGuids, _
                                                                                      My.Application.CurrentProtocolManagerDataInstance.DataSet.MM_Organization_Method.MM_Method_GUIDColumn.ColumnName, _
-                                                                                     Utilities.RelationshipTools.VennArgVar.Intersection)
+                                                                                     Utilities.RelationshipTools.VennArgVar.Jt)
 
 			' Deletion is refused while any method refers to an organization in the group; the two
 			' branches differ only in "Method" versus "Methods".
