@@ -34,6 +34,8 @@ Namespace PMElements
                 End Select
             Catch ex As System.Exception
                 Call ER.LogExceptionFromFormLaunch(ex, False)
+            Finally
+                theForm.Dispose()
             End Try
         End Function
 
@@ -44,8 +46,9 @@ Namespace PMElements
 			''' <returns>True if OK is pressed, False if the form is canceled.</returns>
 			''' <remarks></remarks>
         Public Shared Function EditProject(ByVal Project_GUID As System.Guid) As Boolean
+            Dim theForm As Project_Builder = Nothing
             Try
-                Dim theForm As New Project_Builder(Project_GUID)
+                theForm = New Project_Builder(Project_GUID)
             Select Case theForm.ShowDialog()
                     Case DialogResult.OK
                         Return True
@@ -54,6 +57,8 @@ Namespace PMElements
                 End Select
             Catch ex As Exception
                 Call ER.LogExceptionFromFormLaunch(ex, False)
+            Finally
+                If theForm IsNot Nothing Then theForm.Dispose()
             End Try
         End Function
 
@@ -77,6 +82,8 @@ Namespace PMElements
                 End Select
             Catch ex As System.Exception
                 Call ER.LogExceptionFromFormLaunch(ex, False)
+            Finally
+                theForm.Dispose()
             End Try
         End Function
 
@@ -87,8 +94,9 @@ Namespace PMElements
 			''' <returns>True if Ok is pressed; false if Cancel is pressed.</returns>
 			''' <remarks></remarks>
         Public Shared Function EditProtocolsInProject(ByVal Project_GUID As System.Guid) As Boolean
+            Dim theForm As Project_ProtocolSelector = Nothing
             Try
-                Dim theForm As New Project_ProtocolSelector(Project_GUID)
+                theForm = New Project_ProtocolSelector(Project_GUID)
             Select Case theForm.ShowDialog()
                 Case DialogResult.OK
                     Return True
@@ -97,6 +105,8 @@ Namespace PMElements
             End Select
         Catch ex As Exception
             Call ER.LogExceptionFromFormLaunch(ex, False)
+        Finally
+            If theForm IsNot Nothing Then theForm.Dispose()
         End Try
         End Function
 
