@@ -113,7 +113,7 @@ Namespace PMElements
 
                     ' Any exact match with an existing row's name aborts without duplicating.
                     For Each pRowCheck As DataAccessModule.ProtocolManagerDataAccess.PMDataSet.ProtocolRow In My.Application.CurrentProtocolManagerDataInstance.DataSet.Protocol.Rows
-                        If pRowCheck.Protocol_Name = theForm.NewName Then
+                        If pRowCheck.RowState <> DataRowState.Deleted AndAlso pRowCheck.Protocol_Name = theForm.NewName Then
                             MsgBox("The protocol " & theForm.NewName & " already exists.  You must select a different method name.", MsgBoxStyle.Information, "Duplicate Method")
                             Return Guid.Empty
                         End If
@@ -233,6 +233,7 @@ Namespace PMElements
                     Return True
 
             Else
+                    pRow.Protocol_Production = False
                     MessageBox.Show("The Protocol has errors." & Environment.NewLine & Environment.NewLine & _
                                     "Save cannot be committed until all the errors on the Protocol have been resolved.", "Protocol has Errors", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Return False
