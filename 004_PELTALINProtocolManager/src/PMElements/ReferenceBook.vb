@@ -39,6 +39,8 @@ Public Class ReferenceBook
       End Select
     Catch ex As Exception
       ErrorModule.ExceptionHandling.LogExceptionFromFormLaunch(ex, False)
+    Finally
+      RefBook.Dispose()
     End Try
   End Function
 
@@ -60,7 +62,7 @@ Public Class ReferenceBook
     ' Make a component object
     Try
       ' Any other dialog result or a logged exception gives False.
-      Dim referenceBookBuilder As ReferenceBook_Builder = New ReferenceBook_Builder(Book_Guid)
+      Using referenceBookBuilder As ReferenceBook_Builder = New ReferenceBook_Builder(Book_Guid)
 
       ' Display form
       Select Case referenceBookBuilder.ShowDialog()
@@ -69,6 +71,7 @@ Public Class ReferenceBook
         Case DialogResult.Cancel
           Return False
       End Select
+      End Using
     Catch ex As Exception
       ErrorModule.ExceptionHandling.LogExceptionFromFormLaunch(ex, False)
     End Try
@@ -108,6 +111,9 @@ Public Class ReferenceBook
 
       If Not RefBookDataRow.IsBook_TitleNull Then
         If RefBookDataRow.Book_Title.Length > 0 Then
+          If sb.Length > 0 Then
+            sb.Append(" - ")
+          End If
           sb.Append(RefBookDataRow.Book_Title)
         End If
       End If
