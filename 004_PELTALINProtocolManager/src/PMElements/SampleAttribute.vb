@@ -19,6 +19,7 @@ Public MustInherit Class SampleAttribute
       ' Create a new instance of the SampleAttribute_Builder class
       sampleAttributeBuilder = New SampleAttribute_Builder(Method_GUID)
 
+      Using sampleAttributeBuilder
       ' Show the user interface
       Select Case sampleAttributeBuilder.ShowDialog()
         Case DialogResult.OK
@@ -26,6 +27,7 @@ Public MustInherit Class SampleAttribute
         Case DialogResult.Cancel
           Return Guid.Empty
       End Select
+      End Using
 
     Catch ex As Exception
       ErrorModule.ExceptionHandling.LogExceptionFromFormLaunch(ex, False)
@@ -43,6 +45,7 @@ Public MustInherit Class SampleAttribute
       ' Create a new instance of the SampleAttribute_Builder class, default to editting
       sampleAttributeBuilder = New SampleAttribute_Builder(Method_GUID, SampleAttribute_GUID)
 
+      Using sampleAttributeBuilder
       ' Show the editing interface
       Select Case sampleAttributeBuilder.ShowDialog
         Case DialogResult.OK
@@ -50,6 +53,7 @@ Public MustInherit Class SampleAttribute
         Case DialogResult.Cancel
           Return False
       End Select
+      End Using
     Catch ex As Exception
       ErrorModule.ExceptionHandling.LogExceptionFromFormLaunch(ex, False)
     End Try
@@ -84,6 +88,7 @@ Public MustInherit Class SampleAttribute
         ' to the attribute is made before it is marked deleted.
         Case DialogResult.Yes
           SampleAttributeMarkDeleted(SampleAttribute_GUID)
+          Return True
         Case DialogResult.No
           Return False
       End Select
@@ -121,6 +126,7 @@ Public MustInherit Class SampleAttribute
       ' Create a new instance of the SampleAttributeCalculation_Builder class
       calculationBuilder = New SampleAttributeCalculation_Builder(SampleAttribute_GUID)
 
+      Using calculationBuilder
       ' Show the editing interface
       Select Case calculationBuilder.ShowDialog
         Case DialogResult.OK
@@ -128,6 +134,7 @@ Public MustInherit Class SampleAttribute
         Case DialogResult.Cancel
           Return False
       End Select
+      End Using
     Catch ex As Exception
       ErrorModule.ExceptionHandling.LogExceptionFromFormLaunch(ex, False)
     End Try
