@@ -334,7 +334,7 @@ Partial Class MethodAttribute_Builder
         Me.chkVisible.Location = New System.Drawing.Point(0, 205)
         Me.chkVisible.Name = "chkVisible"
         Me.chkVisible.Size = New System.Drawing.Size(353, 21)
-        Me.chkVisible.TabIndex = 1
+        Me.chkVisible.TabIndex = 9
         Me.chkVisible.Text = "True"
         Me.chkVisible.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.chkVisible.UseVisualStyleBackColor = True
