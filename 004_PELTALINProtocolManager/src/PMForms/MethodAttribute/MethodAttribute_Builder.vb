@@ -83,6 +83,7 @@ Namespace PMForms.MethodAttribute
                 If _MethodAttributeDataRow Is Nothing Then
                     MessageBox.Show("The Method Attribute you are attempting to edit does not exist in the database you are connected to.", "No Method Attribute", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Me.Close()
+                    Exit Sub
                 End If
                 MethodAttributeBindingSource.Filter = DataViewTools.GetFilterStringByGuid("MethodAtt_GUID", _MethodAttributeDataRow.MethodAtt_GUID)
                 pmcMethodAttributeCodesManager.SetMethodAttribute_GUID(_MethodAttributeDataRow.MethodAtt_GUID)
