@@ -25,16 +25,16 @@ Public Class Program_Properties
 		InitializeComponent()
 
 		Try
-			'Set up the program binding source
-			SetProgramBindingSources()
-
 			'Find the data row of the requested Program
 			_ProgramDataRow = My.Application.CurrentProtocolManagerDataInstance.DataSet.Program.FindByProgram_GUID(Program_GUID)
-			' A missing row is thrown and caught below, so it is logged and the contact and filter
-			' steps are skipped.
+			' A missing row is thrown and caught below, so it is logged and the binding, contact
+			' and filter steps are skipped: no program's data is shown.
 			If _ProgramDataRow Is Nothing Then
 				Throw New Exception("The Program you are attempting to view does not exist in the database you are connected to.")
 			End If
+
+			'Set up the program binding source
+			SetProgramBindingSources()
 
 			' The contact tab loads by its own GUID, not through the binding source.
 			Me.pmcContactControl.SetLU_Contact_GUID(Me._ProgramDataRow.Program_Contact_GUID)
