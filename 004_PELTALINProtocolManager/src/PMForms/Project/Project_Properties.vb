@@ -10,13 +10,13 @@ Public Class Project_Properties
     Public Sub New(ByVal Project_GUID As Guid)
         InitializeComponent()
         Try
-            SetProjectBindingSources()
             _ProjectDataRow = My.Application.CurrentProtocolManagerDataInstance.DataSet.Project.FindByProject_GUID(Project_GUID)
             If _ProjectDataRow Is Nothing Then
                 ' Thrown so a missing project reaches the catch below and is logged there instead
-                ' of leaving the constructor.
+                ' of leaving the constructor; no bindings are set, so no other project is shown.
                 Throw New Exception("The Project you are attempting to view does not exist in the database you are connected to.")
             End If
+            SetProjectBindingSources()
             pmcContactControl.SetLU_Contact_GUID(_ProjectDataRow.Project_Contact_GUID)
             ' Narrows the project source to the one row with this GUID, so the bound text boxes
             ' show only this project.
