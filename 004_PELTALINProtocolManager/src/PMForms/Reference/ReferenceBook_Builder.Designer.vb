@@ -192,7 +192,7 @@ Partial Class ReferenceBook_Builder
         Me.txtPublisherLocation.MaxLength = 200
         Me.txtPublisherLocation.Name = "txtPublisherLocation"
         Me.txtPublisherLocation.Size = New System.Drawing.Size(208, 20)
-        Me.txtPublisherLocation.TabIndex = 2
+        Me.txtPublisherLocation.TabIndex = 5
         '
         'txtEdition
         '
