@@ -14,26 +14,24 @@ Public Class ReferenceJournal_Properties
 
     ''' <summary>
     ''' Journal_GUID must be the key of a row already loaded in the current data set; an unknown key
-    ''' leaves the form without a filter.
+    ''' leaves the form without bindings.
     ''' </summary>
     Public Sub New(ByVal Journal_GUID As Guid)
         InitializeComponent()
 
         Try
-            ' Bindings are wired before the row lookup, so they exist even when the lookup below
-            ' fails.
-            Call SetReference_JournalBindingSources()
-
             ' Set row based on key passed in
             _Reference_JournalDataRow = My.Application.CurrentProtocolManagerDataInstance.DataSet. _
                                         Reference_Journal. _
                                         FindByJournal_GUID(Journal_GUID)
 
-            ' This throw is caught below, so the constructor still returns normally and the filter
-            ' line is skipped.
+            ' This throw is caught below, so the constructor still returns normally and the binding
+            ' and filter lines after it are skipped; no other journal is shown.
             If _Reference_JournalDataRow Is Nothing Then
                 Throw New Exception("The journal reference you are attempting to edit does not exist in the database you are connected to.")
             End If
+
+            Call SetReference_JournalBindingSources()
 
             ' Set binding source's filter.
             ReferenceJournalBindingSource.Filter = GetFilterStringByGuid(My.Application.CurrentProtocolManagerDataInstance. _
