@@ -10,20 +10,21 @@ Public Partial Class ReferenceWebsite_Properties
 
   ''' <summary>
   ''' Any failure here, including an unknown GUID, is logged and not rethrown, so the caller still
-  ''' gets a form, just without the filter.
+  ''' gets a form.
   ''' </summary>
   Public Sub New(ByVal WebSite_GUID As System.Guid)
     InitializeComponent()
 
     Try
-      ' Bindings are added before the lookup; the filter set after it is what picks the row they
-      ' show.
-      SetReference_WebSiteBindingSources()
       _Reference_WebSiteDataRow = My.Application.CurrentProtocolManagerDataInstance.DataSet.Reference_WebSite.FindByWebSite_GUID(WebSite_GUID)
 
+      ' Thrown before any binding is added, so no other website is shown.
       If _Reference_WebSiteDataRow Is Nothing Then
         Throw New Exception("The website reference you are attempting to edit does not exist in the database you are connected to.")
       End If
+
+      ' Bindings are added first; the filter set after them is what picks the row they show.
+      SetReference_WebSiteBindingSources()
 
       ' Narrows the binding source to the one row with this GUID, so every bound text box shows
       ' that row and not the table's first row.
