@@ -346,7 +346,7 @@ Public Class ProgramProjectProtocol_Report
                              & " of " _
                              & totalprograms _
                              & "):   " _
-                             & Progr.Text _
+                             & RtfEscape(Progr.Text) _
                              & "\tab PAGE: " _
                              & "{\field{\*\fldinst { PAGE }}{\fldrslt {1}}}\sectd " _
                              & " { of } " _
@@ -360,17 +360,18 @@ Public Class ProgramProjectProtocol_Report
                         ' front of it. The section break therefore comes first and the footer
                         ' applies to the new section, with page numbers restarting at 1.
                         TextAndFooter.Insert(index, "\pgnrestart\sect", 1)
+                        index += "\pgnrestart\sect".Length
                     End If
                     ' This is the lower bound for the next marker search: the footer length plus
                     ' totalchars past the insert point. For example, index 500 with a
-                    ' 180-character footer gives 690. It does not count the 16 characters of
-                    ' "\pgnrestart\sect" when that was also inserted.
+                    ' 180-character footer gives 690. When "\pgnrestart\sect" was also inserted,
+                    ' index has already been moved past its 16 characters.
                     endofcurrentline = index + totalchars + ("{\footerr\pard\tx7500\b0\fs16 Program (" _
                                                & currentprogram _
                                                & " of " _
                                                & totalprograms _
                                                & "):   " _
-                                               & Progr.Text _
+                                               & RtfEscape(Progr.Text) _
                                                & "\tab PAGE: " _
                                                & "{\field{\*\fldinst { PAGE }}{\fldrslt {1}}}\sectd " _
                                                & " { of } " _
@@ -392,7 +393,7 @@ Public Class ProgramProjectProtocol_Report
                                                  & " of " _
                                                  & totalprograms _
                                                  & "):   " _
-                                                 & Progr.Text _
+                                                 & RtfEscape(Progr.Text) _
                                                  & "\tab PAGE: " _
                                                  & "N/A" _
                                                  & " \par Project (" _
@@ -400,7 +401,7 @@ Public Class ProgramProjectProtocol_Report
                                                  & " of " _
                                                  & totalprojects _
                                                  & "):  " _
-                                                 & Proj.Text _
+                                                 & RtfEscape(Proj.Text) _
                                                  & "\tab PAGE: " _
                                                  & "{\field{\*\fldinst { PAGE }}{\fldrslt {1}}}\sectd " _
                                                  & " { of } " _
@@ -417,7 +418,7 @@ Public Class ProgramProjectProtocol_Report
                                                    & " of " _
                                                    & totalprograms _
                                                    & "):   " _
-                                                   & Progr.Text _
+                                                   & RtfEscape(Progr.Text) _
                                                    & "\tab PAGE: " _
                                                    & "N/A" _
                                                    & " \par Project (" _
@@ -425,7 +426,7 @@ Public Class ProgramProjectProtocol_Report
                                                    & " of " _
                                                    & totalprojects _
                                                    & "):  " _
-                                                   & Proj.Text _
+                                                   & RtfEscape(Proj.Text) _
                                                    & "\tab PAGE: " _
                                                    & "{\field{\*\fldinst { PAGE }}{\fldrslt {1}}}\sectd " _
                                                    & " { of } " _
@@ -452,7 +453,7 @@ Public Class ProgramProjectProtocol_Report
                                              & " of " _
                                              & totalprograms _
                                              & "):   " _
-                                             & Progr.Text _
+                                             & RtfEscape(Progr.Text) _
                                              & "\tab PAGE: " _
                                              & "N/A" _
                                              & " \par Project (" _
@@ -460,7 +461,7 @@ Public Class ProgramProjectProtocol_Report
                                              & " of " _
                                              & totalprojects _
                                              & "):  " _
-                                             & Proj.Text _
+                                             & RtfEscape(Proj.Text) _
                                              & "\tab PAGE: " _
                                              & "N/A" _
                                              & " \par Protocols (" _
@@ -477,13 +478,14 @@ Public Class ProgramProjectProtocol_Report
                         ' above it was checked.
                         If currentproject <> 0 Or currentprogram <> 0 Then
                             TextAndFooter.Insert(index, "\pgnrestart\sect", 1)
+                            index += "\pgnrestart\sect".Length
                         End If
                         endofcurrentline = index + totalchars + ("{\footerr\pard\tx7500\b0\fs16 Program (" _
                                                    & currentprogram _
                                                    & " of " _
                                                    & totalprograms _
                                                    & "):   " _
-                                                   & Progr.Text _
+                                                   & RtfEscape(Progr.Text) _
                                                    & "\tab PAGE: " _
                                                    & "N/A" _
                                                    & " \par Project (" _
@@ -491,7 +493,7 @@ Public Class ProgramProjectProtocol_Report
                                                    & " of " _
                                                    & totalprojects _
                                                    & "):  " _
-                                                   & Proj.Text _
+                                                   & RtfEscape(Proj.Text) _
                                                    & "\tab PAGE: " _
                                                    & "N/A" _
                                                    & " \par Protocols (" _
@@ -710,6 +712,10 @@ Public Class ProgramProjectProtocol_Report
 
    
 #End Region
+
+    Private Function RtfEscape(ByVal text As String) As String
+        Return text.Replace("\", "\\").Replace("{", "\{").Replace("}", "\}")
+    End Function
 
     Private Sub btnGenerateReport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnGenerateReport.Click
         ' The button and the menu item share one generation path.
