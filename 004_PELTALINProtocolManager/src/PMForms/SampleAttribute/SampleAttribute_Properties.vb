@@ -27,7 +27,6 @@ Public Class SampleAttribute_Properties
             ' shown; none of the filters are set.
             If _SampleAttributeDataRow Is Nothing Then
                 MessageBox.Show("The Sample Attribute you are attempting to view does not exist in the database you are connected to.", "No Sample Attribute", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Me.Close()
                 Exit Sub
             End If
 
@@ -56,6 +55,9 @@ Public Class SampleAttribute_Properties
         Try
             ' Load runs once per form instance, so the solution name is prefixed only once.
             Me.Text = My.Application.gbl_CurrentSolutionName & " | " & Me.Text
+            If _SampleAttributeDataRow Is Nothing Then
+                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
+            End If
         Catch ex As Exception
             LogExceptionInFormLoad(ex, False)
         End Try
