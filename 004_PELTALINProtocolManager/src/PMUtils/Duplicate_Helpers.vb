@@ -17,6 +17,11 @@ Public Class Duplicate_Helpers
     ''' </summary>
     Public Shared Function DuplicateProtocol(ByVal Protocol_GUID As System.Guid, ByVal NewProtocol_Name As String) As System.Guid
 
+        ' This stays Guid.Empty when the protocol has no contact, and that value picks the
+        ' branch below.
+        Dim NewProtocol_Contact_GUID As System.Guid
+        Dim NewProtocol_GUID As System.Guid
+
         Try
             ' This is checked first so that any errors found after the copy can only come from the
             ' rows added here.
@@ -33,9 +38,6 @@ Public Class Duplicate_Helpers
 
             'copy Protocol Contact
             Dim ProtocolContactRow As PMDataSet.LU_ContactRow
-            ' This stays Guid.Empty when the protocol has no contact, and that value picks the
-            ' branch below.
-            Dim NewProtocol_Contact_GUID As System.Guid
 
             If Not ProtocolRow.IsProtocol_Contact_GUIDNull Then
 
@@ -46,8 +48,6 @@ Public Class Duplicate_Helpers
                 ' row. This must run before the protocol copy, which needs the new contact GUID.
                 NewProtocol_Contact_GUID = Utilities.DataRowTools.DuplicateRow(ProtocolContactRow)
             End If
-
-            Dim NewProtocol_GUID As System.Guid
 
             ' Without a contact, only name and Production are overridden and the contact column is
             ' not set here.
@@ -89,8 +89,10 @@ Public Class Duplicate_Helpers
             If My.Application.CurrentProtocolManagerDataInstance.UpdateProtocol Then
                 Return NewProtocol_GUID
             End If
+            Call RejectNewProtocolRows(NewProtocol_GUID, NewProtocol_Contact_GUID)
         Catch ex As Exception
             Call LogExceptionInFunction(ex)
+            Call RejectNewProtocolRows(NewProtocol_GUID, NewProtocol_Contact_GUID)
         End Try
 
 
@@ -102,6 +104,8 @@ Public Class Duplicate_Helpers
     ''' reference links. Returns the new method GUID, or Guid.Empty on any failure, which is logged.
     ''' </summary>
     Public Shared Function DuplicateMethod(ByVal Method_GUID As System.Guid, ByVal NewMethod_Name As String) As System.Guid
+
+        Dim NewMethod_GUID As System.Guid
 
         Try
 
@@ -116,7 +120,7 @@ Public Class Duplicate_Helpers
                 Throw New Exception("The method requested to be duplicated does not exist in the database you are connected to.")
             End If
 
-            Dim NewMethod_GUID As System.Guid = _
+            NewMethod_GUID = _
               Utilities.DataRowTools.DuplicateRow(MethodRow, New Generic.KeyValuePair(Of String, Object)(My.Application.CurrentProtocolManagerDataInstance.DataSet.Method.Method_NameColumn.ColumnName, NewMethod_Name), New Generic.KeyValuePair(Of String, Object)(My.Application.CurrentProtocolManagerDataInstance.DataSet.Method.Method_ProductionColumn.ColumnName, False))
             Dim MethodAttributeRow As PMDataSet.MethodAttributeRow
             Dim NewMethodAttributeGUID As System.Guid
@@ -172,11 +176,56 @@ Public Class Duplicate_Helpers
             If My.Application.CurrentProtocolManagerDataInstance.UpdateMethod Then
                 Return NewMethod_GUID
             End If
+            Call RejectNewMethodRows(NewMethod_GUID)
 
         Catch ex As Exception
             Call LogExceptionInFunction(ex)
+            Call RejectNewMethodRows(NewMethod_GUID)
         End Try
     End Function
+
+    ' Removes the unsaved rows added for a protocol copy, links first, then the protocol and its contact.
+    Private Shared Sub RejectNewProtocolRows(ByVal NewProtocol_GUID As System.Guid, ByVal NewProtocol_Contact_GUID As System.Guid)
+        With My.Application.CurrentProtocolManagerDataInstance.DataSet
+            Dim NewProtocolRow As PMDataSet.ProtocolRow = .Protocol.FindByProtocol_GUID(NewProtocol_GUID)
+            If NewProtocolRow IsNot Nothing Then
+                For Each LinkRow As PMDataSet.MM_Protocol_MethodRow In NewProtocolRow.GetMM_Protocol_MethodRows
+                    LinkRow.RejectChanges()
+                Next
+                NewProtocolRow.RejectChanges()
+            End If
+            Dim NewContactRow As PMDataSet.LU_ContactRow = .LU_Contact.FindByLU_Contact_GUID(NewProtocol_Contact_GUID)
+            If NewContactRow IsNot Nothing Then
+                NewContactRow.RejectChanges()
+            End If
+        End With
+    End Sub
+
+    ' Removes the unsaved rows added for a method copy, children first, then the method itself.
+    Private Shared Sub RejectNewMethodRows(ByVal NewMethod_GUID As System.Guid)
+        Dim NewMethodRow As PMDataSet.MethodRow = _
+            My.Application.CurrentProtocolManagerDataInstance.DataSet.Method.FindByMethod_GUID(NewMethod_GUID)
+        If NewMethodRow Is Nothing Then Return
+        For Each AttRow As PMDataSet.MethodAttributeRow In NewMethodRow.GetMethodAttributeRows
+            For Each CodeRow As PMDataSet.MethodAttributeCodeRow In AttRow.GetMethodAttributeCodeRows
+                CodeRow.RejectChanges()
+            Next
+            AttRow.RejectChanges()
+        Next
+        For Each SampleRow As PMDataSet.SampleAttributeRow In NewMethodRow.GetSampleAttributeRows
+            For Each SampleCodeRow As PMDataSet.SampleAttributeCodeRow In SampleRow.GetSampleAttributeCodeRows
+                SampleCodeRow.RejectChanges()
+            Next
+            SampleRow.RejectChanges()
+        Next
+        For Each OrgRow As PMDataSet.MM_Organization_MethodRow In NewMethodRow.GetMM_Organization_MethodRows
+            OrgRow.RejectChanges()
+        Next
+        For Each RefRow As PMDataSet.MM_Method_ReferenceRow In NewMethodRow.GetMM_Method_ReferenceRows
+            RefRow.RejectChanges()
+        Next
+        NewMethodRow.RejectChanges()
+    End Sub
 
 End Class
 End Namespace
