@@ -223,6 +223,109 @@ Public Class DatabaseManagerTests
         End Try
     End Sub
 
+    ' Tools ▸ Import .75 from a 0.75 database whose rows leave optional parents and codes empty.
+    <Fact>
+    Public Sub Import75KeepsRowsAfterOnesWithEmptyParents()
+        Dim origin As String = S.Prefix & "75", target As String = S.Prefix & "PM75"
+        Dim m As Guid = Guid.NewGuid(), p As Guid = Guid.NewGuid(), ot As Guid = Guid.NewGuid(), ma As Guid = Guid.NewGuid()
+        Using c As SqlClient.SqlConnection = NewOrigin(origin)
+            Sql(c, "INSERT INTO dbo.Method (Method_GUID, Method_Name, Method_Shape_GUID, Method_Production) VALUES (@0, 'Trees', '3F1C2A6E-5B0D-4C44-9E21-7D0A8B6C1E10', 1)", m)
+            Sql(c, "INSERT INTO dbo.Protocol (Protocol_GUID, Protocol_Name) VALUES (@0, 'Survey')", p)
+            For i As Integer = 1 To 2
+                Sql(c, "INSERT INTO dbo.Method_Version (MV_GUID, MV_Method_GUID, MV_Version, MV_Description, MV_TimeStamp) VALUES (@0, @1, @2, 'v', '2007-01-01')", Guid.NewGuid(), m, i)
+                Sql(c, "INSERT INTO dbo.Protocol_Version (PV_GUID, PV_Protocol_GUID, PV_Version, PV_Description, PV_TimeStamp) VALUES (@0, @1, @2, 'v', '2007-01-01')", Guid.NewGuid(), p, i)
+            Next
+            Sql(c, "INSERT INTO dbo.Organization_Type (OrganizationType_GUID, OrganizationType_Name) VALUES (@0, 'Agency')", ot)
+            Sql(c, "INSERT INTO dbo.Organization (Organization_GUID, Organization_Name) VALUES (@0, 'No type')", Guid.NewGuid())
+            Sql(c, "INSERT INTO dbo.Organization (Organization_GUID, Organization_Type_GUID, Organization_Name) VALUES (@0, @1, 'Typed')", Guid.NewGuid(), ot)
+            Sql(c, "INSERT INTO dbo.Method_Attribute (MethodAtt_GUID, MethodAtt_Method_GUID, MethodAtt_FieldName) VALUES (@0, @1, 'Height')", ma, m)
+            Sql(c, "INSERT INTO dbo.Method_Attribute_Codes (MA_Code_GUID, MA_Code_MethodAtt_GUID, MA_Code_Text) VALUES (@0, @1, 'No code')", Guid.NewGuid(), ma)
+            Sql(c, "INSERT INTO dbo.Method_Attribute_Codes (MA_Code_GUID, MA_Code_MethodAtt_GUID, MA_Code_Code, MA_Code_Text) VALUES (@0, @1, 'T', 'Tall')", Guid.NewGuid(), ma)
+        End Using
+
+        Assert.Contains(Import75(origin, target, Sub() Return), Function(msg) msg.EndsWith("Import Succeeded."))
+        Using c As New SqlClient.SqlConnection(S.ServerInfo().ConnectionStringForDatabase(target))
+            c.Open()
+            Assert.Equal(2, Count(c, "MethodVersion"))
+            Assert.Equal(2, Count(c, "ProtocolVersion"))
+            Assert.Equal(1, Count(c, "Organization"))
+            Assert.Equal(2, Count(c, "MethodAttributeCode"))
+        End Using
+    End Sub
+
+    ' The 0.75 database is gone by the time Translate runs: no success is reported.
+    <Fact>
+    Public Sub Import75FromAnUnreachableDatabaseReportsNoSuccess()
+        Dim origin As String = S.Prefix & "75gone"
+        NewOrigin(origin).Dispose()
+        Dim seen As List(Of String) = Import75(origin, S.Prefix & "PM75gone", Sub() DatabaseTools.DeleteDatabase(S.ServerInfo(), origin))
+        Assert.DoesNotContain(seen, Function(msg) msg.EndsWith("Import Succeeded."))
+    End Sub
+
+    ''' <summary>Tools ▸ Import .75 into a new Protocol Manager database; returns the messages of Translate.</summary>
+    Private Function Import75(ByVal origin As String, ByVal target As String, ByVal beforeTranslate As Action) As List(Of String)
+        S.Create(S.Manager.mbiProtocolManagerCreate, target)
+        S.Command(S.DatabaseNode(target), S.Manager.mnbImport75pbd)
+        Dim translator As ProtocolManager75Tools.PM75Translator = Nothing
+        WindowThread.Run(Sub() translator = Application.OpenForms.OfType(Of ProtocolManager75Tools.PM75Translator)().Last())
+        Try
+            Dim login As New Person(Sub(f)
+                                        Person.Fill("btnConnect", "txtServer", ManagerSession.Server, "txtLogin", ManagerSession.Login, "txtPassword", ManagerSession.Password)(f)
+                                        Dim list As ListBox = Person.Field(Of ListBox)(f, "lstDatabases")
+                                        list.SelectedIndex = list.Items.IndexOf(origin)
+                                        Person.Press(f, "OK")
+                                    End Sub)
+            login.Run(Sub() Person.Click(translator.mnbConnectOldPMDatabase))
+            beforeTranslate()
+            Dim asked As New Person(Person.Answer("Yes"))
+            asked.Run(Sub() Person.Click(translator.mnbTranslate))
+            Return asked.Seen
+        Finally
+            Person.Close(translator)
+        End Try
+    End Function
+
+    ''' <summary>A 0.75 database with every table of the translator's dataset; returns an open connection to it.</summary>
+    Private Function NewOrigin(ByVal origin As String) As SqlClient.SqlConnection
+        Using c As New SqlClient.SqlConnection(S.ServerInfo().ConnectionString)
+            c.Open()
+            Sql(c, "CREATE DATABASE [" & origin & "]")
+        End Using
+        Dim db As New SqlClient.SqlConnection(S.ServerInfo().ConnectionStringForDatabase(origin))
+        db.Open()
+        For Each t As DataTable In New ProtocolManager75Tools.PM75Dataset().Tables
+            Sql(db, "CREATE TABLE dbo.[" & t.TableName & "] (" & String.Join(", ", t.Columns.Cast(Of DataColumn)().Select(Function(col) "[" & col.ColumnName & "] " & SqlType(col.DataType))) & ")")
+        Next
+        Sql(db, "INSERT INTO dbo.Schema_Version (Schema_PK, Schema_Name, Schema_Version) VALUES (@0, 'Protocol Builder Beta 0.75', '0.75.0.1')", Guid.NewGuid())
+        Return db
+    End Function
+
+    Private Shared Function SqlType(ByVal type As Type) As String
+        Select Case Type.GetTypeCode(type)
+            Case TypeCode.String : Return "nvarchar(4000)"
+            Case TypeCode.Int32 : Return "int"
+            Case TypeCode.Boolean : Return "bit"
+            Case TypeCode.DateTime : Return "datetime"
+            Case TypeCode.Double : Return "float"
+        End Select
+        Return "uniqueidentifier"
+    End Function
+
+    Private Shared Sub Sql(ByVal c As SqlClient.SqlConnection, ByVal text As String, ByVal ParamArray values() As Object)
+        Using cmd As New SqlClient.SqlCommand(text, c)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@" & i, values(i))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Shared Function Count(ByVal c As SqlClient.SqlConnection, ByVal table As String) As Integer
+        Using cmd As New SqlClient.SqlCommand("SELECT COUNT(*) FROM dbo.[" & table & "]", c)
+            Return CInt(cmd.ExecuteScalar())
+        End Using
+    End Function
+
     <Fact>
     Public Sub SelectingADatabaseShowsItsPropertiesAndEnablesItsCommands()
         S.Select_(S.DatabaseNode(S.Prefix & "MT"))
