@@ -112,7 +112,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[CandidatePlot] WHERE (([CandidatePlot_GUID] = @Original_Candida"& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [CandidatePlot] WHERE (([CandidatePlot_GUID] = @Original_Candida"& _ 
                 "tePlot_GUID))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
