@@ -90,7 +90,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[LU_MacroPlot_Type] WHERE (([LU_MacroPlotType_GUID] = @Origina"& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [LU_MacroPlot_Type] WHERE (([LU_MacroPlotType_GUID] = @Origina"& _ 
                 "l_LU_MacroPlotType_GUID))"
             Me._adapter.DeleteCommand.CommandType = System.Data.CommandType.Text
             Dim param As System.Data.SqlServerCe.SqlCeParameter = New System.Data.SqlServerCe.SqlCeParameter()
