@@ -94,7 +94,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[LU_Unit] WHERE (([LU_Unit_GUID] = @Original_LU_Unit_GUID))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [LU_Unit] WHERE (([LU_Unit_GUID] = @Original_LU_Unit_GUID))"
             Me._adapter.DeleteCommand.CommandType = System.Data.CommandType.Text
             Dim param As System.Data.SqlServerCe.SqlCeParameter = New System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@Original_LU_Unit_GUID"
