@@ -104,7 +104,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[MM_Organization_Method] WHERE (([MM_Organization_GUID] = @Orig"& _
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [MM_Organization_Method] WHERE (([MM_Organization_GUID] = @Orig"& _
                 "inal_MM_Organization_GUID) AND ([MM_Method_GUID] = @Original_MM_Method_GUID))"
             Me._adapter.DeleteCommand.CommandType = System.Data.CommandType.Text
             Dim param As System.Data.SqlServerCe.SqlCeParameter = New System.Data.SqlServerCe.SqlCeParameter
