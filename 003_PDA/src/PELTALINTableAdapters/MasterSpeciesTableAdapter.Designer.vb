@@ -108,7 +108,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[MasterSpecies] WHERE (([MasterSpecies_GUID] = @Original_Master"& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [MasterSpecies] WHERE (([MasterSpecies_GUID] = @Original_Master"& _ 
                 "Species_GUID))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
