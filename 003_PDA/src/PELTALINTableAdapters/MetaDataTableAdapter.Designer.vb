@@ -105,7 +105,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[MetaData] WHERE (([MetaData_GUID] = @Original_MetaData_GUID)" & _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [MetaData] WHERE (([MetaData_GUID] = @Original_MetaData_GUID)" & _ 
                 ")"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter
