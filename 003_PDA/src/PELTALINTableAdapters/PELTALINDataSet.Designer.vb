@@ -95,7 +95,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[MM_LocalSpecies_SpeciesPickList] WHERE (([MM_SpeciesPickList_GU"& _
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [MM_LocalSpecies_SpeciesPickList] WHERE (([MM_SpeciesPickList_GU"& _
                 "ID] = @Original_MM_SpeciesPickList_GUID) AND ([MM_LocalSpecies_GUID] = @Original_"& _
                 "MM_LocalSpecies_GUID))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
@@ -378,7 +378,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[MM_Method_Reference] WHERE (([MM_Reference_GUID] = @Original_MM"& _
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [MM_Method_Reference] WHERE (([MM_Reference_GUID] = @Original_MM"& _
                 "_Reference_GUID) AND ([MM_Method_GUID] = @Original_MM_Method_GUID))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
