@@ -96,7 +96,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[Project] WHERE (([Project_GUID] = @Original_Project_GUID))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [Project] WHERE (([Project_GUID] = @Original_Project_GUID))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@Original_Project_GUID"
