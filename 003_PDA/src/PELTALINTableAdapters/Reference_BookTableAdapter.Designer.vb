@@ -99,7 +99,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[Reference_Book] WHERE (([Book_GUID] = @Original_Book_GUID))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [Reference_Book] WHERE (([Book_GUID] = @Original_Book_GUID))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim Book_GUIDParam As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
             Book_GUIDParam.ParameterName = "@Original_Book_GUID"
