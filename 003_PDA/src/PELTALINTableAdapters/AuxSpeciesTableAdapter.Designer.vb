@@ -100,7 +100,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[AuxSpecies] WHERE (([AuxSpecies_GUID] = @Original_AuxSpecies_GU"& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [AuxSpecies] WHERE (([AuxSpecies_GUID] = @Original_AuxSpecies_GU"& _ 
                 "ID))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
@@ -112,18 +112,14 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[AuxSpecies] ([AuxSpecies_GUID], [AuxSpecies_RegistrationUnitGUI"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [AuxSpecies] ([AuxSpecies_GUID], [AuxSpecies_RegistrationUnitGUI"& _ 
                 "D], [AuxSpecies_DefaultLifeFormGUID], [AuxSpecies_Symbol], [AuxSpecies_Scientifi"& _ 
                 "cName], [AuxSpecies_ITIS_TSN], [AuxSpecies_Family], [AuxSpecies_Genus], [AuxSpeci"& _ 
                 "es_IsUnknown], [AuxSpecies_IsUnlisted], [AuxSpecies_NotBiological]) VALUES (@Aux"& _ 
                 "Species_GUID, @AuxSpecies_RegistrationUnitGUID, @AuxSpecies_DefaultLifeFormGUID,"& _ 
                 " @AuxSpecies_Symbol, @AuxSpecies_ScientificName, @AuxSpecies_ITIS_TSN, @AuxSpeci"& _ 
                 "es_Family, @AuxSpecies_Genus, @AuxSpecies_IsUnknown, @AuxSpecies_IsUnlisted, @Au"& _ 
-                "xSpecies_NotBiological);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT AuxSpecies_GUID, AuxSpecies_RegistrationUnitGUI"& _ 
-                "D, AuxSpecies_DefaultLifeFormGUID, AuxSpecies_Symbol, AuxSpecies_ScientificName,"& _ 
-                " AuxSpecies_ITIS_TSN, AuxSpecies_Family, AuxSpecies_Genus, AuxSpecies_IsUnknown,"& _ 
-                " AuxSpecies_IsUnlisted, AuxSpecies_NotBiological FROM AuxSpecies WHERE (AuxSpeci"& _ 
-                "es_GUID = @AuxSpecies_GUID)"
+                "xSpecies_NotBiological)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@AuxSpecies_GUID"
@@ -190,19 +186,14 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[AuxSpecies] SET [AuxSpecies_GUID] = @AuxSpecies_GUID, [AuxSpecies_Re"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [AuxSpecies] SET [AuxSpecies_GUID] = @AuxSpecies_GUID, [AuxSpecies_Re"& _ 
                 "gistrationUnitGUID] = @AuxSpecies_RegistrationUnitGUID, [AuxSpecies_DefaultLifeF"& _ 
                 "ormGUID] = @AuxSpecies_DefaultLifeFormGUID, [AuxSpecies_Symbol] = @AuxSpecies_Sy"& _ 
                 "mbol, [AuxSpecies_ScientificName] = @AuxSpecies_ScientificName, [AuxSpecies_ITIS"& _ 
                 "_TSN] = @AuxSpecies_ITIS_TSN, [AuxSpecies_Family] = @AuxSpecies_Family, [AuxSpeci"& _ 
                 "es_Genus] = @AuxSpecies_Genus, [AuxSpecies_IsUnknown] = @AuxSpecies_IsUnknown, ["& _ 
                 "AuxSpecies_IsUnlisted] = @AuxSpecies_IsUnlisted, [AuxSpecies_NotBiological] = @A"& _ 
-                "uxSpecies_NotBiological WHERE (([AuxSpecies_GUID] = @Original_AuxSpecies_GUID));"& _ 
-                ""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT AuxSpecies_GUID, AuxSpecies_RegistrationUnitGUID, AuxSpecies_Defa"& _ 
-                "ultLifeFormGUID, AuxSpecies_Symbol, AuxSpecies_ScientificName, AuxSpecies_ITIS_T"& _ 
-                "SN, AuxSpecies_Family, AuxSpecies_Genus, AuxSpecies_IsUnknown, AuxSpecies_IsUnli"& _ 
-                "sted, AuxSpecies_NotBiological FROM AuxSpecies WHERE (AuxSpecies_GUID = @AuxSpec"& _ 
-                "ies_GUID)"
+                "uxSpecies_NotBiological WHERE (([AuxSpecies_GUID] = @Original_AuxSpecies_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@AuxSpecies_GUID"
