@@ -100,7 +100,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[FuelConstants_ExpDL] WHERE (([ExpDLFuConSt] = @Original_ExpDLF"& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [FuelConstants_ExpDL] WHERE (([ExpDLFuConSt] = @Original_ExpDLF"& _ 
                 "uConSt))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
@@ -111,11 +111,9 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[FuelConstants_ExpDL] ([ExpDLFuConSt], [LittBD], [LiveMossBD], "& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [FuelConstants_ExpDL] ([ExpDLFuConSt], [LittBD], [LiveMossBD], "& _ 
                 "[DeadMossBD], [UpperDuffBD], [LowerDuffBD], [LichenBD]) VALUES (@ExpDLFuConSt, @"& _ 
-                "LittBD, @LiveMossBD, @DeadMossBD, @UpperDuffBD, @LowerDuffBD, @LichenBD);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT ExpD"& _ 
-                "LFuConSt, LittBD, LiveMossBD, DeadMossBD, UpperDuffBD, LowerDuffBD, LichenBD FRO"& _ 
-                "M FuelConstants_ExpDL WHERE (ExpDLFuConSt = @ExpDLFuConSt)"
+                "LittBD, @LiveMossBD, @DeadMossBD, @UpperDuffBD, @LowerDuffBD, @LichenBD)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param1 As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param1.ParameterName = "@ExpDLFuConSt"
@@ -160,12 +158,10 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param7)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[FuelConstants_ExpDL] SET [ExpDLFuConSt] = @ExpDLFuConSt, [LittBD] = "& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [FuelConstants_ExpDL] SET [ExpDLFuConSt] = @ExpDLFuConSt, [LittBD] = "& _ 
                 "@LittBD, [LiveMossBD] = @LiveMossBD, [DeadMossBD] = @DeadMossBD, [UpperDuffBD] = "& _ 
                 "@UpperDuffBD, [LowerDuffBD] = @LowerDuffBD, [LichenBD] = @LichenBD WHERE (([ExpD"& _ 
-                "LFuConSt] = @Original_ExpDLFuConSt));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT ExpDLFuConSt, LittBD, LiveMossBD, De"& _ 
-                "adMossBD, UpperDuffBD, LowerDuffBD, LichenBD FROM FuelConstants_ExpDL WHERE (ExpD"& _ 
-                "LFuConSt = @ExpDLFuConSt)"
+                "LFuConSt] = @Original_ExpDLFuConSt))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param8 As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param8.ParameterName = "@ExpDLFuConSt"
