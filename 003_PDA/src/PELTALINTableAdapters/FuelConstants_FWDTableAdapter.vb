@@ -111,7 +111,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Connection = Me.Connection
             ' Only the key is compared. Edits made to other columns in the store since the fill do
             ' not stop the delete.
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[FuelConstants_FWD] WHERE (([FWDFuConSt] = @Original_FWDFuConSt"& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [FuelConstants_FWD] WHERE (([FWDFuConSt] = @Original_FWDFuConSt"& _ 
                 "))"
             Me._adapter.DeleteCommand.CommandType = System.Data.CommandType.Text
             Dim param As System.Data.SqlServerCe.SqlCeParameter = New System.Data.SqlServerCe.SqlCeParameter()
@@ -122,12 +122,11 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            ' The SELECT after the INSERT reads the stored row back by the code just written.
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[FuelConstants_FWD] ([FWDFuConSt], [QMD1], [QMD10], [QMD100], ["& _ 
+            ' The compact engine runs one statement per command, so nothing is read back after the
+            ' INSERT.
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [FuelConstants_FWD] ([FWDFuConSt], [QMD1], [QMD10], [QMD100], ["& _ 
                 "NHC1], [NHC10], [NHC100], [SG1], [SG10], [SG100]) VALUES (@FWDFuConSt, @QMD1, @QM"& _ 
-                "D10, @QMD100, @NHC1, @NHC10, @NHC100, @SG1, @SG10, @SG100);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT FWDFuConSt, QMD1, QMD10, QMD"& _ 
-                "100, NHC1, NHC10, NHC100, SG1, SG10, SG100 FROM FuelConstants_FWD WHERE (FWDFuC"& _ 
-                "onSt = @FWDFuConSt)"
+                "D10, @QMD100, @NHC1, @NHC10, @NHC100, @SG1, @SG10, @SG100)"
             Me._adapter.InsertCommand.CommandType = System.Data.CommandType.Text
             ' Insert assigns these parameters by index, so this order must be kept: the key at 0,
             ' then QMD1 through SG100 at 1 to 9. Reordering the Add calls would put values into
@@ -195,13 +194,11 @@ Namespace PELTALINTableAdapters
             Me._adapter.UpdateCommand = New System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             ' SET includes the key, so a row's code can be changed. The WHERE finds the stored row
-            ' by its original code. The trailing SELECT then reads the row back by its new code.
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[FuelConstants_FWD] SET [FWDFuConSt] = @FWDFuConSt, [QMD1] = @QMD1, "& _ 
+            ' by its original code.
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [FuelConstants_FWD] SET [FWDFuConSt] = @FWDFuConSt, [QMD1] = @QMD1, "& _ 
                 "[QMD10] = @QMD10, [QMD100] = @QMD100, [NHC1] = @NHC1, [NHC10] = @NHC10, [NHC100]"& _ 
                 " = @NHC100, [SG1] = @SG1, [SG10] = @SG10, [SG100] = @SG100 WHERE (([FWDFuConSt] "& _ 
-                "= @Original_FWDFuConSt));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT FWDFuConSt, QMD1, QMD10, QMD100,"& _ 
-                " NHC1, NHC10, NHC100, SG1, SG10, SG100 FROM FuelConstants_FWD WHERE (FWDFuConSt "& _ 
-                "= @FWDFuConSt)"
+                "= @Original_FWDFuConSt))"
             Me._adapter.UpdateCommand.CommandType = System.Data.CommandType.Text
             ' Update assigns these parameters by index: the new key at 0, QMD1 through SG100 at 1
             ' to 9, and @Original_FWDFuConSt last at 10. Keep this order.
