@@ -96,7 +96,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[LU_DataLevel] WHERE (([LU_DataLevel_GUID] = @Original_LU_DataL" & _
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [LU_DataLevel] WHERE (([LU_DataLevel_GUID] = @Original_LU_DataL" & _
                 "evel_GUID))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
@@ -108,10 +108,9 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[LU_DataLevel] ([LU_DataLevel_GUID], [LU_DataLevel_Name], [LU_D" & _
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [LU_DataLevel] ([LU_DataLevel_GUID], [LU_DataLevel_Name], [LU_D" & _
                 "ataLevel_Description]) VALUES (@LU_DataLevel_GUID, @LU_DataLevel_Name, @LU_DataL" & _
-                "evel_Description);" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "SELECT LU_DataLevel_GUID, LU_DataLevel_Name, LU_DataLevel_Descripti" & _
-                "on FROM LU_DataLevel WHERE (LU_DataLevel_GUID = @LU_DataLevel_GUID)"
+                "evel_Description)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@LU_DataLevel_GUID"
@@ -131,11 +130,9 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[LU_DataLevel] SET [LU_DataLevel_GUID] = @LU_DataLevel_GUID, [LU_Da" & _
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [LU_DataLevel] SET [LU_DataLevel_GUID] = @LU_DataLevel_GUID, [LU_Da" & _
                 "taLevel_Name] = @LU_DataLevel_Name, [LU_DataLevel_Description] = @LU_DataLevel_D" & _
-                "escription WHERE (([LU_DataLevel_GUID] = @Original_LU_DataLevel_GUID));" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "SELEC" & _
-                "T LU_DataLevel_GUID, LU_DataLevel_Name, LU_DataLevel_Description FROM LU_DataLev" & _
-                "el WHERE (LU_DataLevel_GUID = @LU_DataLevel_GUID)"
+                "escription WHERE (([LU_DataLevel_GUID] = @Original_LU_DataLevel_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@LU_DataLevel_GUID"
