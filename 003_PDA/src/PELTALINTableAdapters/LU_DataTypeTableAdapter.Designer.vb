@@ -101,7 +101,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[LU_DataType] WHERE (([LU_DataType_GUID] = @Original_LU_DataTyp"& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [LU_DataType] WHERE (([LU_DataType_GUID] = @Original_LU_DataTyp"& _ 
                 "e_GUID))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter
@@ -113,15 +113,12 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[LU_DataType] ([LU_DataType_GUID], [LU_DataType_Name], [LU_Data"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [LU_DataType] ([LU_DataType_GUID], [LU_DataType_Name], [LU_Data"& _ 
                 "Type_Description], [LU_DataType_Precision], [LU_DataType_DefaultValue], [LU_Data"& _ 
                 "Type_MinimumValue], [LU_DataType_MaximumValue], [LU_DataType_ValueLength]) VALUE"& _ 
                 "S (@LU_DataType_GUID, @LU_DataType_Name, @LU_DataType_Description, @LU_DataType_"& _ 
                 "Precision, @LU_DataType_DefaultValue, @LU_DataType_MinimumValue, @LU_DataType_Ma"& _ 
-                "ximumValue, @LU_DataType_ValueLength);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT LU_DataType_GUID, LU_DataType"& _ 
-                "_Name, LU_DataType_Description, LU_DataType_Precision, LU_DataType_DefaultValue,"& _ 
-                " LU_DataType_MinimumValue, LU_DataType_MaximumValue, LU_DataType_ValueLength FRO"& _ 
-                "M LU_DataType WHERE (LU_DataType_GUID = @LU_DataType_GUID)"
+                "ximumValue, @LU_DataType_ValueLength)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter
             param.ParameterName = "@LU_DataType_GUID"
@@ -171,16 +168,13 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[LU_DataType] SET [LU_DataType_GUID] = @LU_DataType_GUID, [LU_DataTy"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [LU_DataType] SET [LU_DataType_GUID] = @LU_DataType_GUID, [LU_DataTy"& _ 
                 "pe_Name] = @LU_DataType_Name, [LU_DataType_Description] = @LU_DataType_Descripti"& _ 
                 "on, [LU_DataType_Precision] = @LU_DataType_Precision, [LU_DataType_DefaultValue]"& _ 
                 " = @LU_DataType_DefaultValue, [LU_DataType_MinimumValue] = @LU_DataType_MinimumV"& _ 
                 "alue, [LU_DataType_MaximumValue] = @LU_DataType_MaximumValue, [LU_DataType_Value"& _ 
                 "Length] = @LU_DataType_ValueLength WHERE (([LU_DataType_GUID] = @Original_LU_Dat"& _ 
-                "aType_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT LU_DataType_GUID, LU_DataType_Name, LU_DataType_Descript"& _ 
-                "ion, LU_DataType_Precision, LU_DataType_DefaultValue, LU_DataType_MinimumValue, "& _ 
-                "LU_DataType_MaximumValue, LU_DataType_ValueLength FROM LU_DataType WHERE (LU_Dat"& _ 
-                "aType_GUID = @LU_DataType_GUID)"
+                "aType_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter
             param.ParameterName = "@LU_DataType_GUID"
