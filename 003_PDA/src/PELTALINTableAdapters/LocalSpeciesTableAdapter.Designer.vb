@@ -112,7 +112,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[LocalSpecies] WHERE (([LocalSpecies_GUID] = @Original_LocalSpe"& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [LocalSpecies] WHERE (([LocalSpecies_GUID] = @Original_LocalSpe"& _ 
                 "cies_GUID))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
@@ -124,7 +124,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[LocalSpecies] ([LocalSpecies_GUID], [LocalSpecies_RegistrationU"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [LocalSpecies] ([LocalSpecies_GUID], [LocalSpecies_RegistrationU"& _ 
                 "nitGUID], [LocalSpecies_MasterSpeciesGUID], [LocalSpecies_AuxSpeciesGUID], [Loca"& _ 
                 "lSpecies_Symbol], [LocalSpecies_Description], [LocalSpecies_PreferedLifeForm_GUI"& _ 
                 "D], [LocalSpecies_CommonName], [LocalSpecies_LifeCycle], [LocalSpecies_UserAdded"& _ 
@@ -136,13 +136,7 @@ Namespace PELTALINTableAdapters
                 "PreferedLifeForm_GUID, @LocalSpecies_CommonName, @LocalSpecies_LifeCycle, @Local"& _ 
                 "Species_UserAdded, @LocalSpecies_Nativity, @LocalSpecies_Invasive, @LocalSpecies"& _ 
                 "_Cultural, @LocalSpecies_Concern, @LocalSpecies_Retired, @LocalSpecies_Comment, "& _ 
-                "@LocalSpecies_UV1, @LocalSpecies_UV2, @LocalSpecies_UV3);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT LocalSpecies_GUID, LocalSpecies_RegistrationUnitGUID,"& _ 
-                " LocalSpecies_MasterSpeciesGUID, LocalSpecies_AuxSpeciesGUID, LocalSpecies_Symbo"& _ 
-                "l, LocalSpecies_Description, LocalSpecies_PreferedLifeForm_GUID, LocalSpecies_Co"& _ 
-                "mmonName, LocalSpecies_LifeCycle, LocalSpecies_UserAdded, LocalSpecies_Nativity,"& _ 
-                " LocalSpecies_Invasive, LocalSpecies_Cultural, LocalSpecies_Concern, LocalSpecie"& _ 
-                "s_Retired, LocalSpecies_Comment, LocalSpecies_UV1, LocalSpecies_UV2, LocalSpecie"& _ 
-                "s_UV3 FROM LocalSpecies WHERE (LocalSpecies_GUID = @LocalSpecies_GUID)"
+                "@LocalSpecies_UV1, @LocalSpecies_UV2, @LocalSpecies_UV3)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@LocalSpecies_GUID"
@@ -252,7 +246,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[LocalSpecies] SET [LocalSpecies_GUID] = @LocalSpecies_GUID, [LocalS"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [LocalSpecies] SET [LocalSpecies_GUID] = @LocalSpecies_GUID, [LocalS"& _ 
                 "pecies_RegistrationUnitGUID] = @LocalSpecies_RegistrationUnitGUID, [LocalSpecies"& _ 
                 "_MasterSpeciesGUID] = @LocalSpecies_MasterSpeciesGUID, [LocalSpecies_AuxSpeciesG"& _ 
                 "UID] = @LocalSpecies_AuxSpeciesGUID, [LocalSpecies_Symbol] = @LocalSpecies_Symbo"& _ 
@@ -265,14 +259,7 @@ Namespace PELTALINTableAdapters
                 "es_Concern, [LocalSpecies_Retired] = @LocalSpecies_Retired, [LocalSpecies_Commen"& _ 
                 "t] = @LocalSpecies_Comment, [LocalSpecies_UV1] = @LocalSpecies_UV1, [LocalSpecie"& _ 
                 "s_UV2] = @LocalSpecies_UV2, [LocalSpecies_UV3] = @LocalSpecies_UV3 WHERE (([Loca"& _ 
-                "lSpecies_GUID] = @Original_LocalSpecies_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Local"& _ 
-                "Species_GUID, LocalSpecies_RegistrationUnitGUID, LocalSpecies_MasterSpeciesGUID,"& _ 
-                " LocalSpecies_AuxSpeciesGUID, LocalSpecies_Symbol, LocalSpecies_Description, Loc"& _ 
-                "alSpecies_PreferedLifeForm_GUID, LocalSpecies_CommonName, LocalSpecies_LifeCycle"& _ 
-                ", LocalSpecies_UserAdded, LocalSpecies_Nativity, LocalSpecies_Invasive, LocalSpe"& _ 
-                "cies_Cultural, LocalSpecies_Concern, LocalSpecies_Retired, LocalSpecies_Comment,"& _ 
-                " LocalSpecies_UV1, LocalSpecies_UV2, LocalSpecies_UV3 FROM LocalSpecies WHERE (L"& _ 
-                "ocalSpecies_GUID = @LocalSpecies_GUID)"
+                "lSpecies_GUID] = @Original_LocalSpecies_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@LocalSpecies_GUID"
