@@ -104,7 +104,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[MM_MonitoringStatus_SampleEvent] WHERE (([MM_MonitoringStatus_"& _
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [MM_MonitoringStatus_SampleEvent] WHERE (([MM_MonitoringStatus_"& _
                 "GUID] = @Original_MM_MonitoringStatus_GUID) AND ([MM_SampleEvent_GUID] = @Origin"& _
                 "al_MM_SampleEvent_GUID))"
             Me._adapter.DeleteCommand.CommandType = System.Data.CommandType.Text
@@ -126,13 +126,10 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.InsertCommand.Connection = Me.Connection
-            ' The SELECT after the INSERT reads the stored pair back, so Adapter.Update can copy
-            ' it into the row it has just sent.
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[MM_MonitoringStatus_SampleEvent] ([MM_MonitoringStatus_GUID], "& _
-                "[MM_SampleEvent_GUID]) VALUES (@MM_MonitoringStatus_GUID, @MM_SampleEvent_GUID);"& _
-                vbCrLf &"SELECT MM_MonitoringStatus_GUID, MM_SampleEvent_GUID FROM MM_MonitoringStat"& _
-                "us_SampleEvent WHERE (MM_MonitoringStatus_GUID = @MM_MonitoringStatus_GUID) AND "& _
-                "(MM_SampleEvent_GUID = @MM_SampleEvent_GUID)"
+            ' The row sent already holds the whole stored pair, so Adapter.Update has nothing to
+            ' read back after the insert.
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [MM_MonitoringStatus_SampleEvent] ([MM_MonitoringStatus_GUID], "& _
+                "[MM_SampleEvent_GUID]) VALUES (@MM_MonitoringStatus_GUID, @MM_SampleEvent_GUID)"
             Me._adapter.InsertCommand.CommandType = System.Data.CommandType.Text
             param = New System.Data.SqlServerCe.SqlCeParameter
             param.ParameterName = "@MM_MonitoringStatus_GUID"
@@ -152,13 +149,10 @@ Namespace PELTALINTableAdapters
             ' moves the link rather than adding another. When Adapter.Update's update or delete
             ' affects no row, the data adapter raises a concurrency exception instead of returning
             ' 0.
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[MM_MonitoringStatus_SampleEvent] SET [MM_MonitoringStatus_GUID] = @M"& _
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [MM_MonitoringStatus_SampleEvent] SET [MM_MonitoringStatus_GUID] = @M"& _
                 "M_MonitoringStatus_GUID, [MM_SampleEvent_GUID] = @MM_SampleEvent_GUID WHERE (([M"& _
                 "M_MonitoringStatus_GUID] = @Original_MM_MonitoringStatus_GUID) AND ([MM_SampleEv"& _
-                "ent_GUID] = @Original_MM_SampleEvent_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT "& _
-                "MM_MonitoringStatus_GUID, MM_SampleEvent_GUID FROM MM_MonitoringStatus_SampleEve"& _
-                "nt WHERE (MM_MonitoringStatus_GUID = @MM_MonitoringStatus_GUID) AND (MM_SampleEv"& _
-                "ent_GUID = @MM_SampleEvent_GUID)"
+                "ent_GUID] = @Original_MM_SampleEvent_GUID))"
             Me._adapter.UpdateCommand.CommandType = System.Data.CommandType.Text
             param = New System.Data.SqlServerCe.SqlCeParameter
             param.ParameterName = "@MM_MonitoringStatus_GUID"
