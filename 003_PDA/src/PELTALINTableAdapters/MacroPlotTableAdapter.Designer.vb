@@ -124,7 +124,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[MacroPlot] WHERE (([MacroPlot_GUID] = @Original_MacroPlot_GUID"& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [MacroPlot] WHERE (([MacroPlot_GUID] = @Original_MacroPlot_GUID"& _ 
                 "))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
@@ -136,7 +136,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[MacroPlot] ([MacroPlot_GUID], [MacroPlot_RegistrationUnit_GUID]"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [MacroPlot] ([MacroPlot_GUID], [MacroPlot_RegistrationUnit_GUID]"& _ 
                 ", [MacroPlot_Name], [MacroPlot_Purpose], [MacroPlot_LocatedBy], [MacroPlot_Type]"& _ 
                 ", [MacroPlot_DD_Lat], [MacroPlot_DD_Long], [MacroPlot_UTM_X], [MacroPlot_UTM_Y],"& _ 
                 " [MacroPlot_UTMzone], [MacroPlot_PDOP], [MacroPlot_Precision], [MacroPlot_DateIn"& _ 
@@ -151,15 +151,7 @@ Namespace PELTALINTableAdapters
                 "_DateOut, @MacroPlot_Elevation, @MacroPlot_Azimuth, @MacroPlot_Aspect, @MacroPlo"& _ 
                 "t_SlopeHill, @MacroPlot_SlopeTransect, @MacroPlot_StartPoint, @MacroPlot_Directi"& _ 
                 "ons, @MacroPlot_Comment, @MacroPlot_UV1, @MacroPlot_UV2, @MacroPlot_UV3, @MacroPl"& _ 
-                "ot_UV4, @MacroPlot_UV5, @MacroPlot_UV6, @MacroPlot_UV7, @MacroPlot_UV8);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT MacroPlot_GUID, MacroPlot_RegistrationUni"& _ 
-                "t_GUID, MacroPlot_Name, MacroPlot_Purpose, MacroPlot_LocatedBy, MacroPlot_Type, "& _ 
-                "MacroPlot_DD_Lat, MacroPlot_DD_Long, MacroPlot_UTM_X, MacroPlot_UTM_Y, MacroPlot"& _ 
-                "_UTMzone, MacroPlot_PDOP, MacroPlot_Precision, MacroPlot_DateIn, MacroPlot_DateO"& _ 
-                "ut, MacroPlot_Elevation, MacroPlot_Azimuth, MacroPlot_Aspect, MacroPlot_SlopeHil"& _ 
-                "l, MacroPlot_SlopeTransect, MacroPlot_StartPoint, MacroPlot_Directions, MacroPlo"& _ 
-                "t_Comment, MacroPlot_UV1, MacroPlot_UV2, MacroPlot_UV3, MacroPlot_UV4, MacroPlot"& _ 
-                "_UV5, MacroPlot_UV6, MacroPlot_UV7, MacroPlot_UV8 FROM MacroPlot WHERE (MacroPlo"& _ 
-                "t_GUID = @MacroPlot_GUID)"
+                "ot_UV4, @MacroPlot_UV5, @MacroPlot_UV6, @MacroPlot_UV7, @MacroPlot_UV8)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@MacroPlot_GUID"
@@ -334,7 +326,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[MacroPlot] SET [MacroPlot_GUID] = @MacroPlot_GUID, [MacroPlot_Regi"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [MacroPlot] SET [MacroPlot_GUID] = @MacroPlot_GUID, [MacroPlot_Regi"& _ 
                 "strationUnit_GUID] = @MacroPlot_RegistrationUnit_GUID, [MacroPlot_Name] = @Macro"& _ 
                 "Plot_Name, [MacroPlot_Purpose] = @MacroPlot_Purpose, [MacroPlot_LocatedBy] = @Ma"& _ 
                 "croPlot_LocatedBy, [MacroPlot_Type] = @MacroPlot_Type, [MacroPlot_DD_Lat] = @Macr"& _ 
@@ -350,15 +342,7 @@ Namespace PELTALINTableAdapters
                 "roPlot_UV1, [MacroPlot_UV2] = @MacroPlot_UV2, [MacroPlot_UV3] = @MacroPlot_UV3, "& _ 
                 "[MacroPlot_UV4] = @MacroPlot_UV4, [MacroPlot_UV5] = @MacroPlot_UV5, [MacroPlot_UV"& _ 
                 "6] = @MacroPlot_UV6, [MacroPlot_UV7] = @MacroPlot_UV7, [MacroPlot_UV8] = @MacroPl"& _ 
-                "ot_UV8 WHERE (([MacroPlot_GUID] = @Original_MacroPlot_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Mac"& _ 
-                "roPlot_GUID, MacroPlot_RegistrationUnit_GUID, MacroPlot_Name, MacroPlot_Purpose,"& _ 
-                " MacroPlot_LocatedBy, MacroPlot_Type, MacroPlot_DD_Lat, MacroPlot_DD_Long, MacroP"& _ 
-                "lot_UTM_X, MacroPlot_UTM_Y, MacroPlot_UTMzone, MacroPlot_PDOP, MacroPlot_Precisio"& _ 
-                "n, MacroPlot_DateIn, MacroPlot_DateOut, MacroPlot_Elevation, MacroPlot_Azimuth, M"& _ 
-                "acroPlot_Aspect, MacroPlot_SlopeHill, MacroPlot_SlopeTransect, MacroPlot_StartPoi"& _ 
-                "nt, MacroPlot_Directions, MacroPlot_Comment, MacroPlot_UV1, MacroPlot_UV2, MacroP"& _ 
-                "lot_UV3, MacroPlot_UV4, MacroPlot_UV5, MacroPlot_UV6, MacroPlot_UV7, MacroPlot_UV"& _ 
-                "8 FROM MacroPlot WHERE (MacroPlot_GUID = @MacroPlot_GUID)"
+                "ot_UV8 WHERE (([MacroPlot_GUID] = @Original_MacroPlot_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@MacroPlot_GUID"
