@@ -110,7 +110,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[MethodAttribute] WHERE (([MethodAtt_GUID] = @Original_MethodAt" & _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [MethodAttribute] WHERE (([MethodAtt_GUID] = @Original_MethodAt" & _ 
                 "t_GUID))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
@@ -122,7 +122,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[MethodAttribute] ([MethodAtt_GUID], [MethodAtt_Method_GUID], ["& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [MethodAttribute] ([MethodAtt_GUID], [MethodAtt_Method_GUID], ["& _ 
                 "MethodAtt_FieldName], [MethodAtt_Caption], [MethodAtt_Order], [MethodAtt_Unit_GU"& _ 
                 "ID], [MethodAtt_DataType_GUID], [MethodAtt_DecimalPlaces], [MethodAtt_Calculatio"& _ 
                 "n], [MethodAtt_Rolldown], [MethodAtt_Value_Default], [MethodAtt_Value_Minimum], "& _ 
@@ -134,13 +134,7 @@ Namespace PELTALINTableAdapters
                 "ulation, @MethodAtt_Rolldown, @MethodAtt_Value_Default, @MethodAtt_Value_Minimum"& _ 
                 ", @MethodAtt_Value_Maximum, @MethodAtt_Value_Length, @MethodAtt_DisplayLength, @"& _ 
                 "MethodAtt_AllowNull, @MethodAtt_Visible, @MethodAtt_Description, @MethodAtt_Data"& _ 
-                "Level_GUID, @MethodAtt_LimitToList);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT MethodAtt_GUID, MethodAtt_M"& _ 
-                "ethod_GUID, MethodAtt_FieldName, MethodAtt_Caption, MethodAtt_Order, MethodAtt_U"& _ 
-                "nit_GUID, MethodAtt_DataType_GUID, MethodAtt_DecimalPlaces, MethodAtt_Calculatio"& _ 
-                "n, MethodAtt_Rolldown, MethodAtt_Value_Default, MethodAtt_Value_Minimum, MethodA"& _ 
-                "tt_Value_Maximum, MethodAtt_Value_Length, MethodAtt_DisplayLength, MethodAtt_All"& _ 
-                "owNull, MethodAtt_Visible, MethodAtt_Description, MethodAtt_DataLevel_GUID, Meth"& _ 
-                "odAtt_LimitToList FROM MethodAttribute WHERE (MethodAtt_GUID = @MethodAtt_GUID)"
+                "Level_GUID, @MethodAtt_LimitToList)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@MethodAtt_GUID"
@@ -257,7 +251,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[MethodAttribute] SET [MethodAtt_GUID] = @MethodAtt_GUID, [MethodAtt"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [MethodAttribute] SET [MethodAtt_GUID] = @MethodAtt_GUID, [MethodAtt"& _ 
                 "_Method_GUID] = @MethodAtt_Method_GUID, [MethodAtt_FieldName] = @MethodAtt_Field"& _ 
                 "Name, [MethodAtt_Caption] = @MethodAtt_Caption, [MethodAtt_Order] = @MethodAtt_O"& _ 
                 "rder, [MethodAtt_Unit_GUID] = @MethodAtt_Unit_GUID, [MethodAtt_DataType_GUID] = "& _ 
@@ -270,13 +264,7 @@ Namespace PELTALINTableAdapters
                 "wNull, [MethodAtt_Visible] = @MethodAtt_Visible, [MethodAtt_Description] = @Meth"& _ 
                 "odAtt_Description, [MethodAtt_DataLevel_GUID] = @MethodAtt_DataLevel_GUID, [Meth"& _ 
                 "odAtt_LimitToList] = @MethodAtt_LimitToList WHERE (([MethodAtt_GUID] = @Original"& _ 
-                "_MethodAtt_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT MethodAtt_GUID, MethodAtt_Method_GUID, Meth"& _ 
-                "odAtt_FieldName, MethodAtt_Caption, MethodAtt_Order, MethodAtt_Unit_GUID, Method"& _ 
-                "Att_DataType_GUID, MethodAtt_DecimalPlaces, MethodAtt_Calculation, MethodAtt_Rol"& _ 
-                "ldown, MethodAtt_Value_Default, MethodAtt_Value_Minimum, MethodAtt_Value_Maximum"& _ 
-                ", MethodAtt_Value_Length, MethodAtt_DisplayLength, MethodAtt_AllowNull, MethodAt"& _ 
-                "t_Visible, MethodAtt_Description, MethodAtt_DataLevel_GUID, MethodAtt_LimitToLis"& _ 
-                "t FROM MethodAttribute WHERE (MethodAtt_GUID = @MethodAtt_GUID)"
+                "_MethodAtt_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@MethodAtt_GUID"
