@@ -95,7 +95,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[MethodVersion] WHERE (([MethodVersion_GUID] = @Original_Method"& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [MethodVersion] WHERE (([MethodVersion_GUID] = @Original_Method"& _ 
                 "Version_GUID))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
@@ -107,13 +107,10 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[MethodVersion] ([MethodVersion_GUID], [MethodVersion_Family_GU"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [MethodVersion] ([MethodVersion_GUID], [MethodVersion_Family_GU"& _ 
                 "ID], [MethodVersion_Method_GUID], [MethodVersion_Description], [MethodVersion_Ti"& _ 
                 "meStamp]) VALUES (@MethodVersion_GUID, @MethodVersion_Family_GUID, @MethodVersio"& _ 
-                "n_Method_GUID, @MethodVersion_Description, @MethodVersion_TimeStamp);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Metho"& _ 
-                "dVersion_GUID, MethodVersion_Family_GUID, MethodVersion_Method_GUID, MethodVersi"& _ 
-                "on_Description, MethodVersion_TimeStamp FROM MethodVersion WHERE (MethodVersion_G"& _ 
-                "UID = @MethodVersion_GUID)"
+                "n_Method_GUID, @MethodVersion_Description, @MethodVersion_TimeStamp)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@MethodVersion_GUID"
@@ -146,14 +143,11 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[MethodVersion] SET [MethodVersion_GUID] = @MethodVersion_GUID, [Met"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [MethodVersion] SET [MethodVersion_GUID] = @MethodVersion_GUID, [Met"& _ 
                 "hodVersion_Family_GUID] = @MethodVersion_Family_GUID, [MethodVersion_Method_GUID"& _ 
                 "] = @MethodVersion_Method_GUID, [MethodVersion_Description] = @MethodVersion_Des"& _ 
                 "cription, [MethodVersion_TimeStamp] = @MethodVersion_TimeStamp WHERE (([MethodVe"& _ 
-                "rsion_GUID] = @Original_MethodVersion_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT MethodVersion_GUID, MethodVe"& _ 
-                "rsion_Family_GUID, MethodVersion_Method_GUID, MethodVersion_Description, MethodV"& _ 
-                "ersion_TimeStamp FROM MethodVersion WHERE (MethodVersion_GUID = @MethodVersion_GU"& _ 
-                "ID)"
+                "rsion_GUID] = @Original_MethodVersion_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@MethodVersion_GUID"
