@@ -90,7 +90,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[FuelConstants_DL] WHERE (([DLFuConSt] = @Original_DLFuConSt))"& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [FuelConstants_DL] WHERE (([DLFuConSt] = @Original_DLFuConSt))"& _ 
                 ""
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
@@ -101,9 +101,8 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[FuelConstants_DL] ([DLFuConSt], [LittBD], [DuffBD]) VALUES (@"& _ 
-                "DLFuConSt, @LittBD, @DuffBD);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT DLFuConSt, "& _ 
-                "LittBD, DuffBD FROM FuelConstants_DL WHERE (DLFuConSt = @DLFuConSt)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [FuelConstants_DL] ([DLFuConSt], [LittBD], [DuffBD]) VALUES (@"& _ 
+                "DLFuConSt, @LittBD, @DuffBD)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@DLFuConSt"
@@ -124,9 +123,8 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[FuelConstants_DL] SET [DLFuConSt] = @DLFuConSt, [LittBD] = @LittBD,"& _ 
-                " [DuffBD] = @DuffBD WHERE (([DLFuConSt] = @Original_DLFuConSt));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT DLF"& _ 
-                "uConSt, LittBD, DuffBD FROM FuelConstants_DL WHERE (DLFuConSt = @DLFuConSt)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [FuelConstants_DL] SET [DLFuConSt] = @DLFuConSt, [LittBD] = @LittBD,"& _ 
+                " [DuffBD] = @DuffBD WHERE (([DLFuConSt] = @Original_DLFuConSt))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@DLFuConSt"
@@ -384,7 +382,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[FuelConstants_CWD] WHERE (([CWDFuConSt] = @Original_CWDFuConSt"& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [FuelConstants_CWD] WHERE (([CWDFuConSt] = @Original_CWDFuConSt"& _ 
                 "))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
@@ -395,10 +393,8 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[FuelConstants_CWD] ([CWDFuConSt], [SGTh1], [SGTh2], [SGTh3], ["& _ 
-                "SGTh4], [SGTh5]) VALUES (@CWDFuConSt, @SGTh1, @SGTh2, @SGTh3, @SGTh4, @SGTh5);"&Global.Microsoft.VisualBasic.ChrW(13)& _ 
-                ""&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT CWDFuConSt, SGTh1, SGTh2, SGTh3, SGTh4, SGTh5 FROM FuelConstants_CWD WHERE (CWDFu"& _ 
-                "ConSt = @CWDFuConSt)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [FuelConstants_CWD] ([CWDFuConSt], [SGTh1], [SGTh2], [SGTh3], ["& _ 
+                "SGTh4], [SGTh5]) VALUES (@CWDFuConSt, @SGTh1, @SGTh2, @SGTh3, @SGTh4, @SGTh5)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@CWDFuConSt"
@@ -437,11 +433,9 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[FuelConstants_CWD] SET [CWDFuConSt] = @CWDFuConSt, [SGTh1] = @SGTh1"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [FuelConstants_CWD] SET [CWDFuConSt] = @CWDFuConSt, [SGTh1] = @SGTh1"& _ 
                 ", [SGTh2] = @SGTh2, [SGTh3] = @SGTh3, [SGTh4] = @SGTh4, [SGTh5] = @SGTh5 WHERE ("& _ 
-                "([CWDFuConSt] = @Original_CWDFuConSt));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT CWDFuConSt, SGTh"& _ 
-                "1, SGTh2, SGTh3, SGTh4, SGTh5 FROM FuelConstants_CWD WHERE (CWDFuConSt = @CWDFu"& _ 
-                "ConSt)"
+                "([CWDFuConSt] = @Original_CWDFuConSt))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@CWDFuConSt"
