@@ -96,7 +96,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[Protocol] WHERE (([Protocol_GUID] = @Original_Protocol_GUID))"& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [Protocol] WHERE (([Protocol_GUID] = @Original_Protocol_GUID))"& _ 
                 ""
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter
@@ -109,12 +109,10 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[Protocol] ([Protocol_GUID], [Protocol_Name], [Protocol_Descrip"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [Protocol] ([Protocol_GUID], [Protocol_Name], [Protocol_Descrip"& _ 
                 "tion], [Protocol_Production], [Protocol_Contact_GUID], [Protocol_Retired]) VALU"& _ 
                 "ES (@Protocol_GUID, @Protocol_Name, @Protocol_Description, @Protocol_Production,"& _ 
-                " @Protocol_Contact_GUID, @Protocol_Retired);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Protocol"& _ 
-                "_GUID, Protocol_Name, Protocol_Description, Protocol_Production, Protocol_Contac"& _ 
-                "t_GUID, Protocol_Retired FROM Protocol WHERE (Protocol_GUID = @Protocol_GUID)"
+                " @Protocol_Contact_GUID, @Protocol_Retired)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter
             param.ParameterName = "@Protocol_GUID"
@@ -152,13 +150,11 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[Protocol] SET [Protocol_GUID] = @Protocol_GUID, [Protocol_Name] = @"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [Protocol] SET [Protocol_GUID] = @Protocol_GUID, [Protocol_Name] = @"& _ 
                 "Protocol_Name, [Protocol_Description] = @Protocol_Description, [Protocol_Product"& _ 
                 "ion] = @Protocol_Production, [Protocol_Contact_GUID] = @Protocol_Contact_GUID, ["& _ 
                 "Protocol_Retired] = @Protocol_Retired WHERE (([Protocol_GUID] = @Original_Protoc"& _ 
-                "ol_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Protocol_GUID, Protocol_Name, Protocol_Descriptio"& _ 
-                "n, Protocol_Production, Protocol_Contact_GUID, Protocol_Retired FROM Protocol WH"& _ 
-                "ERE (Protocol_GUID = @Protocol_GUID)"
+                "ol_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter
             param.ParameterName = "@Protocol_GUID"
