@@ -95,7 +95,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[ProtocolVersion] WHERE (([ProtocolVersion_GUID] = @Original_Pr"& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [ProtocolVersion] WHERE (([ProtocolVersion_GUID] = @Original_Pr"& _ 
                 "otocolVersion_GUID))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
@@ -107,13 +107,11 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[ProtocolVersion] ([ProtocolVersion_GUID], [ProtocolVersion_Fa"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [ProtocolVersion] ([ProtocolVersion_GUID], [ProtocolVersion_Fa"& _ 
                 "mily_GUID], [ProtocolVersion_Protocol_GUID], [ProtocolVersion_Description], [Pro"& _ 
                 "tocolVersion_TimeStamp]) VALUES (@ProtocolVersion_GUID, @ProtocolVersion_Family_"& _ 
                 "GUID, @ProtocolVersion_Protocol_GUID, @ProtocolVersion_Description, @ProtocolVer"& _ 
-                "sion_TimeStamp);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT ProtocolVersion_GUID, ProtocolVersion_Family_GUID, Protocol"& _ 
-                "Version_Protocol_GUID, ProtocolVersion_Description, ProtocolVersion_TimeStamp FR"& _ 
-                "OM ProtocolVersion WHERE (ProtocolVersion_GUID = @ProtocolVersion_GUID)"
+                "sion_TimeStamp)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@ProtocolVersion_GUID"
@@ -146,14 +144,11 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[ProtocolVersion] SET [ProtocolVersion_GUID] = @ProtocolVersion_GUID"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [ProtocolVersion] SET [ProtocolVersion_GUID] = @ProtocolVersion_GUID"& _ 
                 ", [ProtocolVersion_Family_GUID] = @ProtocolVersion_Family_GUID, [ProtocolVersion"& _ 
                 "_Protocol_GUID] = @ProtocolVersion_Protocol_GUID, [ProtocolVersion_Description]"& _ 
                 " = @ProtocolVersion_Description, [ProtocolVersion_TimeStamp] = @ProtocolVersion_"& _ 
-                "TimeStamp WHERE (([ProtocolVersion_GUID] = @Original_ProtocolVersion_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELEC"& _ 
-                "T ProtocolVersion_GUID, ProtocolVersion_Family_GUID, ProtocolVersion_Protocol_GU"& _ 
-                "ID, ProtocolVersion_Description, ProtocolVersion_TimeStamp FROM ProtocolVersion "& _ 
-                "WHERE (ProtocolVersion_GUID = @ProtocolVersion_GUID)"
+                "TimeStamp WHERE (([ProtocolVersion_GUID] = @Original_ProtocolVersion_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@ProtocolVersion_GUID"
