@@ -99,7 +99,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[Reference_WebSite] WHERE (([WebSite_GUID] = @Original_WebSite"& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [Reference_WebSite] WHERE (([WebSite_GUID] = @Original_WebSite"& _ 
                 "_GUID))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter()
@@ -111,14 +111,11 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[Reference_WebSite] ([WebSite_GUID], [WebSite_ShortName], [WebS"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [Reference_WebSite] ([WebSite_GUID], [WebSite_ShortName], [WebS"& _ 
                 "ite_Name], [WebSite_Organization], [WebSite_DateViewed], [WebSite_URL], [WebSite"& _ 
                 "_Authors], [WebSite_Date], [WebSite_Notes]) VALUES (@WebSite_GUID, @WebSite_Shor"& _ 
                 "tName, @WebSite_Name, @WebSite_Organization, @WebSite_DateViewed, @WebSite_URL, "& _ 
-                "@WebSite_Authors, @WebSite_Date, @WebSite_Notes);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT WebSite_GUID,"& _ 
-                " WebSite_ShortName, WebSite_Name, WebSite_Organization, WebSite_DateViewed, WebS"& _ 
-                "ite_URL, WebSite_Authors, WebSite_Date, WebSite_Notes FROM Reference_WebSite WHE"& _ 
-                "RE (WebSite_GUID = @WebSite_GUID)"
+                "@WebSite_Authors, @WebSite_Date, @WebSite_Notes)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@WebSite_GUID"
@@ -170,14 +167,12 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[Reference_WebSite] SET [WebSite_GUID] = @WebSite_GUID, [WebSite_Sho"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [Reference_WebSite] SET [WebSite_GUID] = @WebSite_GUID, [WebSite_Sho"& _ 
                 "rtName] = @WebSite_ShortName, [WebSite_Name] = @WebSite_Name, [WebSite_Organizat"& _ 
                 "ion] = @WebSite_Organization, [WebSite_DateViewed] = @WebSite_DateViewed, [WebSit"& _ 
                 "e_URL] = @WebSite_URL, [WebSite_Authors] = @WebSite_Authors, [WebSite_Date] = @W"& _ 
                 "ebSite_Date, [WebSite_Notes] = @WebSite_Notes WHERE (([WebSite_GUID] = @Original"& _ 
-                "_WebSite_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT WebSite_GUID, WebSite_ShortName, WebSite_Name,"& _ 
-                " WebSite_Organization, WebSite_DateViewed, WebSite_URL, WebSite_Authors, WebSite"& _ 
-                "_Date, WebSite_Notes FROM Reference_WebSite WHERE (WebSite_GUID = @WebSite_GUID)"
+                "_WebSite_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@WebSite_GUID"
