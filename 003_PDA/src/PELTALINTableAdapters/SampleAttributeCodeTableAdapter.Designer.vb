@@ -97,7 +97,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[SampleAttributeCode] WHERE (([SampleAttributeCode_GUID] = @Ori"& _
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [SampleAttributeCode] WHERE (([SampleAttributeCode_GUID] = @Ori"& _
                 "ginal_SampleAttributeCode_GUID))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SqlServerCe.SqlCeParameter = New Global.System.Data.SqlServerCe.SqlCeParameter
@@ -109,16 +109,13 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[SampleAttributeCode] ([SampleAttributeCode_GUID], [SampleAttri"& _
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [SampleAttributeCode] ([SampleAttributeCode_GUID], [SampleAttri"& _
                 "buteCode_SampleAttribute_GUID], [SampleAttributeCode_Code], [SampleAttributeCode"& _
                 "_Text], [SampleAttributeCode_Active], [SampleAttributeCode_Order], [SampleAttrib"& _
                 "uteCode_Description]) VALUES (@SampleAttributeCode_GUID, @SampleAttributeCode_Sa"& _
                 "mpleAttribute_GUID, @SampleAttributeCode_Code, @SampleAttributeCode_Text, @Sampl"& _
                 "eAttributeCode_Active, @SampleAttributeCode_Order, @SampleAttributeCode_Descript"& _
-                "ion);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT SampleAttributeCode_GUID, SampleAttributeCode_SampleAttrib"& _
-                "ute_GUID, SampleAttributeCode_Code, SampleAttributeCode_Text, SampleAttributeCode"& _
-                "_Active, SampleAttributeCode_Order, SampleAttributeCode_Description FROM SampleA"& _
-                "ttributeCode WHERE (SampleAttributeCode_GUID = @SampleAttributeCode_GUID)"
+                "ion)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter
             param.ParameterName = "@SampleAttributeCode_GUID"
@@ -161,17 +158,13 @@ Namespace PELTALINTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[SampleAttributeCode] SET [SampleAttributeCode_GUID] = @SampleAttrib"& _
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [SampleAttributeCode] SET [SampleAttributeCode_GUID] = @SampleAttrib"& _
                 "uteCode_GUID, [SampleAttributeCode_SampleAttribute_GUID] = @SampleAttributeCode_"& _
                 "SampleAttribute_GUID, [SampleAttributeCode_Code] = @SampleAttributeCode_Code, [S"& _
                 "ampleAttributeCode_Text] = @SampleAttributeCode_Text, [SampleAttributeCode_Activ"& _
                 "e] = @SampleAttributeCode_Active, [SampleAttributeCode_Order] = @SampleAttribute"& _
                 "Code_Order, [SampleAttributeCode_Description] = @SampleAttributeCode_Description "& _
-                "WHERE (([SampleAttributeCode_GUID] = @Original_SampleAttributeCode_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SE"& _
-                "LECT SampleAttributeCode_GUID, SampleAttributeCode_SampleAttribute_GUID, SampleA"& _
-                "ttributeCode_Code, SampleAttributeCode_Text, SampleAttributeCode_Active, SampleA"& _
-                "ttributeCode_Order, SampleAttributeCode_Description FROM SampleAttributeCode WHE"& _
-                "RE (SampleAttributeCode_GUID = @SampleAttributeCode_GUID)"
+                "WHERE (([SampleAttributeCode_GUID] = @Original_SampleAttributeCode_GUID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter
             param.ParameterName = "@SampleAttributeCode_GUID"
