@@ -120,7 +120,7 @@ Namespace PELTALINTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[SpeciesPickList] WHERE (([SpeciesPickList_GUID] = @Original_Sp"& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [SpeciesPickList] WHERE (([SpeciesPickList_GUID] = @Original_Sp"& _ 
                 "eciesPickList_GUID))"
             Me._adapter.DeleteCommand.CommandType = System.Data.CommandType.Text
             Dim param As System.Data.SqlServerCe.SqlCeParameter = New System.Data.SqlServerCe.SqlCeParameter()
@@ -134,15 +134,12 @@ Namespace PELTALINTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[SpeciesPickList] ([SpeciesPickList_GUID], [SpeciesPickList_Reg"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [SpeciesPickList] ([SpeciesPickList_GUID], [SpeciesPickList_Reg"& _ 
                 "istrationUnitGUID], [SpeciesPickList_Name], [SpeciesPickList_Describe], [Species"& _ 
                 "PickList_UV1], [SpeciesPickList_UV2], [SpeciesPickList_UV3]) VALUES (@SpeciesPic"& _ 
                 "kList_GUID, @SpeciesPickList_RegistrationUnitGUID, @SpeciesPickList_Name, @Speci"& _ 
                 "esPickList_Describe, @SpeciesPickList_UV1, @SpeciesPickList_UV2, @SpeciesPickLis"& _ 
-                "t_UV3);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT SpeciesPickList_GUID, SpeciesPickList_Regi"& _ 
-                "strationUnitGUID, SpeciesPickList_Name, SpeciesPickList_Describe, SpeciesPickList"& _ 
-                "_UV1, SpeciesPickList_UV2, SpeciesPickList_UV3 FROM SpeciesPickList WHERE (Speci"& _ 
-                "esPickList_GUID = @SpeciesPickList_GUID)"
+                "t_UV3)"
             Me._adapter.InsertCommand.CommandType = System.Data.CommandType.Text
             param = New System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@SpeciesPickList_GUID"
@@ -186,16 +183,12 @@ Namespace PELTALINTableAdapters
             Me._adapter.UpdateCommand.Connection = Me.Connection
             ' The WHERE compares only the original GUID, not the other columns. The key itself can
             ' be changed, and the last write always replaces whatever is stored for that GUID.
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[SpeciesPickList] SET [SpeciesPickList_GUID] = @SpeciesPickList_GUID"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [SpeciesPickList] SET [SpeciesPickList_GUID] = @SpeciesPickList_GUID"& _ 
                 ", [SpeciesPickList_RegistrationUnitGUID] = @SpeciesPickList_RegistrationUnitGUID"& _ 
                 ", [SpeciesPickList_Name] = @SpeciesPickList_Name, [SpeciesPickList_Describe] = @"& _ 
                 "SpeciesPickList_Describe, [SpeciesPickList_UV1] = @SpeciesPickList_UV1, [Species"& _ 
                 "PickList_UV2] = @SpeciesPickList_UV2, [SpeciesPickList_UV3] = @SpeciesPickList_U"& _ 
-                "V3 WHERE (([SpeciesPickList_GUID] = @Original_SpeciesPickList_GUID));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT"& _ 
-                " SpeciesPickList_GUID, SpeciesPickList_RegistrationUnitGUID, SpeciesPickList_Nam"& _ 
-                "e, SpeciesPickList_Describe, SpeciesPickList_UV1, SpeciesPickList_UV2, SpeciesPi"& _ 
-                "ckList_UV3 FROM SpeciesPickList WHERE (SpeciesPickList_GUID = @SpeciesPickList_G"& _ 
-                "UID)"
+                "V3 WHERE (([SpeciesPickList_GUID] = @Original_SpeciesPickList_GUID))"
             Me._adapter.UpdateCommand.CommandType = System.Data.CommandType.Text
             param = New System.Data.SqlServerCe.SqlCeParameter()
             param.ParameterName = "@SpeciesPickList_GUID"
