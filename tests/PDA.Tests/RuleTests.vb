@@ -49,11 +49,25 @@ Public Class RuleTests
     <InlineData("(2+3)*2", "10")>
     <InlineData("5+6/0", "")>
     <InlineData("1+2>=3", "1")>
+    <InlineData("2>1", "1")>
+    <InlineData("(2-5)*2", "-6")>
     <InlineData("3+*4", "")>
     <InlineData("", "")>
     Public Sub FormulasEvaluateRightToLeft(ByVal formula As String, ByVal expected As String)
         Dim row As DataRow = _Trees.Details.MethodAttributeDataTable.NewRow()
         Assert.Equal(expected, CalculationTools.Calculations(_Trees.Details.MethodAttributeDataTable, formula, _Trees.Details.MethodRow, row, _Trees.Details))
+    End Sub
+
+    <Fact>
+    Public Sub FormulasReadDecimalPointsUnderACommaCulture()
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Dim row As DataRow = _Trees.Details.MethodAttributeDataTable.NewRow()
+            Assert.Equal(5D, Decimal.Parse(CalculationTools.Calculations(_Trees.Details.MethodAttributeDataTable, "(1.5+1)*2", _Trees.Details.MethodRow, row, _Trees.Details)))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>
