@@ -76,6 +76,24 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub UnitWithANullVersionIsSelectedButRefused()
+        Using unit As New TestUnit(), start As New Form1()
+            Using conn As SqlCeConnection = start.getSQLConnection(unit.SdfPath)
+                conn.Open()
+                Call New SqlCeCommand("UPDATE Schema_Version SET Schema_Version = NULL", conn).ExecuteNonQuery()
+            End Using
+            start.Show()
+            TestUnit.Pump()
+            start.lstAdministrativeUnits.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = unit.Name).Selected = True
+            TestUnit.Pump()
+            Assert.Equal(unit.Name, start.txtAdminUnit.Text)
+            Assert.Equal("", start.txtAdminUnitVersion.Text)
+            start.btnDataEntry.PerformClick()
+            Assert.Equal({"The versions of the database and the PDA software don't match, please either reinstall the PDA or get a new database."}, unit.Messages.ToArray())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CascadeOpensOneTabPerMethodOrTheCbiTab()
         Using unit As New TestUnit()
             Dim entry As DataEntry = OpenProtocol(unit, "Demo Protocol")
