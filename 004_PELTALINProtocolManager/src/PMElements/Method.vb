@@ -75,7 +75,7 @@ Public MustInherit Class Method
 
             End If
 
-            Dim MB As New PELTALIN.ProtocolManager.PMForms.Method.Method_Builder(Method_GUID)
+            Using MB As New PELTALIN.ProtocolManager.PMForms.Method.Method_Builder(Method_GUID)
 
             Select Case MB.ShowDialog
 
@@ -86,6 +86,7 @@ Public MustInherit Class Method
                     Return False
 
             End Select
+            End Using
 
         Catch ex As Exception
 
@@ -113,7 +114,7 @@ Public MustInherit Class Method
                 Return Guid.Empty
             End If
 
-            Dim NNDlg As New PELTALIN.DataAccessModule.WinForms.NewNameDialog("New Method Name", "Method Name", NewName(ExistingMethod.Method_Name), False)
+            Using NNDlg As New PELTALIN.DataAccessModule.WinForms.NewNameDialog("New Method Name", "Method Name", NewName(ExistingMethod.Method_Name), False)
 
             If NNDlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 For Each MDR As PELTALIN.DataAccessModule.ProtocolManagerDataAccess.PMDataSet.MethodRow In My.Application.CurrentProtocolManagerDataInstance.DataSet.Method.Rows
@@ -128,11 +129,13 @@ Public MustInherit Class Method
                 ' undo the copy.
                 Dim NewMethod_GUID As Guid = PELTALIN.ProtocolManager.PMUtils.Duplicate_Helpers.DuplicateMethod(Method_GUID, NNDlg.NewName)
                 'Generate a version message to post.
-                Dim VB As New PMForms.Version_Builder(NewMethod_GUID, Method_GUID, PMForms.Version_Builder.VersionTypeEnum.Method)
+                Using VB As New PMForms.Version_Builder(NewMethod_GUID, Method_GUID, PMForms.Version_Builder.VersionTypeEnum.Method)
                 VB.ShowDialog()
+                End Using
 
                 Return NewMethod_GUID
             End If
+            End Using
 
 
             Return Guid.Empty
@@ -222,8 +225,9 @@ Public MustInherit Class Method
                 'prompt the user to provide version information and update the method version
                 Try
 
-                    Dim VB As New PELTALIN.ProtocolManager.PMForms.Version_Builder(Method_GUID, Guid.Empty, PELTALIN.ProtocolManager.PMForms.Version_Builder.VersionTypeEnum.Method)
+                    Using VB As New PELTALIN.ProtocolManager.PMForms.Version_Builder(Method_GUID, Guid.Empty, PELTALIN.ProtocolManager.PMForms.Version_Builder.VersionTypeEnum.Method)
                     VB.ShowDialog()
+                    End Using
 
                 Catch ex As Exception
                     ExceptionHandling.LogExceptionFromFormLaunch(ex, False)
@@ -562,7 +566,7 @@ Public MustInherit Class Method
     Public Shared Function SelectMethodReferences(ByVal Method_GUID As Guid) As Boolean
 
         Try
-            Dim RSL As New PELTALIN.ProtocolManager.PMForms.Reference.Reference_Selector(Method_GUID)
+            Using RSL As New PELTALIN.ProtocolManager.PMForms.Reference.Reference_Selector(Method_GUID)
             Select Case RSL.ShowDialog
 
                 Case DialogResult.OK
@@ -572,6 +576,7 @@ Public MustInherit Class Method
                     Return False
 
             End Select
+            End Using
 
 
         Catch ex As Exception
