@@ -120,7 +120,7 @@ Public MustInherit Class Method
                 For Each MDR As PELTALIN.DataAccessModule.ProtocolManagerDataAccess.PMDataSet.MethodRow In My.Application.CurrentProtocolManagerDataInstance.DataSet.Method.Rows
                     ' The chosen name is compared with every Method row. Any match cancels the
                     ' copy before any rows are created.
-                    If MDR.Method_Name = NNDlg.NewName Then
+                    If MDR.RowState <> DataRowState.Deleted AndAlso MDR.Method_Name = NNDlg.NewName Then
                         MsgBox("The method " & NNDlg.NewName & " already exists.  You must select a different method name.", MsgBoxStyle.Information, "Duplicate Method")
                         Return Guid.Empty
                     End If
