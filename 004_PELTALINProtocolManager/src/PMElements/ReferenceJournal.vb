@@ -38,6 +38,8 @@ Public Class ReferenceJournal
       End Select
     Catch ex As Exception
       ErrorModule.ExceptionHandling.LogExceptionFromFormLaunch(ex, False)
+    Finally
+      RefJournal.Dispose()
     End Try
   End Function
 
@@ -59,7 +61,7 @@ Public Class ReferenceJournal
     ' Make a component object
     Try
       ' Any other dialog result or a logged exception gives False.
-      Dim referenceJournalBuilder As ReferenceJournal_Builder = New ReferenceJournal_Builder(Journal_Guid)
+      Using referenceJournalBuilder As ReferenceJournal_Builder = New ReferenceJournal_Builder(Journal_Guid)
 
       ' Display form
       Select Case referenceJournalBuilder.ShowDialog()
@@ -68,6 +70,7 @@ Public Class ReferenceJournal
         Case DialogResult.Cancel
           Return False
       End Select
+      End Using
     Catch ex As Exception
       ErrorModule.ExceptionHandling.LogExceptionFromFormLaunch(ex, False)
     End Try
