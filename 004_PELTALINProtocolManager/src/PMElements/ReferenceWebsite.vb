@@ -38,6 +38,8 @@ Public Class ReferenceWebsite
       End Select
     Catch ex As Exception
       ErrorModule.ExceptionHandling.LogExceptionFromFormLaunch(ex, False)
+    Finally
+      RefWebsite.Dispose()
     End Try
   End Function
 
@@ -59,7 +61,7 @@ Public Class ReferenceWebsite
     ' Make a component object
     Try
       ' Any other dialog result or a logged exception gives False.
-      Dim referenceWebsiteBuilder As ReferenceWebsite_Builder = New ReferenceWebsite_Builder(Website_Guid)
+      Using referenceWebsiteBuilder As ReferenceWebsite_Builder = New ReferenceWebsite_Builder(Website_Guid)
 
       ' Display form
       Select Case referenceWebsiteBuilder.ShowDialog()
@@ -68,6 +70,7 @@ Public Class ReferenceWebsite
         Case DialogResult.Cancel
           Return False
       End Select
+      End Using
     Catch ex As Exception
       ErrorModule.ExceptionHandling.LogExceptionFromFormLaunch(ex, False)
     End Try
