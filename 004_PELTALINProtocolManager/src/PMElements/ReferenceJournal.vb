@@ -110,6 +110,9 @@ Public Class ReferenceJournal
 
       If Not RefJournalDataRow.IsJournal_ArticleTitleNull Then
         If RefJournalDataRow.Journal_ArticleTitle.Length > 0 Then
+          If sb.Length > 0 Then
+            sb.Append(" - ")
+          End If
           sb.Append(RefJournalDataRow.Journal_ArticleTitle)
         End If
       End If
