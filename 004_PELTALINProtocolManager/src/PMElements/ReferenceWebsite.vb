@@ -110,6 +110,9 @@ Public Class ReferenceWebsite
 
       If Not RefWebsiteDataRow.IsWebSite_NameNull Then
         If RefWebsiteDataRow.WebSite_Name.Length > 0 Then
+          If sb.Length > 0 Then
+            sb.Append(" - ")
+          End If
           sb.Append(RefWebsiteDataRow.WebSite_Name)
         End If
       End If
