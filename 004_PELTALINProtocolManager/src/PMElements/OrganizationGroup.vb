@@ -27,6 +27,8 @@ Public Class OrganizationGroup
 			End Select
 		Catch ex As Exception
 			ErrorModule.ExceptionHandling.LogExceptionFromFormLaunch(ex, False)
+		Finally
+			OrganizationGroupBuilder.Dispose()
 		End Try
 
 	End Function
@@ -38,7 +40,7 @@ Public Class OrganizationGroup
 
 		Try
 			' Create a new instance of the OrganizationGroup_Builder class
-			Dim OrganizationGroupBuilder As OrganizationGroup_Builder = New OrganizationGroup_Builder(OrganizationGroup_Guid)
+			Using OrganizationGroupBuilder As OrganizationGroup_Builder = New OrganizationGroup_Builder(OrganizationGroup_Guid)
 
 			' Display the OrganizationGroup_Builder window
 			Select Case OrganizationGroupBuilder.ShowDialog()
@@ -47,6 +49,7 @@ Public Class OrganizationGroup
 				Case Windows.Forms.DialogResult.Cancel
 					Return False
 			End Select
+			End Using
 		Catch ex As Exception
 			ErrorModule.ExceptionHandling.LogExceptionFromFormLaunch(ex, False)
 		End Try
