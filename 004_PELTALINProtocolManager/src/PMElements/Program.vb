@@ -23,6 +23,8 @@ Namespace PMElements
                 End Select
             Catch ex As Exception
                 LogExceptionFromFormLaunch(ex)
+            Finally
+                ProgramBuilderForm.Dispose()
             End Try
         End Function
 
@@ -33,13 +35,14 @@ Namespace PMElements
         Public Shared Function EditProgram(ByVal Program_Guid As Guid) As Boolean
             'Open the Program Builder to edit a Program Element
             Try
-                Dim ProgramBuilderForm As New PMForms.Program.Program_Builder(Program_Guid)
+                Using ProgramBuilderForm As New PMForms.Program.Program_Builder(Program_Guid)
                 Select Case ProgramBuilderForm.ShowDialog
                     Case Windows.Forms.DialogResult.OK
                         Return True
                     Case Windows.Forms.DialogResult.Cancel
                         Return False
                 End Select
+                End Using
             Catch ex As Exception
                 LogExceptionFromFormLaunch(ex)
             End Try
