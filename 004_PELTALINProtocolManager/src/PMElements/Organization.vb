@@ -25,6 +25,8 @@ Namespace PMElements
                 End Select
             Catch ex As Exception
                 ExceptionHandling.LogExceptionFromFormLaunch(ex, False)
+            Finally
+                OrganizationBuild.Dispose()
             End Try
         End Function
 
@@ -36,6 +38,7 @@ Namespace PMElements
             Dim OrganizationBuild As PELTALIN.ProtocolManager.PMForms.Organization.Organization_Builder
             Try
                 OrganizationBuild = New PELTALIN.ProtocolManager.PMForms.Organization.Organization_Builder
+                Using OrganizationBuild
                 OrganizationBuild.SuggestOrganizationGroup(OrganizationGroup_GUID)
                 Select Case OrganizationBuild.ShowDialog
                     Case Windows.Forms.DialogResult.OK
@@ -43,6 +46,7 @@ Namespace PMElements
                     Case Windows.Forms.DialogResult.Cancel
                         Return Guid.Empty
                 End Select
+                End Using
             Catch ex As Exception
                 ExceptionHandling.LogExceptionFromFormLaunch(ex, False)
             End Try
@@ -55,12 +59,14 @@ Namespace PMElements
             Dim OrganizationBuild As PELTALIN.ProtocolManager.PMForms.Organization.Organization_Builder
             Try
                 OrganizationBuild = New PELTALIN.ProtocolManager.PMForms.Organization.Organization_Builder(Organization_Guid)
+                Using OrganizationBuild
                 Select Case OrganizationBuild.ShowDialog
                     Case Windows.Forms.DialogResult.OK
                         Return True
                     Case Windows.Forms.DialogResult.Cancel
                         Return False
                 End Select
+                End Using
             Catch ex As Exception
                 ExceptionHandling.LogExceptionFromFormLaunch(ex, False)
             End Try
