@@ -47,13 +47,14 @@ Namespace PMElements
             ' return value, False.
             Try
                 ' The builder takes the owning method as well as the attribute to edit.
-                Dim theForm As New MethodAttribute_Builder(Method_GUID, MethodAttribute_GUID)
+                Using theForm As New MethodAttribute_Builder(Method_GUID, MethodAttribute_GUID)
         Select Case theForm.ShowDialog()
                     Case DialogResult.OK
                         Return True
                     Case DialogResult.Cancel
                         Return False
                 End Select
+                End Using
             Catch ex As Exception
                 Call ER.LogExceptionFromFormLaunch(ex, False)
             End Try
@@ -111,13 +112,14 @@ Namespace PMElements
 			''' <remarks></remarks>
         Public Shared Function EditMethodAttributeCalculation(ByVal MethodAttribute_GUID As System.Guid) As Boolean
             Try
-                Dim theForm As New MethodAttributeCalculation_Builder(MethodAttribute_GUID)
+                Using theForm As New MethodAttributeCalculation_Builder(MethodAttribute_GUID)
         Select Case theForm.ShowDialog()
                     Case DialogResult.OK
                         Return True
                     Case DialogResult.Cancel
                         Return False
                 End Select
+                End Using
             Catch ex As Exception
                 Call ER.LogExceptionFromFormLaunch(ex, False)
             End Try
