@@ -32,14 +32,17 @@ Namespace PMElements
                         ' Guid.Empty goes where DuplicateProtocol passes the source protocol. The
                         ' version dialog's result is ignored: the new GUID is returned even if it
                         ' is cancelled.
-                        Dim v As PMForms.Version_Builder = New PMForms.Version_Builder(x.Protocol_GUID, Guid.Empty, VersionTypeEnum.Protocol)
+                        Using v As PMForms.Version_Builder = New PMForms.Version_Builder(x.Protocol_GUID, Guid.Empty, VersionTypeEnum.Protocol)
                         v.ShowDialog()
+                        End Using
                         Return x.Protocol_GUID
                     Case DialogResult.Cancel
                         Return Guid.Empty
                 End Select
             Catch ex As Exception
                 Call ER.LogExceptionFromFormLaunch(ex, False)
+            Finally
+                x.Dispose()
             End Try
         End Function
 
@@ -60,13 +63,14 @@ Namespace PMElements
                                     "Editing and deleting production protocol is prohibited.", "Production Protocol Edit", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Return False
             End If
-                Dim theForm As New Protocol_Builder(Protocol_GUID)
+                Using theForm As New Protocol_Builder(Protocol_GUID)
         Select Case theForm.ShowDialog()
             Case DialogResult.OK
                 Return True
                     Case DialogResult.Cancel
                         Return False
                 End Select
+                End Using
             Catch ex As Exception
                 Call ER.LogExceptionFromFormLaunch(ex, False)
             End Try
@@ -80,13 +84,14 @@ Namespace PMElements
 			''' <remarks></remarks>
         Public Shared Function EditMethodsInProtocol(ByVal Element_GUID As System.Guid) As Boolean
             Try
-                Dim theForm As New Protocol_MethodSelector(Element_GUID)
+                Using theForm As New Protocol_MethodSelector(Element_GUID)
         Select Case theForm.ShowDialog()
                     Case DialogResult.OK
                         Return True
                     Case DialogResult.Cancel
                         Return False
                 End Select
+                End Using
             Catch ex As Exception
                 Call ER.LogExceptionFromFormLaunch(ex, False)
             End Try
@@ -108,7 +113,7 @@ Namespace PMElements
 
                 ' NewName supplies a free name as the default. The user may type any other name,
                 ' so the entered name is checked again below.
-                Dim theForm As New NewNameDialog("New Protocol Name", "Protocol Name", NewName(pRow.Protocol_Name), False)
+                Using theForm As New NewNameDialog("New Protocol Name", "Protocol Name", NewName(pRow.Protocol_Name), False)
                 If theForm.ShowDialog() = DialogResult.OK Then
 
                     ' Any exact match with an existing row's name aborts without duplicating.
@@ -121,10 +126,12 @@ Namespace PMElements
                 ' The copy is made first, then the version dialog opens with the source protocol's
                 ' GUID. The new GUID is returned whatever that dialog returns.
                 Dim theGuid As Guid = Duplicate_Helpers.DuplicateProtocol(Protocol_GUID, theForm.NewName)
-                Dim theVer As New PMForms.Version_Builder(theGuid, Protocol_GUID, VersionTypeEnum.Protocol)
+                Using theVer As New PMForms.Version_Builder(theGuid, Protocol_GUID, VersionTypeEnum.Protocol)
                 theVer.ShowDialog()
+                End Using
                 Return theGuid
             End If
+            End Using
             ' Reached when the name dialog is not confirmed with OK.
             Return Guid.Empty
             Catch ex As Exception
@@ -225,8 +232,9 @@ Namespace PMElements
                 ' by the inner Try, so a finished promotion still returns True.
                 If My.Application.CurrentProtocolManagerDataInstance.UpdateProtocol Then
                     Try
-                        Dim thePromotionForm As New PMForms.Version_Builder(Protocol_GUID, Guid.Empty, VersionTypeEnum.Protocol)
+                        Using thePromotionForm As New PMForms.Version_Builder(Protocol_GUID, Guid.Empty, VersionTypeEnum.Protocol)
                         thePromotionForm.ShowDialog()
+                        End Using
                     Catch ex As Exception
                         Call ER.LogExceptionFromFormLaunch(ex, False)
                     End Try
