@@ -168,6 +168,7 @@ Public Class FilterBar
             End If
         Catch ex As Exception
             LogExceptionInFunction(ex, False)
+            Return New Generic.List(Of Guid)
         End Try
     End Function
 
