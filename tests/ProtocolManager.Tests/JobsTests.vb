@@ -198,6 +198,29 @@ Public Class JobsTests
     End Sub
 
     <Fact>
+    Public Sub Promote_SaveFails_StaysDevelopment()
+        db.Connect()
+        Dim m1 As Guid = NewMethod("Lost One", "A")
+        Dim m2 As Guid = NewMethod("Lost Two", "B")
+        Run(Function() Method.PromoteMethod(m1), Yes, Version("p"))
+        Dim p As Guid = NewProtocol("Lost Proto", m1)
+        Dim other As Guid = Run(Function() Protocol.NewProtocol(), Build("Lost Other"), Version("v1"))
+        ' A pending link that is already stored makes every save of the link table fail.
+        Using conn As New SqlClient.SqlConnection(App.Application.gbl_SQLDatabaseInfoObject.ConnectionString)
+            conn.Open()
+            Dim cmd As New SqlClient.SqlCommand("INSERT INTO MM_Protocol_Method (MM_Protocol_GUID, MM_Method_GUID) VALUES (@p, @m)", conn)
+            cmd.Parameters.AddWithValue("@p", other)
+            cmd.Parameters.AddWithValue("@m", m2)
+            cmd.ExecuteNonQuery()
+        End Using
+        DS.MM_Protocol_Method.Rows.Add(other, m2)
+        Assert.False(Run(Function() Method.PromoteMethod(m2), Yes, OK))
+        Assert.False(DS.Method.FindByMethod_GUID(m2).Method_Production)
+        Assert.False(Run(Function() Protocol.PromoteProtocol(p), Yes, OK))
+        Assert.False(DS.Protocol.FindByProtocol_GUID(p).Protocol_Production)
+    End Sub
+
+    <Fact>
     Public Sub Organizations_GroupLinkFilterAndDeleteGuard()
         db.Connect()
         Dim grp As Guid = Run(Function() OrganizationGroup.NewOrganizationGroup(), Build("Region"))
@@ -229,6 +252,10 @@ Public Class JobsTests
         Assert.False(Run(Function() Organization.DeleteOrganization(org), Press(DialogResult.OK, seen)))
         Assert.Contains("referenced by 1 Method", seen(0))
         Assert.NotNull(Reload().Organization.FindByOrganization_GUID(org))
+        ' The group guard finds the method through any one of the group's organizations.
+        Run(Function() Organization.NewOrganizationSuggestOrganizationGroup(grp), Build("South"))
+        Assert.False(Run(Function() OrganizationGroup.DeleteOrganizationGroup(grp), Press(DialogResult.OK, seen)))
+        Assert.Contains("referenced by 1 Method", seen(1))
     End Sub
 
     <Fact>
