@@ -36,7 +36,6 @@ Namespace PMForms.MethodAttribute
                 _MethodAttributeDataRow = My.Application.CurrentProtocolManagerDataInstance.DataSet.MethodAttribute.FindByMethodAtt_GUID(MethodAtt_GUID)
                 If _MethodAttributeDataRow Is Nothing Then
                     MessageBox.Show("The Method Attribute you are attempting to view does not exist in the database you are connected to.", "No Method Attribute", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    Me.Close()
                     ' Leaving here skips all of the filters below.
                     Exit Sub
                 End If
@@ -67,6 +66,9 @@ Namespace PMForms.MethodAttribute
             Try
                 ' Prefixes the solution name to the designer caption each time the form loads.
                 Me.Text = My.Application.gbl_CurrentSolutionName & " | " & Me.Text
+                If _MethodAttributeDataRow Is Nothing Then
+                    Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
+                End If
 
             Catch ex As Exception
 
