@@ -24,9 +24,6 @@ Public Class ReferenceBook_Properties
         InitializeComponent()
 
         Try
-            ' Set the Book Reference binding sources
-            SetReference_BookBindingSources()
-
             _Reference_BookDataRow = My.Application.CurrentProtocolManagerDataInstance.DataSet.Reference_Book.FindByBook_GUID(Book_GUID)
 
             ' FindByBook_GUID returns Nothing when no row has this key; throwing sends the message
@@ -34,6 +31,9 @@ Public Class ReferenceBook_Properties
             If _Reference_BookDataRow Is Nothing Then
                 Throw New Exception("The book reference you are attempting to edit does not exist in the database you are connected to.")
             End If
+
+            ' Set the Book Reference binding sources
+            SetReference_BookBindingSources()
 
             ' The filter narrows the binding source to this book's row; without it the text boxes
             ' would show the table's current row, not the requested book.
