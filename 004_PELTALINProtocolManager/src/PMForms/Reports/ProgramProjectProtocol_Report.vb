@@ -412,6 +412,7 @@ Public Class ProgramProjectProtocol_Report
                         ' has been counted yet.
                         If currentproject <> 1 Or currentprogram <> 0 Then
                             TextAndFooter.Insert(index, "\pgnrestart\sect", 1)
+                            index += "\pgnrestart\sect".Length
                         End If
                         endofcurrentline = index + totalchars + ("{\footerr\pard\tx7500\b0\fs16 Program (" _
                                                    & currentprogram _
