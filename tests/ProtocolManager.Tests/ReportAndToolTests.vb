@@ -157,6 +157,55 @@ Public Class ReportAndToolTests
     End Sub
 
     <Fact>
+    Public Sub ProgramProjectProtocolReport_ThreePrograms_EachFooterBeforeItsOwnHeading()
+        Using own As New PMDatabase
+            own.Connect()
+            Dim programs As New List(Of Guid)
+            For Each name As String In {"PA", "PB", "PC"}
+                programs.Add(Run(Function() Program.NewProgram(), Build(name)))
+            Next
+            For Each name As String In {"A1", "A2", "C1", "C2"}
+                Dim pj As Guid = Run(Function() Project.NewProjectSuggestProgram(programs(If(name.StartsWith("A"), 0, 2))), Build("J" & name))
+                If name.StartsWith("A") Then
+                    Run(Function() Protocol.NewProtocol(), Build("R" & name), Version("v1"))
+                    Run(Function() Project.EditProtocolsInProject(pj), Tick("R" & name))
+                End If
+            Next
+            ' A name from stored data (the builders take no braces).
+            App.Application.CurrentProtocolManagerDataInstance.DataSet.Program.FindByProgram_GUID(programs(0)).Program_Name = "PA {x}"
+            Dim file As String = TempFile()
+            Try
+                Using main As New ProtocolManagerBase
+                    Run(Sub() Activate(main.mnbProgramProjectProtocolReporting),
+                        Sub(f)
+                            Dim report As Reports.ProgramProjectProtocol_Report = CType(f, Reports.ProgramProjectProtocol_Report)
+                            For Each n As TreeNode In report.trvReport.Nodes
+                                report.trvReport.SelectedNode = n
+                                Activate(report.RecursiveSelect)
+                            Next
+                            ' PA's projects unchecked, their protocols still checked.
+                            For Each n As TreeNode In report.trvReport.Nodes(0).Nodes
+                                n.Checked = False
+                            Next
+                            Click(f, "btnGenerateReport")
+                            f.DialogResult = DialogResult.OK
+                        End Sub, FileName(file))
+                End Using
+                Dim text As String = IO.File.ReadAllText(file)
+                Dim at As Integer = 0
+                For Each expected As String In {"Program (1 of 3):   PA \{x\}", "Project (0 of 0):  JA1", "Protocol Name RA1", "Project (0 of 0):  JA2", "Protocol Name RA2",
+                                                "Program (2 of 3):   PB", "Program Name: PB", "Program (3 of 3):   PC", "Program Name: PC",
+                                                "Project (1 of 2):  JC1", "Project Name JC1", "Project (2 of 2):  JC2", "Project Name JC2"}
+                    at = text.IndexOf(expected, at)
+                    Assert.True(at >= 0, expected & " missing or out of place")
+                Next
+            Finally
+                IO.File.Delete(file)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OrganizationReport_SavedWithDataAndFooter()
         db.Connect()
         Dim grp As Guid = Run(Function() OrganizationGroup.NewOrganizationGroup(), Build("Rep Group"))
