@@ -102,6 +102,40 @@ Public Class ReferenceTests
         Assert.Equal(0, Reload().Reference_Book.Count)
     End Sub
 
+    <Fact>
+    Public Sub Properties_GuidNotInDatabase_ShowNoOtherRecord()
+        Using own As New PMDatabase
+            own.Connect()
+            Run(Function() ReferenceJournal.NewReferenceJournal(), Sub(f)
+                                                                      Type(f, "txtShortName", "Shown J")
+                                                                      Pick(f, "dtpPublicationDate", New Date(2001, 2, 3))
+                                                                      Click(f, "btnSaveAndClose")
+                                                                  End Sub)
+            Run(Function() ReferenceWebsite.NewReferenceWebsite(), Sub(f)
+                                                                      Type(f, "txtShortName", "Shown W")
+                                                                      Click(f, "btnSaveAndClose")
+                                                                  End Sub)
+            Run(Function() ReferenceBook.NewReferenceBook(), Sub(f)
+                                                                Type(f, "txtShortName", "Shown B")
+                                                                Click(f, "btnSaveAndClose")
+                                                            End Sub)
+            Dim pg As Guid = Run(Function() Program.NewProgram(), Build("Shown Prog"))
+            Run(Function() Project.NewProjectSuggestProgram(pg), Build("Shown Proj"))
+            ReferenceJournal.ShowReferenceJournalProperties(Guid.NewGuid)
+            ReferenceWebsite.ShowReferenceWebsiteProperties(Guid.NewGuid)
+            ReferenceBook.ShowReferenceBookProperties(Guid.NewGuid)
+            Program.ShowProgramProperties(Guid.NewGuid)
+            Project.ShowProjectProperties(Guid.NewGuid)
+            Dim shown As New List(Of String)
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.EndsWith("_Properties")).ToArray
+                Using f
+                    shown.AddRange({"txtShortName", "txtProgramName", "txtProjectName"}.SelectMany(Function(n) f.Controls.Find(n, True)).Select(Function(c) c.Text))
+                End Using
+            Next
+            Assert.Equal({"", "", "", "", "", ""}, shown)
+        End Using
+    End Sub
+
     Private ReadOnly Property DS As PMDataSet
         Get
             Return App.Application.CurrentProtocolManagerDataInstance.DataSet
