@@ -72,7 +72,7 @@ Public Class OrganizationGroup
                                                                                      My.Application.CurrentProtocolManagerDataInstance.DataSet.MM_Organization_Method.MM_Organization_GUIDColumn.ColumnName, _
                                                                                      MethodOrganizationGuids, _
                                                                                      My.Application.CurrentProtocolManagerDataInstance.DataSet.MM_Organization_Method.MM_Method_GUIDColumn.ColumnName, _
-                                                                                     Utilities.RelationshipTools.VennArgVar.Jt)
+                                                                                     Utilities.RelationshipTools.VennArgVar.Union)
 
 			' Deletion is refused while any method refers to an organization in the group; the two
 			' branches differ only in "Method" versus "Methods".

@@ -66,7 +66,7 @@ Namespace PMElements
                             My.Application.CurrentProtocolManagerDataInstance.DataSet.MM_Project_Protocol.MM_Project_GUIDColumn.ColumnName, _
                             ParentProjectGuids, _
                             My.Application.CurrentProtocolManagerDataInstance.DataSet.MM_Project_Protocol.MM_Protocol_GUIDColumn.ColumnName, _
-                            Utilities.RelationshipTools.VennArgVar.Jt)
+                            Utilities.RelationshipTools.VennArgVar.Union)
 
                 Dim Message As String = ""
 

@@ -10,12 +10,12 @@ Namespace Utilities
         End Sub
 
         ''' <summary>
-        ''' How several key GUIDs combine. Intersection (0): the GUIDs related to every key. Jt (1):
+        ''' How several key GUIDs combine. Intersection (0): the GUIDs related to every key. Union (1):
         ''' the GUIDs related to any key (the union).
         ''' </summary>
         Public Enum VennArgVar
             Intersection = 0
-            Jt = 1
+            Union = 1
         End Enum
 
         ''' <summary>
@@ -38,13 +38,13 @@ Namespace Utilities
         ''' The GUIDs related to the given keys, combined as Mode says (union when omitted). An empty
         ''' key list gives an empty list.
         ''' </summary>
-        Public Shared Function GetRelatedGUIDs(ByVal Table As DataTable, ByVal KeyColumn As String, ByVal Keys As List(Of Guid), ByVal ReturnColumn As String, Optional ByVal Mode As VennArgVar = VennArgVar.Jt) As List(Of Guid)
+        Public Shared Function GetRelatedGUIDs(ByVal Table As DataTable, ByVal KeyColumn As String, ByVal Keys As List(Of Guid), ByVal ReturnColumn As String, Optional ByVal Mode As VennArgVar = VennArgVar.Union) As List(Of Guid)
             Dim result As New List(Of Guid)
             If Keys Is Nothing OrElse Keys.Count = 0 Then Return result
             Dim first As Boolean = True
             For Each key As Guid In Keys
                 Dim related As List(Of Guid) = GetRelatedGUIDs(Table, KeyColumn, key, ReturnColumn)
-                If Mode = VennArgVar.Jt Then
+                If Mode = VennArgVar.Union Then
                     For Each g As Guid In related
                         If Not result.Contains(g) Then result.Add(g)
                     Next
