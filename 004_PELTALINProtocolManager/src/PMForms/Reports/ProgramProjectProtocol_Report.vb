@@ -634,12 +634,12 @@ Public Class ProgramProjectProtocol_Report
                     currentFormatting.Print14("PELTALIN PROJECT:" & vbCrLf, "", RTB)
                     currentFormatting.Print14(vbCrLf & "Project Name", currentProjectRow.Project_Name & vbCrLf, RTB)
                     currentFormatting.PrintContact(currentProjectRow.Project_Contact_GUID, RTB)
-                    If Not CType(currentProjectRow, DataAccessModule.ProtocolManagerDataAccess.PMDataSet.ProjectRow).IsProject_DescriptionNull Then
+                    If Not currentProjectRow.IsProject_DescriptionNull Then
                         currentFormatting.PrintDescriptiveText(vbCrLf & "Description", currentProjectRow.Project_Description & vbCrLf, Me.DescriptionLengthVar, RTB)
                     Else
                         currentFormatting.PrintDescriptiveText(vbCrLf & "Description", Nothing, Me.DescriptionLengthVar, RTB)
                     End If
-                    If Not CType(currentProjectRow, DataAccessModule.ProtocolManagerDataAccess.PMDataSet.ProjectRow).IsProject_ObjectiveNull Then
+                    If Not currentProjectRow.IsProject_ObjectiveNull Then
                         currentFormatting.PrintDescriptiveText(vbCrLf & "Objective", currentProjectRow.Project_Objective & vbCrLf, Me.ObjectiveLengthVar, RTB)
                     Else
                         currentFormatting.PrintDescriptiveText(vbCrLf & "Objective", Nothing, Me.ObjectiveLengthVar, RTB)
@@ -657,7 +657,7 @@ Public Class ProgramProjectProtocol_Report
                     currentFormatting.Print12Underlined("PELTALIN PROTOCOL:" & vbCrLf, "", RTB)
                     currentFormatting.Print12Underlined(vbCrLf & "Protocol Name", currentProtocolRow.Protocol_Name & vbCrLf, RTB)
                     currentFormatting.PrintContact(currentProtocolRow.Protocol_Contact_GUID, RTB)
-                    If Not CType(currentProtocolRow, DataAccessModule.ProtocolManagerDataAccess.PMDataSet.ProtocolRow).IsProtocol_DescriptionNull Then
+                    If Not currentProtocolRow.IsProtocol_DescriptionNull Then
                         ' Protocol descriptions get an extra line break that program and project
                         ' descriptions do not.
                         currentFormatting.PrintDescriptiveText(vbCrLf & "Description", currentProtocolRow.Protocol_Description & vbCrLf & vbCrLf, Me.DescriptionLengthVar, RTB)
