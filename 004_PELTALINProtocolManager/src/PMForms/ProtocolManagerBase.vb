@@ -23,8 +23,7 @@ Partial Public Class ProtocolManagerBase
     ''' <summary>
     ''' These values must match the order in which the tab pages are added to tabcManager in
     ''' InitializeComponent. SelectedIndex follows that order, not the pages' TabIndex values (3, 1,
-    ''' 2). Change_MenuStates uses the literals 0, 1 and 2 for the same tabs, so both must change
-    ''' together if the tabs are reordered.
+    ''' 2).
     ''' </summary>
     Private Enum TabByNames
         ProgramProject = 0
@@ -135,13 +134,12 @@ Partial Public Class ProtocolManagerBase
             End If
 
 
-            ' These are the same tabs as TabByNames, written as literals.
             Select Case tabcManager.SelectedIndex
-                Case 0
+                Case TabByNames.ProgramProject
                     Syncronize_Menus_To_ProgramProjectMenus()
-                Case 1
+                Case TabByNames.Protocol
                     Syncronize_Menus_To_ProtocolMenus()
-                Case 2
+                Case TabByNames.Method
                     Syncronize_Menus_To_MethodMenus()
             End Select
 
