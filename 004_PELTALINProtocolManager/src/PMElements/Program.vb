@@ -16,8 +16,7 @@ Namespace PMElements
             Try
                 Select Case ProgramBuilderForm.ShowDialog
                     Case Windows.Forms.DialogResult.OK
-                        Dim ProgramGuid As Guid = ProgramBuilderForm.Program_GUID
-                        Return ProgramGuid
+                        Return ProgramBuilderForm.Program_GUID
                     Case Windows.Forms.DialogResult.Cancel
                         Return Guid.Empty
                 End Select
