@@ -199,22 +199,22 @@ Public Class MethodManager
         Try
             ' Rebuilt from scratch, so entries from an earlier selection never linger.
             _SelectedElements = New Dictionary(Of String, Guid)
-            Dim SOTvo As DataRowElement = GetTreeViewObject()
+            Dim SelectedObject As DataRowElement = GetTreeViewObject()
 
             ' The tree selection is added first. A grid row whose table name is already present is
             ' skipped, so the tree wins. The ContainsKey checks also stop Dictionary.Add from
             ' throwing on a duplicate key.
-            If SOTvo IsNot Nothing Then _SelectedElements.Add(SOTvo.TableName, SOTvo.PrimaryKeyGUID)
-            SOTvo = GetSampleAttributeGridSelectedObjects()
-            If SOTvo IsNot Nothing Then
-                If Not _SelectedElements.ContainsKey(SOTvo.TableName) Then
-                    _SelectedElements.Add(SOTvo.TableName, SOTvo.PrimaryKeyGUID)
+            If SelectedObject IsNot Nothing Then _SelectedElements.Add(SelectedObject.TableName, SelectedObject.PrimaryKeyGUID)
+            SelectedObject = GetSampleAttributeGridSelectedObjects()
+            If SelectedObject IsNot Nothing Then
+                If Not _SelectedElements.ContainsKey(SelectedObject.TableName) Then
+                    _SelectedElements.Add(SelectedObject.TableName, SelectedObject.PrimaryKeyGUID)
                 End If
             End If
-            SOTvo = GetMethodAttributeGridSelectedObjects()
-            If SOTvo IsNot Nothing Then
-                If Not _SelectedElements.ContainsKey(SOTvo.TableName) Then
-                    _SelectedElements.Add(SOTvo.TableName, SOTvo.PrimaryKeyGUID)
+            SelectedObject = GetMethodAttributeGridSelectedObjects()
+            If SelectedObject IsNot Nothing Then
+                If Not _SelectedElements.ContainsKey(SelectedObject.TableName) Then
+                    _SelectedElements.Add(SelectedObject.TableName, SelectedObject.PrimaryKeyGUID)
                 End If
             End If
         Catch ex As Exception
