@@ -70,39 +70,39 @@ Public Class Form1
                     Try
                         sqlConn = getSQLConnection(currentFile)
                         Using sqlConn
-                            Dim VarNav1Table As New PELTALINDataSet.RegistrationUnitDataTable
-                            Dim VarNav1Adapter As New PELTALINTableAdapters.RegistrationUnitTableAdapter
-                            VarNav1Adapter.Connection = sqlConn
-                            VarNav1Adapter.Fill(VarNav1Table)
+                            Dim RUNav1Table As New PELTALINDataSet.RegistrationUnitDataTable
+                            Dim RUNav1Adapter As New PELTALINTableAdapters.RegistrationUnitTableAdapter
+                            RUNav1Adapter.Connection = sqlConn
+                            RUNav1Adapter.Fill(RUNav1Table)
                             Dim SVNav1Table As New PELTALINDataSet.Schema_VersionDataTable
                             Dim SVNav1Adapter As New PELTALINTableAdapters.Schema_VersionTableAdapter
                             SVNav1Adapter.Connection = sqlConn
                             SVNav1Adapter.Fill(SVNav1Table)
                             ' Only a database with exactly one RegistrationUnit row is listed;
                             ' files with zero or several rows are skipped without a message.
-                            If VarNav1Table.Rows.Count = 1 Then
-                                Dim lvi As New ListViewItem(CType(VarNav1Table.Rows(0), PELTALINDataSet.RegistrationUnitRow).RegistrationUnit_Name)
+                            If RUNav1Table.Rows.Count = 1 Then
+                                Dim lvi As New ListViewItem(CType(RUNav1Table.Rows(0), PELTALINDataSet.RegistrationUnitRow).RegistrationUnit_Name)
                                 ' The full path is kept here because the listing connection is
                                 ' disposed. Data entry opens a new connection from this path.
                                 lvi.Tag = currentFile
                                 lvi.Checked = True
-                                If CType(VarNav1Table.Rows(0), PELTALINDataSet.RegistrationUnitRow).IsRegistrationUnit_CommentNull = False Then
-                                    lvi.SubItems.Add(CType(VarNav1Table.Rows(0), PELTALINDataSet.RegistrationUnitRow).RegistrationUnit_Comment)
+                                If CType(RUNav1Table.Rows(0), PELTALINDataSet.RegistrationUnitRow).IsRegistrationUnit_CommentNull = False Then
+                                    lvi.SubItems.Add(CType(RUNav1Table.Rows(0), PELTALINDataSet.RegistrationUnitRow).RegistrationUnit_Comment)
                                 Else
                                     lvi.SubItems.Add("")
                                 End If
-                                If CType(VarNav1Table.Rows(0), PELTALINDataSet.RegistrationUnitRow).IsRegistrationUnit_UV1Null = False Then
-                                    lvi.SubItems.Add(CType(VarNav1Table.Rows(0), PELTALINDataSet.RegistrationUnitRow).RegistrationUnit_UV1)
+                                If CType(RUNav1Table.Rows(0), PELTALINDataSet.RegistrationUnitRow).IsRegistrationUnit_UV1Null = False Then
+                                    lvi.SubItems.Add(CType(RUNav1Table.Rows(0), PELTALINDataSet.RegistrationUnitRow).RegistrationUnit_UV1)
                                 Else
                                     lvi.SubItems.Add("")
                                 End If
-                                If CType(VarNav1Table.Rows(0), PELTALINDataSet.RegistrationUnitRow).IsRegistrationUnit_UV2Null = False Then
-                                    lvi.SubItems.Add(CType(VarNav1Table.Rows(0), PELTALINDataSet.RegistrationUnitRow).RegistrationUnit_UV2)
+                                If CType(RUNav1Table.Rows(0), PELTALINDataSet.RegistrationUnitRow).IsRegistrationUnit_UV2Null = False Then
+                                    lvi.SubItems.Add(CType(RUNav1Table.Rows(0), PELTALINDataSet.RegistrationUnitRow).RegistrationUnit_UV2)
                                 Else
                                     lvi.SubItems.Add("")
                                 End If
-                                If CType(VarNav1Table.Rows(0), PELTALINDataSet.RegistrationUnitRow).IsRegistrationUnit_UV3Null = False Then
-                                    lvi.SubItems.Add(CType(VarNav1Table.Rows(0), PELTALINDataSet.RegistrationUnitRow).RegistrationUnit_UV3)
+                                If CType(RUNav1Table.Rows(0), PELTALINDataSet.RegistrationUnitRow).IsRegistrationUnit_UV3Null = False Then
+                                    lvi.SubItems.Add(CType(RUNav1Table.Rows(0), PELTALINDataSet.RegistrationUnitRow).RegistrationUnit_UV3)
                                 Else
                                     lvi.SubItems.Add("")
                                 End If
