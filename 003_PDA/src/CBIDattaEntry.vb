@@ -804,7 +804,6 @@ Public Class CBIDattaEntry
                 End If
                 Return False
             End If
-            Dim ib As Integer = 0
             Return True
         End If
     End Function
