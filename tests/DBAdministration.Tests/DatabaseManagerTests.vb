@@ -17,7 +17,7 @@ Public Class ManagerSession
     Public Shared ReadOnly Login As String = If(Environment.GetEnvironmentVariable("PELTALIN_SQL_LOGIN"), "sa")
     Public Shared ReadOnly Password As String = If(Environment.GetEnvironmentVariable("PELTALIN_SQL_PASSWORD"), "StandIn-Test-1")
 
-    Public ReadOnly Prefix As String = "h4t" & Guid.NewGuid().ToString("N").Substring(0, 6)
+    Public ReadOnly Prefix As String = "dbatest" & Guid.NewGuid().ToString("N").Substring(0, 6)
     Public Manager As DatabaseManager
     Public ReadOnly ConnectDialogs As New Person(Person.Fill("OK", "txtServer", Server, "txtLogin", Login, "txtPassword", Password))
     Public ReadOnly CreateDialogs As New List(Of String)
