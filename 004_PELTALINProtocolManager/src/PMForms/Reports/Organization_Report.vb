@@ -224,7 +224,7 @@ Public Class Organization_Report
                         Dim CurrentPos As Integer = SB.ToString.IndexOf("\fs24\b Organization", currentPosition)
 
                         'insert the title text before the node information
-                        InsertText = "{\footerr\pard\tx7500\b0\fs16 Organization (" & tmpCurrentPrograms & " of " & tmpTotalPrograms & "):   " & RootNode.Text.Replace("\", "\\").Replace("{", "\{").Replace("}", "\}") & "\tab PAGE: {\field{\*\fldinst { PAGE }}{\fldrslt {1}}}\sectd  { of } {\field{\*\fldinst { SECTIONPAGES }}{\fldrslt {1}}} \par}"
+                        InsertText = "{\footerr\pard\tx7500\b0\fs16 Organization (" & tmpCurrentPrograms & " of " & tmpTotalPrograms & "):   " & SharedReports.RtfEscape(RootNode.Text) & "\tab PAGE: {\field{\*\fldinst { PAGE }}{\fldrslt {1}}}\sectd  { of } {\field{\*\fldinst { SECTIONPAGES }}{\fldrslt {1}}} \par}"
                         ' The footer goes in front of the organization header so it opens that
                         ' organization's section.
                         SB.Insert(CurrentPos, InsertText, 1)

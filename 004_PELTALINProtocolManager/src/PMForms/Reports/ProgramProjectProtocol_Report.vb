@@ -346,7 +346,7 @@ Public Class ProgramProjectProtocol_Report
                              & " of " _
                              & totalprograms _
                              & "):   " _
-                             & RtfEscape(Progr.Text) _
+                             & SharedReports.RtfEscape(Progr.Text) _
                              & "\tab PAGE: " _
                              & "{\field{\*\fldinst { PAGE }}{\fldrslt {1}}}\sectd " _
                              & " { of } " _
@@ -371,7 +371,7 @@ Public Class ProgramProjectProtocol_Report
                                                & " of " _
                                                & totalprograms _
                                                & "):   " _
-                                               & RtfEscape(Progr.Text) _
+                                               & SharedReports.RtfEscape(Progr.Text) _
                                                & "\tab PAGE: " _
                                                & "{\field{\*\fldinst { PAGE }}{\fldrslt {1}}}\sectd " _
                                                & " { of } " _
@@ -393,7 +393,7 @@ Public Class ProgramProjectProtocol_Report
                                                  & " of " _
                                                  & totalprograms _
                                                  & "):   " _
-                                                 & RtfEscape(Progr.Text) _
+                                                 & SharedReports.RtfEscape(Progr.Text) _
                                                  & "\tab PAGE: " _
                                                  & "N/A" _
                                                  & " \par Project (" _
@@ -401,7 +401,7 @@ Public Class ProgramProjectProtocol_Report
                                                  & " of " _
                                                  & totalprojects _
                                                  & "):  " _
-                                                 & RtfEscape(Proj.Text) _
+                                                 & SharedReports.RtfEscape(Proj.Text) _
                                                  & "\tab PAGE: " _
                                                  & "{\field{\*\fldinst { PAGE }}{\fldrslt {1}}}\sectd " _
                                                  & " { of } " _
@@ -419,7 +419,7 @@ Public Class ProgramProjectProtocol_Report
                                                    & " of " _
                                                    & totalprograms _
                                                    & "):   " _
-                                                   & RtfEscape(Progr.Text) _
+                                                   & SharedReports.RtfEscape(Progr.Text) _
                                                    & "\tab PAGE: " _
                                                    & "N/A" _
                                                    & " \par Project (" _
@@ -427,7 +427,7 @@ Public Class ProgramProjectProtocol_Report
                                                    & " of " _
                                                    & totalprojects _
                                                    & "):  " _
-                                                   & RtfEscape(Proj.Text) _
+                                                   & SharedReports.RtfEscape(Proj.Text) _
                                                    & "\tab PAGE: " _
                                                    & "{\field{\*\fldinst { PAGE }}{\fldrslt {1}}}\sectd " _
                                                    & " { of } " _
@@ -454,7 +454,7 @@ Public Class ProgramProjectProtocol_Report
                                              & " of " _
                                              & totalprograms _
                                              & "):   " _
-                                             & RtfEscape(Progr.Text) _
+                                             & SharedReports.RtfEscape(Progr.Text) _
                                              & "\tab PAGE: " _
                                              & "N/A" _
                                              & " \par Project (" _
@@ -462,7 +462,7 @@ Public Class ProgramProjectProtocol_Report
                                              & " of " _
                                              & totalprojects _
                                              & "):  " _
-                                             & RtfEscape(Proj.Text) _
+                                             & SharedReports.RtfEscape(Proj.Text) _
                                              & "\tab PAGE: " _
                                              & "N/A" _
                                              & " \par Protocols (" _
@@ -486,7 +486,7 @@ Public Class ProgramProjectProtocol_Report
                                                    & " of " _
                                                    & totalprograms _
                                                    & "):   " _
-                                                   & RtfEscape(Progr.Text) _
+                                                   & SharedReports.RtfEscape(Progr.Text) _
                                                    & "\tab PAGE: " _
                                                    & "N/A" _
                                                    & " \par Project (" _
@@ -494,7 +494,7 @@ Public Class ProgramProjectProtocol_Report
                                                    & " of " _
                                                    & totalprojects _
                                                    & "):  " _
-                                                   & RtfEscape(Proj.Text) _
+                                                   & SharedReports.RtfEscape(Proj.Text) _
                                                    & "\tab PAGE: " _
                                                    & "N/A" _
                                                    & " \par Protocols (" _
@@ -713,10 +713,6 @@ Public Class ProgramProjectProtocol_Report
 
    
 #End Region
-
-    Private Function RtfEscape(ByVal text As String) As String
-        Return text.Replace("\", "\\").Replace("{", "\{").Replace("}", "\}")
-    End Function
 
     Private Sub btnGenerateReport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnGenerateReport.Click
         ' The button and the menu item share one generation path.

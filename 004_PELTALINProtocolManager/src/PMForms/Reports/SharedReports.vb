@@ -39,6 +39,11 @@ Public NotInheritable Class SharedReports
         Next
     End Sub
 
+    ''' <summary> Escapes the characters RTF reserves, so a name can stand in report control text. </summary>
+    Public Shared Function RtfEscape(ByVal text As String) As String
+        Return text.Replace("\", "\\").Replace("{", "\{").Replace("}", "\}")
+    End Function
+
     ''' <summary> Writes the report text; an empty file name (dialog cancelled) writes nothing. </summary>
     Public Shared Sub SaveTextToFile(ByVal Text As String, ByVal FileName As String)
         If String.IsNullOrEmpty(FileName) Then Return
