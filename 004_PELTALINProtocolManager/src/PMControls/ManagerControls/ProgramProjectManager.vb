@@ -978,6 +978,8 @@ Public Class ProgramProjectManager
                 ' Shown)".
                 lblDataGridViewHeading.Text = "Programs " & "(" & ChildBindingSource.Count.ToString & " Shown)"
             Else
+                ' A method attribute node matches no case. For it, DataMember stays empty and the
+                ' heading keeps its previous text.
                 Select Case TVObject.TableName
                     Case "Program"    ' Filter on Project
                         ChildBindingSource.DataMember = "Project"
@@ -1005,13 +1007,6 @@ Public Class ProgramProjectManager
                         ChildBindingSource.Filter = GetFilterStringByGuid("MethodAtt_Method_GUID", TVObject.PrimaryKeyGUID)
                         FormatGrid(dtgChildView, "MethodAttribute")
                         ' Method attributes are listed by MethodAtt_Order, not by name.
-                        dtgChildView.Sort(dtgChildView.Columns("MethodAtt_Order"), System.ComponentModel.ListSortDirection.Ascending)
-
-                        lblDataGridViewHeading.Text = "Method Attributes " & "(" & ChildBindingSource.Count.ToString & " Shown)"
-                    Case "MethodAttribute"
-                        ChildBindingSource.DataMember = "MethodAttribute"
-                        ChildBindingSource.Filter = GetFilterStringByGuid("MethodAtt_GUID", TVObject.PrimaryKeyGUID)
-                        FormatGrid(dtgChildView, "MethodAttribute")
                         dtgChildView.Sort(dtgChildView.Columns("MethodAtt_Order"), System.ComponentModel.ListSortDirection.Ascending)
 
                         lblDataGridViewHeading.Text = "Method Attributes " & "(" & ChildBindingSource.Count.ToString & " Shown)"
