@@ -46,19 +46,17 @@ Namespace PMElements
 			''' <returns>True if OK is pressed, False if the form is canceled.</returns>
 			''' <remarks></remarks>
         Public Shared Function EditProject(ByVal Project_GUID As System.Guid) As Boolean
-            Dim theForm As Project_Builder = Nothing
             Try
-                theForm = New Project_Builder(Project_GUID)
+                Using theForm As New Project_Builder(Project_GUID)
             Select Case theForm.ShowDialog()
                     Case DialogResult.OK
                         Return True
                     Case DialogResult.Cancel
                         Return False
                 End Select
+                End Using
             Catch ex As Exception
                 Call ER.LogExceptionFromFormLaunch(ex, False)
-            Finally
-                If theForm IsNot Nothing Then theForm.Dispose()
             End Try
         End Function
 
@@ -94,19 +92,17 @@ Namespace PMElements
 			''' <returns>True if Ok is pressed; false if Cancel is pressed.</returns>
 			''' <remarks></remarks>
         Public Shared Function EditProtocolsInProject(ByVal Project_GUID As System.Guid) As Boolean
-            Dim theForm As Project_ProtocolSelector = Nothing
             Try
-                theForm = New Project_ProtocolSelector(Project_GUID)
+                Using theForm As New Project_ProtocolSelector(Project_GUID)
             Select Case theForm.ShowDialog()
                 Case DialogResult.OK
                     Return True
                 Case DialogResult.Cancel
                     Return False
             End Select
+                End Using
         Catch ex As Exception
             Call ER.LogExceptionFromFormLaunch(ex, False)
-        Finally
-            If theForm IsNot Nothing Then theForm.Dispose()
         End Try
         End Function
 
