@@ -898,11 +898,10 @@ Public Class CBIDattaEntry
                 _CBIE.Reload()
                 _CBIF.Reload()
             End If
-            ' The tab-2 handler runs here, before the mode below is reset. When this is called
-            ' from the tab handler, the mode is already Viewing and no prompt appears.
-            Me.TabControl1.SelectedIndex = 2
             '-- Wipe out the state, because there's nothing left to save, and nowhere to go if we decide not to --
+            ' The mode is reset before the tab switch, so the tab-2 handler that runs here asks nothing.
             _Mode = Modes.Viewing
+            Me.TabControl1.SelectedIndex = 2
         End If
     End Sub
 
@@ -1077,12 +1076,13 @@ Public Class CBIDattaEntry
                         Exit Sub
                     End If
                 ElseIf response = MsgBoxResult.No Then
-                    ' The mode is set to Viewing before cancel runs, so cancel's switch to tab 2
-                    ' does not raise the save prompt a second time.
-                    _Mode = Modes.Viewing
+                    ' cancel runs while the mode is still Adding or Editing, so it reloads the
+                    ' sections; it resets the mode before its switch to tab 2, so the save prompt
+                    ' is not raised a second time.
                     ' cancel selects tab 2, so answering No when leaving for tab 0 ends on the
                     ' View Data tab.
                     cancel(Nothing, Nothing)
+                    _Mode = Modes.Viewing
                 ElseIf response = MsgBoxResult.Cancel Then
                     ' Going back to tab 1 re-runs the entry-tab setup, which re-derives the mode
                     ' and the menu state.
@@ -1117,8 +1117,8 @@ Public Class CBIDattaEntry
                         Exit Sub
                     End If
                 ElseIf response = MsgBoxResult.No Then
-                    _Mode = Modes.Viewing
                     cancel(Nothing, Nothing)
+                    _Mode = Modes.Viewing
                 ElseIf response = MsgBoxResult.Cancel Then
                     TabControl1.SelectedIndex = 1
                     Exit Sub

@@ -233,6 +233,17 @@ Public Class JobTests
             Dim a As MethodEntryDetails = TestUnit.Field(Of MethodEntryDetails)(cbi, "_CBIA")
             Dim b As MethodEntryDetails = TestUnit.Field(Of MethodEntryDetails)(cbi, "_CBIB")
             Dim f As MethodEntryDetails = TestUnit.Field(Of MethodEntryDetails)(cbi, "_CBIF")
+            ' Leaving for View Data and answering No to the save prompt drops the unsaved record.
+            a.MethodAttributeDataView(0)("AScore") = 9.0
+            unit.Answer = MsgBoxResult.No
+            cbi.TabControl1.SelectedIndex = 2
+            TestUnit.Pump()
+            Assert.Equal({"Would you like to Save This Record?"}, unit.Messages.ToArray())
+            Assert.Equal(0, a.MethodAttributeDataTable.Rows.Count)
+            unit.Messages.Clear()
+            unit.Answer = MsgBoxResult.Yes
+            cbi.TabControl1.SelectedIndex = 1
+            TestUnit.Pump()
             a.MethodAttributeDataView(0)("AScore") = 1.5
             b.MethodAttributeDataView(0)("BScore") = 2.0
             Click(entry, 1)
