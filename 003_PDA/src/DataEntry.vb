@@ -146,8 +146,6 @@ Public Class DataEntry
             detailViewProjectMethodMonitoring.Items.Add(ProjectUnitList)
             AddHandler ProjectUnitList.Changed, AddressOf ProjectUnitChanged
 
-            AddHandler ProjectUnitList.Changed, AddressOf ProjectUnitChanged
-
 
             ' Starts empty and is filled by ProjectUnitChanged.
             Dim MacroPlot As New ItemComboBox("Macro Plot", RenvarenComboBoxStyle.DropDownList)

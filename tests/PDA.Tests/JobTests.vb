@@ -49,6 +49,11 @@ Public Class JobTests
         TestUnit.Pump()
     End Sub
 
+    ' An entry for one of DataEntry's lists, as Load and the change handlers make them.
+    Private Shared Function ListEntry(ByVal text As String, ByVal row As DataRow) As Object
+        Return Activator.CreateInstance(GetType(DataEntry).GetNestedType("DisplayItem", Reflection.BindingFlags.NonPublic), text, row)
+    End Function
+
     <Fact>
     Public Sub ListsUnitsWithVersionAndSelectsOne()
         Using unit As New TestUnit(), start As New Form1()
@@ -218,6 +223,13 @@ Public Class JobTests
             Assert.Equal("Maximum value of this column is: 100", row.Row.GetColumnError("Height"))
             Assert.Equal("Null Values Not Allowed", row.Row.GetColumnError("Species"))
             Assert.False(Directory.Exists(unit.EntryFolder))
+            ' The record is still pending: picking another project unit warns once and keeps the unit.
+            Dim units As ItemComboBox = CType(entry.detailViewProjectMethodMonitoring.Items.Item("Project Unit"), ItemComboBox)
+            units.Add(ListEntry("Other Unit", TestUnit.Field(Of PELTALINDataSet)(entry, "_DataSet").ProjectUnit(0)))
+            unit.Messages.Clear()
+            Pick(entry, "Project Unit", "Other Unit")
+            Assert.Equal({"You have pending changes in your active method" & vbCrLf & "Save or Cancel them before continuing"}, unit.Messages.ToArray())
+            Assert.Equal("Demo Project Unit", units.Text)
             Click(entry, 3)
             entry.Close()
         End Using
