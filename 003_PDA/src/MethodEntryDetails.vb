@@ -116,13 +116,12 @@ Public Class MethodEntryDetails
     ''' </summary>
     Private Sub AttributeDataTable_AddingNew(ByVal sender As Object, ByVal e As System.Data.DataTableNewRowEventArgs)
         Try
-            ' Creating the first attribute row also creates the sample row. NewRow raises
+            ' Creating the event's first attribute row also creates its sample row. NewRow raises
             ' SampleDataTable_AddingNew, which sets the event and key before Rows.Add.
-            If _SampleAttributeTable.Rows.Count = 0 Then
+            If _SampleAttributeDataView.Count = 0 Then
                 _SampleAttributeTable.Rows.Add(_SampleAttributeTable.NewRow)
             End If
-            ' This is reached when the sample table has rows, but none of them belong to the
-            ' current event.
+            ' This is reached only if the added sample row does not show in the event's view.
             If _SampleAttributeDataView.Count = 0 Then
                 Throw New Exception("Collection has begun, and there is not sampledata row...this should never happen.")
             End If
