@@ -226,8 +226,7 @@ Namespace PELTALINTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlServerCe.SqlCeConnection()
-            Me._connection.ConnectionString = "Data Source=dbhost.example\sqlexpress;Initial Catalog=PELTALIN_Empty;Integrated Security=Tru"& _ 
-                "e;"
+            Me._connection.ConnectionString = "Data Source=\My Documents\PELTALIN\PELTALIN_Empty.sdf"
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

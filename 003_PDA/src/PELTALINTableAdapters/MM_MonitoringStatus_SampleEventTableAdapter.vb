@@ -185,8 +185,7 @@ Namespace PELTALINTableAdapters
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitConnection()
             Me._connection = New System.Data.SqlServerCe.SqlCeConnection
-            Me._connection.ConnectionString = "Data Source=dbhost.example\sqlexpress;Initial Catalog=PELTALIN_Empty;Integrated Security=True"& _
-                ";"
+            Me._connection.ConnectionString = "Data Source=\My Documents\PELTALIN\PELTALIN_Empty.sdf"
         End Sub
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
