@@ -105,9 +105,15 @@ Public Module CalculationTools
                     f_stringbuilder.Append("error in calculation: " & Text & " Table: " & table.ToString() & " Method:" & myTableAdapter.MethodRow.Method_Name & vbCrLf)
                     Return 0
                 End If
-                ' There is no precedence. The rightmost operand is evaluated first and each
-                ' earlier one is folded in as piece(i) op result, so "8-3-2" gives 8-(3-2) = 7 and
-                ' "2*3+4" gives 2*(3+4) = 14.
+                ' Operators bind in levels, loosest first: >, < and =, then + and -, then * and /.
+                ' The text is cut in two at the last operator of its loosest level and each side is
+                ' evaluated on its own, so "8-3-2" gives (8-3)-2 = 3 and "2*3+4" gives (2*3)+4 = 10.
+                For Each level As String In New String() {"[><=]", "\+|(?<=[0-9.\]])\-", "[*/]"}
+                    mycalc = New Regex(level, RegexOptions.RightToLeft)
+                    If mycalc.IsMatch(Text) Then Exit For
+                Next
+                mysplit = mycalc.Split(Text, 2)
+                mymatches = mycalc.Matches(Text)
                 Dim retval As Decimal = CheckEverything(mysplit(mysplit.Length - 1), f_stringbuilder, table, Method_Row, Data_Row, Method_GUID, myTableAdapter)
                 ' Stops on any message in the builder, including ones appended before this call.
                 If f_stringbuilder.Length > 0 Then Return 0

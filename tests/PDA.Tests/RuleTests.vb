@@ -1,7 +1,7 @@
 Imports System.Linq
 
 ''' <summary>
-''' The rules the save job rests on: CalculationTools formulas (right to left, no precedence) and
+''' The rules the save job rests on: CalculationTools formulas (operator precedence, left to right) and
 ''' the limits MethodEntryDetails.HasErrors checks, on the Trees method of the sample unit.
 ''' </summary>
 Public Class RuleTests
@@ -45,7 +45,8 @@ Public Class RuleTests
     End Sub
 
     <Theory>
-    <InlineData("2*3+4", "14")>
+    <InlineData("2*3+4", "10")>
+    <InlineData("8-3-2", "3")>
     <InlineData("(2+3)*2", "10")>
     <InlineData("5+6/0", "")>
     <InlineData("1+2>=3", "1")>
@@ -53,7 +54,7 @@ Public Class RuleTests
     <InlineData("(2-5)*2", "-6")>
     <InlineData("3+*4", "")>
     <InlineData("", "")>
-    Public Sub FormulasEvaluateRightToLeft(ByVal formula As String, ByVal expected As String)
+    Public Sub FormulasFollowPrecedenceLeftToRight(ByVal formula As String, ByVal expected As String)
         Dim row As DataRow = _Trees.Details.MethodAttributeDataTable.NewRow()
         Assert.Equal(expected, CalculationTools.Calculations(_Trees.Details.MethodAttributeDataTable, formula, _Trees.Details.MethodRow, row, _Trees.Details))
     End Sub
