@@ -263,13 +263,15 @@ Public Class MethodEntryDetails
                             If Not MyAttr.IsMethodAtt_Value_MaximumNull Then
                                 Try
                                     ' Both the value and the bound are compared as Double. If
-                                    ' either fails to parse, the cell is marked "Invalid Value".
+                                    ' either fails to parse, the cell is marked "Invalid Value"
+                                    ' and counts as an error.
                                     If Double.Parse(r(c.ColumnName).ToString) > Double.Parse(MyAttr.MethodAtt_Value_Maximum) Then
                                         r.SetColumnError(c.ColumnName, "Maximum value of this column is: " & MyAttr.MethodAtt_Value_Maximum)
                                         Errors = True
                                     End If
                                 Catch ex As Exception
                                     r.SetColumnError(c.ColumnName, "Invalid Value")
+                                    Errors = True
                                 End Try
                             End If
                             If Not MyAttr.IsMethodAtt_Value_MinimumNull Then
@@ -280,6 +282,7 @@ Public Class MethodEntryDetails
                                     End If
                                 Catch ex As Exception
                                     r.SetColumnError(c.ColumnName, "Invalid Value")
+                                    Errors = True
                                 End Try
                             End If
 
@@ -336,6 +339,7 @@ Public Class MethodEntryDetails
                                     End If
                                 Catch ex As Exception
                                     r.SetColumnError(c.ColumnName, "Invalid Value")
+                                    Errors = True
                                 End Try
                             End If
                             If Not myAtt.IsSampleAtt_Value_MinimumNull Then
@@ -346,6 +350,7 @@ Public Class MethodEntryDetails
                                     End If
                                 Catch ex As Exception
                                     r.SetColumnError(c.ColumnName, "Invalid Value")
+                                    Errors = True
                                 End Try
                             End If
 

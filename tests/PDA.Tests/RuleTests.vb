@@ -92,6 +92,19 @@ Public Class RuleTests
         row("Stems") = 50
         Assert.False(_Trees.Details.HasErrors())
 
+        ' A bound or a value that does not parse as a number is an error, not only a mark.
+        Dim stems As PELTALINDataSet.MethodAttributeRow = _Trees.DataSet.MethodAttribute.Rows.Cast(Of PELTALINDataSet.MethodAttributeRow)().Single(Function(a) a.MethodAtt_FieldName = "Stems")
+        stems.MethodAtt_Value_Maximum = "fifty"
+        Assert.True(_Trees.Details.HasErrors())
+        Assert.Equal("Invalid Value", row.GetColumnError("Stems"))
+        stems.MethodAtt_Value_Maximum = "50"
+        Dim crew As PELTALINDataSet.SampleAttributeRow = _Trees.DataSet.SampleAttribute.Rows.Cast(Of PELTALINDataSet.SampleAttributeRow)().Single(Function(a) a.SampleAtt_FieldName = "Crew")
+        crew.SampleAtt_Value_Minimum = "0"
+        _Trees.Details.SampleAttributeDataView(0)("Crew") = "AB"
+        Assert.True(_Trees.Details.HasErrors())
+        Assert.Equal("Invalid Value", _Trees.Details.SampleAttributeDataView(0).Row.GetColumnError("Crew"))
+        crew.SetSampleAtt_Value_MinimumNull()
+
         row("Species") = Guid.NewGuid()
         row("Status") = "X"
         row("Height") = 12.25
