@@ -89,10 +89,11 @@ Public Class MethodEntryDetails
             End If
             e.Row("SampleData_SampleRow_GUID") = System.Guid.NewGuid
             e.Row("Visited") = True
-            ' The new row is still detached and is not counted in the view. For the very first
-            ' sample row, the attribute filter stays on Guid.Empty until Reload or the next
-            ' constructor run.
-            If _SampleAttributeDataView.Count > 0 Then
+            ' The new row is still detached and is not counted in the view. When it is the
+            ' event's first sample row, the attribute filter moves to it, since new attribute
+            ' rows link to the first row of the event's view. A later sample row leaves the filter
+            ' on that first row.
+            If _SampleAttributeDataView.Count = 0 Then
                 _MethodAttributeDataView.RowFilter = GetFilterStringByGUIDs("AttributeData_SampleRow_GUID", e.Row("SampleData_SampleRow_GUID"))
             End If
 
