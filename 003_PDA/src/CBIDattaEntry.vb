@@ -303,6 +303,8 @@ Public Class CBIDattaEntry
                                 ' Species are listed sorted by Symbol.
                                 Dim MyDataView As New DataView(_DataSet.LocalSpecies, "", _DataSet.LocalSpecies.LocalSpecies_SymbolColumn.ColumnName & " ASC", DataViewRowState.CurrentRows)
                                 Dim item As New Renvaren.Controls.DetailView.ItemComboBox(CType(CType(col, AttributeDataColumn).AttributeRow, PELTALINDataSet.SampleAttributeRow).SampleAtt_Caption, Renvaren.Controls.DetailView.RenvarenComboBoxStyle.DropDownList)
+                                item.DisplayMember = _DataSet.LocalSpecies.LocalSpecies_SymbolColumn.ColumnName
+                                item.ValueMember = _DataSet.LocalSpecies.LocalSpecies_GUIDColumn.ColumnName
                                 item.DataMember = CType(CType(col, AttributeDataColumn).AttributeRow, PELTALINDataSet.SampleAttributeRow).SampleAtt_FieldName
                                 item.DataSource = MyDataView
                                 detailView.Items.Add(item)

@@ -733,6 +733,8 @@ Public Class SingleMethodDataEntry
                                     Dim dv As New DataView(_DataSet.LocalSpecies, "", _DataSet.LocalSpecies.LocalSpecies_SymbolColumn.ColumnName & " ASC", DataViewRowState.CurrentRows)
 
                                     Dim itemspecies As New Renvaren.Controls.DetailView.ItemComboBox(CType(DirectCast(column, AttributeDataColumn).AttributeRow, PELTALINDataSet.SampleAttributeRow).SampleAtt_Caption, Renvaren.Controls.DetailView.RenvarenComboBoxStyle.ComboBox)
+                                    itemspecies.DisplayMember = _DataSet.LocalSpecies.LocalSpecies_SymbolColumn.ColumnName
+                                    itemspecies.ValueMember = _DataSet.LocalSpecies.LocalSpecies_GUIDColumn.ColumnName
                                     itemspecies.DataMember = CType(DirectCast(column, AttributeDataColumn).AttributeRow, PELTALINDataSet.SampleAttributeRow).SampleAtt_FieldName
                                     itemspecies.DataSource = dv
                                     detailView.Items.Add(itemspecies)

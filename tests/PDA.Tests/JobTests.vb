@@ -292,7 +292,12 @@ Public Class JobTests
     End Sub
     <Fact>
     Public Sub YesNoNullChoicesStoreTrueFalseAndNull()
-        Using unit As New TestUnit()
+        Using unit As New TestUnit(), start As New Form1()
+            ' Crew is made a Local Plant sample attribute: its combo lists species symbols and stores the GUID.
+            Using conn As SqlCeConnection = start.getSQLConnection(unit.SdfPath)
+                conn.Open()
+                Call New SqlCeCommand("UPDATE SampleAttribute SET SampleAtt_DataType_GUID = '80859f74-8b8d-4d47-9110-bf154e06f5f1' WHERE SampleAtt_FieldName = 'Crew'", conn).ExecuteNonQuery()
+            End Using
             Dim entry As DataEntry = OpenProtocol(unit, "Demo Protocol")
             Dim trees As SingleMethodDataEntry = MethodTab(entry, "Trees")
             trees.TabControl1.SelectedIndex = 1
@@ -304,6 +309,11 @@ Public Class JobTests
                 TestUnit.Pump()
                 Assert.Equal(choice.Value, row("Tagged"))
             Next
+            Dim crew As ItemComboBox = trees.DetailViewSampleDataEntry.Items.Cast(Of Item)().OfType(Of ItemComboBox)().Single(Function(i) i.DataMember = "Crew")
+            crew.Text = "ABCO"
+            TestUnit.Pump()
+            Dim ds As PELTALINDataSet = TestUnit.Field(Of PELTALINDataSet)(entry, "_DataSet")
+            Assert.Equal(ds.LocalSpecies.Rows.Cast(Of PELTALINDataSet.LocalSpeciesRow)().Single(Function(s) s.LocalSpecies_Symbol = "ABCO").LocalSpecies_GUID, Current(trees.DetailViewSampleDataEntry)("Crew"))
             Click(entry, 3)
             entry.Close()
             Assert.Empty(unit.Messages)
