@@ -711,6 +711,12 @@ Public Class CBIDattaEntry
         ElseIf CType(Me.Parent.Parent, TabControl).SelectedIndex = CType(Me.Parent.Parent, TabControl).TabPages.IndexOf(CType(Me.Parent, TabPage)) Then
             ' EndEdit commits edits still pending in the bound rows, so the calculations below
             ' read the values shown on screen.
+            For Each MDV As DataRowView In _CBIInfo.MethodAttributeDataView
+                MDV.EndEdit()
+            Next
+            For Each SDV As DataRowView In _CBIInfo.SampleAttributeDataView
+                SDV.EndEdit()
+            Next
             For Each MDV As DataRowView In _CBIA.MethodAttributeDataView
                 MDV.EndEdit()
             Next
