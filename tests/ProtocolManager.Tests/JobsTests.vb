@@ -350,6 +350,9 @@ Public Class ExportImportTests
                                                                    Find(Of CheckedListBox)(f, "clbItems").SetItemChecked(Find(Of CheckedListBox)(f, "clbItems").Items.IndexOf("Exp Proto"), True)
                                                                    Click(f, "btnOK")
                                                                End Sub)
+            ' The protocol shares the project's contact: the export holds that contact once.
+            Dim ds As PMDataSet = App.Application.CurrentProtocolManagerDataInstance.DataSet
+            ds.Protocol.FindByProtocol_GUID(pr).Protocol_Contact_GUID = ds.Project.FindByProject_GUID(pj).Project_Contact_GUID
             Dim methodFile As String = IO.Path.Combine(folder, "method.pm")
             Dim projectFile As String = IO.Path.Combine(folder, "project.pmd")
             Run(Function() Method.ExportMethod(m), FileName(methodFile))

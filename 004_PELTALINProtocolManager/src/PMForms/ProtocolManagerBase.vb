@@ -417,11 +417,12 @@ Partial Public Class ProtocolManagerBase
     End Sub
 
     ''' <summary>
-    ''' Same as the project contact, keyed by the program's Program_Contact_GUID.
+    ''' Same as the project contact, keyed by the program's Program_Contact_GUID. A contact the
+    ''' partial set already holds (the project's) is not added again.
     ''' </summary>
     Private Sub LU_ContactFromProgram(ByVal f_ProgramRow As PMDataSet.ProgramRow, ByVal f_PartialDataset As PMDataSet)
         Try
-            If My.Application.CurrentProtocolManagerDataInstance.DataSet.LU_Contact.FindByLU_Contact_GUID(f_ProgramRow.Program_Contact_GUID) Is Nothing = False Then
+            If My.Application.CurrentProtocolManagerDataInstance.DataSet.LU_Contact.FindByLU_Contact_GUID(f_ProgramRow.Program_Contact_GUID) Is Nothing = False AndAlso f_PartialDataset.LU_Contact.FindByLU_Contact_GUID(f_ProgramRow.Program_Contact_GUID) Is Nothing Then
                 Dim CRow As PMDataSet.LU_ContactRow = _
                     My.Application.CurrentProtocolManagerDataInstance.DataSet.LU_Contact.FindByLU_Contact_GUID(f_ProgramRow.Program_Contact_GUID)
                 f_PartialDataset.LU_Contact.Rows.Add(copyrow(CRow, f_PartialDataset.LU_Contact))
@@ -433,7 +434,8 @@ Partial Public Class ProtocolManagerBase
 
     ''' <summary>
     ''' Copies every protocol link of the project. For each protocol not yet in the partial set, it
-    ''' also copies the protocol row, its contact, its versions and its methods.
+    ''' also copies the protocol row, its contact (unless the partial set already holds it), its
+    ''' versions and its methods.
     ''' </summary>
     Private Sub MM_Project_Protocol(ByVal Project As PMDataSet.ProjectRow, ByVal f_PartialDataset As PMDataSet)
         Dim ProtocolRow As PMDataSet.ProtocolRow, ContactRow As PMDataSet.LU_ContactRow
@@ -447,7 +449,7 @@ Partial Public Class ProtocolManagerBase
                         ProtocolRow = My.Application.CurrentProtocolManagerDataInstance.DataSet.Protocol.FindByProtocol_GUID(MM_Project_ProtocolRow.MM_Protocol_GUID)
                         f_PartialDataset.Protocol.Rows.Add(copyrow(ProtocolRow, f_PartialDataset.Protocol))
                     End If
-                    If My.Application.CurrentProtocolManagerDataInstance.DataSet.LU_Contact.FindByLU_Contact_GUID(ProtocolRow.Protocol_Contact_GUID) Is Nothing = False Then
+                    If My.Application.CurrentProtocolManagerDataInstance.DataSet.LU_Contact.FindByLU_Contact_GUID(ProtocolRow.Protocol_Contact_GUID) Is Nothing = False AndAlso f_PartialDataset.LU_Contact.FindByLU_Contact_GUID(ProtocolRow.Protocol_Contact_GUID) Is Nothing Then
                         ContactRow = My.Application.CurrentProtocolManagerDataInstance.DataSet.LU_Contact.FindByLU_Contact_GUID(ProtocolRow.Protocol_Contact_GUID)
                         f_PartialDataset.LU_Contact.Rows.Add(copyrow(ContactRow, f_PartialDataset.LU_Contact))
                     End If
