@@ -99,12 +99,18 @@ Public Class JobsTests
         db.Connect()
         Dim pg As Guid = NewProgram("Prog Grid")
         Run(Function() Project.NewProjectSuggestProgram(pg), Build("Proj Grid"))
+        Dim pr As Guid = NewProtocol("Proto Grid", NewMethod("Meth Grid", "G"))
         Using main As New ProtocolManagerBase
             main.Show()
             Dim pm = main.pmcProgramProjectManager1
             pm.trvProgramsProjects.SelectedNode = pm.trvProgramsProjects.Nodes.Cast(Of PELTALIN.Utilities.ExtendedTreeNodes.DatabaseRowTreeNode).Single(Function(n) n.PrimaryKeyGUID = pg)
             Assert.Equal("Projects (1 Shown)", pm.lblDataGridViewHeading.Text)
             Assert.Equal("Proj Grid", pm.dtgChildView.Rows(0).Cells("Project_Name").Value)
+            ' Protocols tab: the selected protocol's methods, each shape shown by its name.
+            main.tabcManager.SelectedIndex = 1
+            Dim ptm = main.pmcProtocolManager1
+            ptm.trvProtocols.SelectedNode = ptm.trvProtocols.Nodes.Cast(Of PELTALIN.Utilities.ExtendedTreeNodes.DatabaseRowTreeNode).Single(Function(n) n.PrimaryKeyGUID = pr)
+            Assert.Equal("NOT DEFINED", ptm.dtgChildView.Rows(0).Cells("Method_Shape_GUID").FormattedValue)
         End Using
     End Sub
 

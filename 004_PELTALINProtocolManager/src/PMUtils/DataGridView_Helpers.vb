@@ -482,6 +482,9 @@ Public MustInherit Class DataGridView_Helpers
                 .HeaderText = "Shape"
                 .Name = "Method_Shape_GUID"
                 .DataPropertyName = DataTable.Method_Shape_GUIDColumn.ColumnName
+                .DataSource = My.Application.CurrentProtocolManagerDataInstance.DataSet.LU_Shape
+                .DisplayMember = My.Application.CurrentProtocolManagerDataInstance.DataSet.LU_Shape.LU_Shape_NameColumn.ColumnName
+                .ValueMember = My.Application.CurrentProtocolManagerDataInstance.DataSet.LU_Shape.LU_Shape_GUIDColumn.ColumnName
             End With
 
             DataGrid.Columns.Add(combobox_Column)
